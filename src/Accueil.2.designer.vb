@@ -1,0 +1,51 @@
+Partial Class Accueil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents ReversDataGridViewImageColumn As DataGridViewImageColumn
+    Friend WithEvents Qtite2DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DiametreOLDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PoidOLDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents Possession2DataGridViewCheckBoxColumn As DataGridViewCheckBoxColumn
+    Friend WithEvents Percee2DataGridViewCheckBoxColumn As DataGridViewCheckBoxColumn
+    Friend WithEvents ValeurEstiméeOLDDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents PossessionOLDDataGridViewCheckBoxColumn As DataGridViewCheckBoxColumn
+    Friend WithEvents PerceeOLDDataGridViewCheckBoxColumn As DataGridViewCheckBoxColumn
+    Friend WithEvents PrixAchatDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolStripButton_ImportInternet As ToolStripButton
+    Friend WithEvents ButtonEditer As Button
+    Friend WithEvents txtLien As Label
+    Friend WithEvents SaisieManuelleToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ImportDepuisInternetToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripSeparator
+    Friend WithEvents QuitterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TextBoxChemin As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TextBoxRecompense As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents LabelJoursPret As Label
+    Friend WithEvents TextBoxEtat As TextBox
+    Friend WithEvents LabelAfficherTout As Label
+    Friend WithEvents Button5 As Button
+    Friend WithEvents RenommerUneVidéothèqueToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents psd As PageSetupDialog
+    Friend WithEvents pDoc As Printing.PrintDocument
+    Friend WithEvents pPreview As PrintPreviewDialog
+    Friend WithEvents ToolStripButton12 As ToolStripButton
+    Friend WithEvents RenuméroterLaFicheToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToutRenuméroterToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As ToolStripSeparator
+    Friend WithEvents CopierDansLaBibliothèqueCouranteToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DéplacerDansUneAutreVidéothèqueToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PictureSite As PictureBox
+    Friend WithEvents ToolStripSplitButton1 As ToolStripSplitButton
+    Friend WithEvents ToolStripMenuItem11 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As ToolStripMenuItem
+End Class

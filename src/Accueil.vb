@@ -1,0 +1,452 @@
+Imports System.IO
+Imports System.ComponentModel
+Imports System.Threading
+Imports System.Runtime.InteropServices
+Imports Imazen.WebP
+
+
+Partial Public Class Accueil
+    Inherits System.Windows.Forms.Form
+
+    Public Sub init_accueil_load()
+
+        ' Whenever PREMLANCV1.40 is not "Y", the saved HI and LI entries are deleted so they
+        ' cannot carry over into this start.
+        If GetSetting("MlongP", "ListItem", "PREMLANCV1.40", "N") <> "Y" Then
+            If GetSetting("MlongP", "ListItem", "HI", "") <> "" Then DeleteSetting("MlongP", "ListItem", "HI")
+            If GetSetting("MlongP", "ListItem", "LI", "") <> "" Then DeleteSetting("MlongP", "ListItem", "LI")
+        End If
+
+        Dim objectFSO As IO.DirectoryInfo
+        Dim Seq As String
+        Dim CouleurTrim As String
+
+
+        ' CHB overrides the database folder. The default folder is still created below even when
+        ' CHB points elsewhere.
+        CHEMIN_BASE = GetSetting("MlongP", "ListItem", "CHB", Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\FilmsPro\Data")
+        Dim LocalPathAppData = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+
+        If Not My.Computer.FileSystem.DirectoryExists(LocalPathAppData & "\FilmsPro\Data") Then
+            objectFSO = New IO.DirectoryInfo(LocalPathAppData)
+            objectFSO.CreateSubdirectory("FilmsPro\Data")
+        End If
+
+        Dim reponse As String
+        ' This loop only exits once CHEMIN_BASE exists. No ends the process. Yes opens
+        ' ChangerChemin, and the folder is then checked again.
+        Do While Not My.Computer.FileSystem.DirectoryExists(CHEMIN_BASE)
+            reponse = MsgBox("Le dossier " & CHEMIN_BASE & " est introuvable ou inaccessible." & vbCrLf & "Voulez-vous modifier le dossier de la base de données ?" & vbCrLf & vbCrLf & "(si vous répondez Non, veuillez rendre ce dossier acccessible avant de relancer l'application).", MsgBoxStyle.YesNo, "Dossier introuvable ou inaccessible")
+            If reponse = vbYes Then
+                ChangerChemin.ShowDialog()
+            Else
+                End
+            End If
+        Loop
+        ' When the database is missing, the copy next to the executable is placed in CHEMIN_BASE.
+        ' If that copy is also missing, the application ends. If copying fails, ChangerChemin
+        ' opens and the loop tries again.
+        Do While Not My.Computer.FileSystem.FileExists(CHEMIN_BASE & "\DataMoviesDB.mdb")
+            If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\DataMoviesDB.mdb") Then
+                MsgBox("Fichier manquant. Veuillez réinstaller l'application")
+                End
+            End If
+            Try
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\DataMoviesDB.mdb", CHEMIN_BASE & "\DataMoviesDB.mdb")
+            Catch ex As Exception
+                MsgBox("Impossible de copier la base DataMoviesDB.mdb dans le dossier " & CHEMIN_BASE & vbCrLf & "Veuillez corriger le problème ou changer de dossier.")
+                ChangerChemin.ShowDialog()
+            End Try
+        Loop
+
+
+        If My.Computer.FileSystem.FileExists(CHEMIN_BASE & "\DataMoviesDB.mdb") = False Then
+            MsgBox("la base de données n'est pas accessible")
+            ChangerChemin.ShowDialog()
+        End If
+
+
+        ' Every adapter gets this connection string before any query below runs, so all the fills
+        ' read the same file.
+        CNXSTRING = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & CHEMIN_BASE & "\DataMoviesDB.mdb"
+
+
+        'changer la chaine de connection .
+        Me.MonnaieTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.PaysTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.CategorieTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.CouleurTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.EtatTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.MatièreTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.DevisesTableAdapter.Connection.ConnectionString = CNXSTRING
+        Me.SequenceTableAdapter.Connection.ConnectionString = CNXSTRING
+
+        ' The default collection name for NCC depends on VCOMP.
+        If Not VCOMP Then
+            NOM_COLLEC_COURANTE = GetSetting("MlongP", "ListItem", "NCC", "films demo")
+        Else
+            NOM_COLLEC_COURANTE = GetSetting("MlongP", "ListItem", "NCC", "Mes Films")
+        End If
+        Try
+            ' Each query is tried twice. Only a second failure reaches the outer Catch. The Fill
+            ' blocks below follow the same pattern.
+            Try
+                Seq = SequenceTableAdapter.MaxSeq(NOM_COLLEC_COURANTE).ToString
+            Catch
+                Seq = SequenceTableAdapter.MaxSeq(NOM_COLLEC_COURANTE).ToString
+            End Try
+            ' An empty MaxSeq means the current collection has no sequence. The code switches to
+            ' CollecMax and saves it as NCC, or creates the collection when there is none. Either
+            ' way the user is offered to open a collection.
+            If Seq = "" Then
+                If SequenceTableAdapter.CollecMax IsNot Nothing Then
+                    NOM_COLLEC_COURANTE = SequenceTableAdapter.CollecMax.ToString
+                    SaveSetting("MlongP", "ListItem", "NCC", NOM_COLLEC_COURANTE)
+                Else
+                    If SequenceTableAdapter.MaxSeq(NOM_COLLEC_COURANTE).ToString = "" Then
+                        SequenceTableAdapter.CreerNewCollection(0, NOM_COLLEC_COURANTE, "")
+                    End If
+                End If
+                PROPOSER_OUVRIR_COLLECTION = True
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Title:="Erreur de fichiers")
+            Secours.ShowDialog()
+            EnvoyerPHP2("Pb_SequenceTableAdapter.MaxSeq", ex.Message)
+        End Try
+        Try
+            Try
+                Me.SequenceTableAdapter.Fill(Me.MonnaieDBDataSet.Sequence)
+            Catch
+                Me.SequenceTableAdapter.Fill(Me.MonnaieDBDataSet.Sequence)
+            End Try
+            ' Each adapter is disposed once its table is filled and is not used again in this
+            ' method.
+            SequenceTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("Pb_SequenceTableAdapter.fill", ex.Message)
+        End Try
+
+
+        Try
+            Try
+                Me.EtatTableAdapter.Fill(Me.MonnaieDBDataSet.Etat)
+            Catch
+                Me.EtatTableAdapter.Fill(Me.MonnaieDBDataSet.Etat)
+            End Try
+            EtatTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("EtatTableAdapter.Fill", ex.Message)
+        End Try
+
+
+        Try
+            Try
+                Me.CategorieTableAdapter.Fill(Me.MonnaieDBDataSet.Categorie)
+            Catch
+                Me.CategorieTableAdapter.Fill(Me.MonnaieDBDataSet.Categorie)
+            End Try
+            CategorieTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("CategorieTableAdapter.Fill", ex.Message)
+        End Try
+
+        Try
+            Try
+                Me.DevisesTableAdapter.Fill(Me.MonnaieDBDataSet.Devises)
+            Catch
+                Me.DevisesTableAdapter.Fill(Me.MonnaieDBDataSet.Devises)
+            End Try
+            DevisesTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("DevisesTableAdapter.Fill", ex.Message)
+        End Try
+
+        Try
+            Try
+                Me.MatièreTableAdapter.Fill(Me.MonnaieDBDataSet.Matière)
+            Catch
+                Me.MatièreTableAdapter.Fill(Me.MonnaieDBDataSet.Matière)
+            End Try
+            MatièreTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("MatièreTableAdapter.Fill", ex.Message)
+        End Try
+
+        Try
+            Try
+                Me.PaysTableAdapter.Fill(Me.MonnaieDBDataSet.Pays)
+            Catch
+                Me.PaysTableAdapter.Fill(Me.MonnaieDBDataSet.Pays)
+            End Try
+            PaysTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("PaysTableAdapter.Fill", ex.Message)
+        End Try
+        Try
+            Try
+                Me.CouleurTableAdapter.Fill(Me.MonnaieDBDataSet.Couleur)
+            Catch
+                Me.CouleurTableAdapter.Fill(Me.MonnaieDBDataSet.Couleur)
+            End Try
+
+            CouleurTableAdapter.Dispose()
+        Catch ex As Exception
+            Secours.ShowDialog()
+            EnvoyerPHP2("CouleurTableAdapter.Fill", ex.Message)
+        End Try
+        Try
+            Try
+                Me.MonnaieTableAdapter.FillByCOLLECTYPE(Me.MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE)
+            Catch
+                Me.MonnaieTableAdapter.FillByCOLLECTYPE(Me.MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE)
+            End Try
+
+        Catch ex As Exception
+            ' If both attempts fail, the base is compacted and filled once more. Secours appears
+            ' only if that retry also fails.
+            EnvoyerPHP2("ERREUR_FillByCOLLECTYPE_On_compacte", ex.Message)
+            Compacter_la_Base(False, False)
+            Try
+                Me.MonnaieTableAdapter.FillByCOLLECTYPE(Me.MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE)
+                EnvoyerPHP2("OK_apres_compactage", "")
+            Catch exc As Exception
+                EnvoyerPHP2("TOUJOURS_ERREUR_APRES_COMPACTAGE", exc.Message)
+                Secours.ShowDialog()
+            End Try
+
+        End Try
+
+        MonnaieTableAdapter.Dispose()
+
+        ' The grid is sorted by Num only after the collection rows are loaded.
+        MonnaieDataGridView.Sort(Num, ListSortDirection.Ascending)
+        POSSESSION_DEFAUT = GetSetting("MlongP", "ListItem", "PoD", "Oui")
+        NBEXEMPLAIRES_DEFAUT = GetSetting("MlongP", "ListItem", "PD", "1")
+        PARTICULARITE_DEFAUT = GetSetting("MlongP", "ListItem", "DD", "None")
+        AACHETER_DEFAUT = GetSetting("MlongP", "ListItem", "CD", "None")
+        SUPPORT_DEFAUT = GetSetting("MlongP", "ListItem", "ED", "None")
+        DATE_DEFAUT = GetSetting("MlongP", "ListItem", "DaD", "O")
+        SYMBOLE_DEVISE = GetSetting("MlongP", "ListItem", "SDEV", "€")
+
+        ' Val turns non-numeric text into 0, so a corrupt NTH falls back to theme 0.
+        NUMERO_THEME = CInt(Val(GetSetting("MlongP", "ListItem", "NTH", "5")))
+        MODE_AFFICHAGE_IMAGE = GetSetting("MlongP", "ListItem", "MAI", "0")
+        ' CBool accepts "True", "False" or numeric text. Any other stored text throws here.
+        AFFICHAGE_BORDURE_IMAGE = CBool(GetSetting("MlongP", "ListItem", "ABI", "False"))
+        BACK_COULEUR_IMAGE = GetSetting("MlongP", "ListItem", "CFI", "Blanc")
+
+        Dim i As Integer
+        ' Slots 1 to 9 are filled. A CCO value of "1" marks the colour as checked, and anything
+        ' else leaves it unchecked.
+        For i = 1 To 9
+            CouleurTrim = Trim(i.ToString)
+            COULEUR(CInt(CouleurTrim)) = GetSetting("MlongP", "ListItem", "CO" & CouleurTrim, "")
+            CHECK_COULEUR(CInt(CouleurTrim)) = GetSetting("MlongP", "ListItem", "CCO" & CouleurTrim, "0") = "1"
+        Next
+
+        Change_Theme(NUMERO_THEME, COULEUR(1), COULEUR(2), COULEUR(3), COULEUR(4), COULEUR(5), COULEUR(6), COULEUR(7), COULEUR(8), COULEUR(9))
+        ' This replaces the CFI read above. Themes 0, 2, 5 and 7 default to Blanc and the others
+        ' to Gris. A saved CFI wins in both cases.
+        If NUMERO_THEME = 0 Or NUMERO_THEME = 2 Or NUMERO_THEME = 5 Or NUMERO_THEME = 7 Then
+            BACK_COULEUR_IMAGE = GetSetting("MlongP", "ListItem", "CFI", "Blanc")
+        Else
+            BACK_COULEUR_IMAGE = GetSetting("MlongP", "ListItem", "CFI", "Gris")
+        End If
+
+        LECTURE_SEULE = CBool(GetSetting("MlongP", "ListItem", "LEC", "False"))
+        CASE_LECTURE_SEULE_COCHEE = LECTURE_SEULE
+
+        LECTURE_SEULE_PRETS = CBool(GetSetting("MlongP", "ListItem", "LECP", "False"))
+        CASE_LECTURE_SEULE_PRETS_COCHEE = LECTURE_SEULE_PRETS
+
+
+        LIBELLE_PAYS = GetSetting("MlongP", "ListItem", "LIB1", "")
+        LIBELLE_APPRECIATION = GetSetting("MlongP", "ListItem", "LIB2", "")
+        LIBELLE_DATEACQUISITION = GetSetting("MlongP", "ListItem", "LIB3", "")
+        LIBELLE_NOTESPERSO = GetSetting("MlongP", "ListItem", "LIB4", "")
+        LIBELLE_RECOMPENSE = GetSetting("MlongP", "ListItem", "LIB5", "")
+        LIBELLE_AACQUERIR = GetSetting("MlongP", "ListItem", "LIB6", "")
+        LIBELLE_PARTICULARITE = GetSetting("MlongP", "ListItem", "LIB7", "")
+        LIBELLE_SCENARISTE = GetSetting("MlongP", "ListItem", "LIB8", "")
+
+        LibellePersonnalise()
+
+        ' In VCOMP, unless RCD is "1", both read-only modes are cleared in the settings and in
+        ' memory before they are applied below.
+        If VCOMP Then
+            If GetSetting("MlongP", "ListItem", "RCD", "0") <> "1" Then
+                SaveSetting("MlongP", "ListItem", "LEC", "False")
+                SaveSetting("MlongP", "ListItem", "LECP", "False")
+                LECTURE_SEULE = False
+                CASE_LECTURE_SEULE_COCHEE = False
+                LECTURE_SEULE_PRETS = False
+                CASE_LECTURE_SEULE_PRETS_COCHEE = False
+            End If
+        End If
+
+        If LECTURE_SEULE Then UserLectureSeule()
+        If LECTURE_SEULE_PRETS Then UserLectureSeulePrets()
+
+        ' Example: PictureSite 29 wide on a 1280 screen gives 29/29*1280/1024 = 1.25. A 1920
+        ' screen gives 1.875, which is capped to 1.25. There is no lower bound, so small screens
+        ' shrink controls.
+        SCALEFACTORX = CSng(29 / Me.PictureSite.Width * Screen.PrimaryScreen.Bounds.Width / 1024)
+
+        If SCALEFACTORX > 1.25 Then SCALEFACTORX = CSng(1.25)
+
+        ' Y is kept between 1 and 1.075. Example: height 29 on a 768 screen gives 0.985, which
+        ' becomes 1.
+        SCALEFACTORY = CSng(29 / Me.PictureSite.Height * Screen.PrimaryScreen.Bounds.Height / 780)
+
+        If (SCALEFACTORY > 1.075) Then SCALEFACTORY = CSng(1.075)
+        If (SCALEFACTORY < 1) Then SCALEFACTORY = 1
+
+        Dim ctrl As Control
+
+
+        For Each ctrl In Me.Controls
+            If TypeOf ctrl Is ComboBox Or TypeOf ctrl Is TextBox Or TypeOf ctrl Is DateTimePicker Or TypeOf ctrl Is Label Or TypeOf ctrl Is Button _
+            Or TypeOf ctrl Is CheckBox Or TypeOf ctrl Is GroupBox Then
+                '   CORRECTION DES POSITIONS EN X pour prendre en compte le redimensionnement
+                ctrl.Left = CInt(ctrl.Left * SCALEFACTORX)
+                ' DateTimePicker1 is moved but keeps its width.
+                If ctrl.Name <> DateTimePicker1.Name Then
+                    ctrl.Width = CInt(ctrl.Width * SCALEFACTORX)
+                End If
+            End If
+        Next
+        PictureBox1.Left = CInt(PictureBox1.Left * SCALEFACTORX)
+        AversPictureBox.Left = CInt(AversPictureBox.Left * SCALEFACTORX)
+
+        ' When shrinking, these buttons get 10% back on top of the width the loop already scaled.
+        If SCALEFACTORX < 1 Then
+            BtAvers.Width = CInt(BtAvers.Width * 1.1)
+            Button_Sup_Image.Width = CInt(Button_Sup_Image.Width * 1.1)
+            Button_Paste.Width = CInt(Button_Paste.Width * 1.1)
+        End If
+
+        TextBoxCollecCourante.Width = CInt(TextBoxCollecCourante.Width * SCALEFACTORX)
+        ' This centres LabelAfficherTout over the resized TextBoxCollecCourante.
+        LabelAfficherTout.Left = CInt(TextBoxCollecCourante.Left + (TextBoxCollecCourante.Width - LabelAfficherTout.Width) / 2)
+        PictureBoxSearch.Left = TextBoxCollecCourante.Left - PictureBoxSearch.Width + 0
+        TextBoxSearch.Left = TextBoxCollecCourante.Left
+        TextBoxSearch.Width = TextBoxCollecCourante.Width + 2
+
+        RX = Screen.PrimaryScreen.Bounds.Width
+        RY = Screen.PrimaryScreen.Bounds.Height
+
+        ' This is the same screen test with the fit condition negated. It reports large screens
+        ' that still get the small font.
+        If RX > 1530 And RY > 950 And Not (Me.Width * 1.04 < Screen.PrimaryScreen.WorkingArea.Width * 29 / Me.PictureSite.Width) Then
+            EnvoyerPHP2("SECURITE petite police", RX.ToString & "x" & RY.ToString() & "-PictureSite.Width=" & Me.PictureSite.Width.ToString)
+            EnvoyerPHP2("1.06*Me.Width: " & (1.04 * Me.Width).ToString, ".WorkingArea.Width * 29 / PictureSite.Width: " & (Screen.PrimaryScreen.WorkingArea.Width * 29 / Me.PictureSite.Width).ToString)
+        End If
+
+        ' The large font needs a screen above 1530x950 and a form that fits the working area with
+        ' 4% to spare. Example: PictureSite 29 and a working area of 1920 allow a form up to about
+        ' 1846 wide.
+        If (RX > 1530 And RY > 950) And (Me.Width * 1.04 < Screen.PrimaryScreen.WorkingArea.Width * 29 / Me.PictureSite.Width) Then
+            POLICE = "grand"
+        Else
+            POLICE = "Petit"
+        End If
+
+        If POLICE = "grand" Then
+            Me.Font = New Font("Microsoft Sans Serif", 9, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+
+            NotesTextBox.Font = New Font("Microsoft Sans Serif", 9.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            TextBoxCommentaires.Font = New Font("Microsoft Sans Serif", 9.75, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+            DateTimePicker1.Left = DateTimePicker1.Left - 2
+
+            For Each ctrl In Me.Controls
+                If TypeOf ctrl Is ComboBox Or TypeOf ctrl Is TextBox Or TypeOf ctrl Is DateTimePicker Or TypeOf ctrl Is Label Or TypeOf ctrl Is Button _
+                Or TypeOf ctrl Is CheckBox Or TypeOf ctrl Is GroupBox Or TypeOf ctrl Is PictureBox Then
+                    ' Every other listed control is raised 5 pixels. Label1 is left in place.
+                    If ctrl.Name <> Label1.Name Then
+                        '   CORRECTION DES POSITIONS EN Y 
+                        ctrl.Top = ctrl.Top - 5
+                    End If
+                End If
+            Next
+        Else
+
+        End If
+
+        ' If the resolution or scale changed since the last run, the saved layout keys are dropped
+        ' and the columns and controls are reset. LREC has no default, so on the first run it
+        ' reads as "" and the reset always happens.
+        If RX.ToString <> GetSetting("MlongP", "ListItem", "LRX", RX.ToString) Or RY.ToString <> GetSetting("MlongP", "ListItem", "LRY", RY.ToString) _
+            Or SCALEFACTORX.ToString <> GetSetting("MlongP", "ListItem", "LREC") Then
+            If GetSetting("MlongP", "ListItem", "HI", "") <> "" Then DeleteSetting("MlongP", "ListItem", "HI")
+            If GetSetting("MlongP", "ListItem", "LI", "") <> "" Then DeleteSetting("MlongP", "ListItem", "LI")
+            If GetSetting("MlongP", "ListItem", "GBW", "") <> "" Then DeleteSetting("MlongP", "ListItem", "GBW")
+            If GetSetting("MlongP", "ListItem", "GBL", "") <> "" Then DeleteSetting("MlongP", "ListItem", "GBL")
+            If GetSetting("MlongP", "ListItem", "LARG", "") <> "" Then DeleteSetting("MlongP", "ListItem", "LARG")
+            If GetSetting("MlongP", "ListItem", "HAUT", "") <> "" Then DeleteSetting("MlongP", "ListItem", "HAUT")
+
+            largeurMinimaleColonnes()
+            ReinitialiserPositionsControles()
+        End If
+
+        ' These are saved after the comparison so the next start compares against this run.
+        SaveSetting("MlongP", "ListItem", "LREC", SCALEFACTORX.ToString)
+
+        SaveSetting("MlongP", "ListItem", "LRX", RX.ToString)
+        SaveSetting("MlongP", "ListItem", "LRY", RY.ToString)
+        ' With the large font, the height is divided by 1.0909 before choosing the coefficient.
+        ' Example: RY 1080 becomes about 990, which gives 0.95.
+        Dim DIVVERTI As Double
+        If POLICE = "grand" Then
+            DIVVERTI = 1.0909
+        Else
+            DIVVERTI = 1
+        End If
+        If RY / DIVVERTI < 750 Then
+            COEFVERTICAL = CSng(0.9)
+        End If
+        If (RY / DIVVERTI >= 750) And RY / DIVVERTI < 1000 Then COEFVERTICAL = CSng(0.95)
+        If RY / DIVVERTI >= 1000 Then COEFVERTICAL = 1
+        ' This shrinks every control on the form, not only the types filtered above.
+        If COEFVERTICAL < 1 Then
+            For Each ctrl In Me.Controls
+                ctrl.Top = CInt(ctrl.Top * COEFVERTICAL)
+                ctrl.Height = CInt(ctrl.Height * COEFVERTICAL)
+            Next
+        End If
+        centrer_image()
+
+        affichage_images()
+
+        ' The form itself is resized last, after all control positions are set.
+        Me.Width = CInt(Me.Width * SCALEFACTORX)
+        Me.Height = CInt(Me.Height * SCALEFACTORY)
+
+        STRINGSORT = GetSetting("MlongP", "ListItem", "SORT", "")
+
+        ' The update check is skipped while either read-only mode is on.
+        If Not LECTURE_SEULE And Not LECTURE_SEULE_PRETS Then Verif_VersionDisponible_asynchroneNEW()
+
+        PositionnerControles()
+
+        Try
+            ' The check runs on its own thread so loading does not wait for it. A failure to start
+            ' is ignored.
+            Dim t_Connecteur As New Thread(AddressOf Test_BlocageConnecteurs)
+            t_Connecteur.Start()
+        Catch exO As Exception
+        End Try
+
+        Form_chargement_Webview2.Show()
+
+
+    End Sub
+
+
+End Class
