@@ -433,6 +433,7 @@ Partial Public Class Accueil
         ' The update check is skipped while either read-only mode is on.
         If Not LECTURE_SEULE And Not LECTURE_SEULE_PRETS Then Verif_VersionDisponible_asynchroneNEW()
 
+        POSITIONS_DESIGNER = Me.Controls.Cast(Of Control).ToDictionary(Function(c) c, Function(c) c.Bounds)
         PositionnerControles()
 
         Try
@@ -448,5 +449,367 @@ Partial Public Class Accueil
 
     End Sub
 
+
+    ''' <summary>
+    ''' Bounds of the form's controls as laid out at start, before PositionnerControles applies the
+    ''' saved moves. ReinitialiserPositionsControles puts them back.
+    ''' </summary>
+    Private POSITIONS_DESIGNER As Dictionary(Of Control, Rectangle)
+    Private LIBELLES_DESIGNER() As String
+
+    Private Sub Accueil_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' initchamp fills the export flags, one per grid column.
+        ReDim COLONNES_A_EXPORTER(MonnaieDataGridView.ColumnCount - 1)
+        init_accueil_load()
+        TextBoxCollecCourante.Text = NOM_COLLEC_COURANTE
+        initchamp()
+        maj_total()
+    End Sub
+
+    ''' <summary>
+    ''' init_accueil_load raises PROPOSER_OUVRIR_COLLECTION when the saved collection had no
+    ''' sequence: the user may then pick one of the collections of the Sequence table.
+    ''' </summary>
+    Private Sub Accueil_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        If Not PROPOSER_OUVRIR_COLLECTION Then Exit Sub
+        PROPOSER_OUVRIR_COLLECTION = False
+        Dim noms As New List(Of String)
+        For Each ligne As DataRow In MonnaieDBDataSet.Sequence.Rows
+            noms.Add(ligne("Collec").ToString)
+        Next
+        Dim nom As String = Trim(InputBox("Collection ouverte : " & NOM_COLLEC_COURANTE & vbCrLf & vbCrLf & "Collections existantes :" & vbCrLf & String.Join(vbCrLf, noms) & vbCrLf & vbCrLf & "Nom de la collection à ouvrir :", "Ouvrir une collection", NOM_COLLEC_COURANTE))
+        If nom <> NOM_COLLEC_COURANTE And noms.Contains(nom) Then
+            NOM_COLLEC_COURANTE = nom
+            SaveSetting("MlongP", "ListItem", "NCC", NOM_COLLEC_COURANTE)
+            TextBoxCollecCourante.Text = NOM_COLLEC_COURANTE
+            AfficherTout(False)
+            maj_total()
+        End If
+    End Sub
+
+    Private Sub Accueil_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        If Me.WindowState <> FormWindowState.Minimized Then centrer_image()
+    End Sub
+
+    ''' <summary>
+    ''' The strings given to PrintSc stay hidden: they are returned as they are.
+    ''' </summary>
+    Public Function PrintSc(ByVal Texte As String) As String
+        Return Texte
+    End Function
+
+    ''' <summary>
+    ''' Commits the field being edited and the current record, then writes the changes of the
+    ''' Monnaie table to the database.
+    ''' </summary>
+    Public Sub SaveEnregistrement()
+        Try
+            Me.Validate()
+            Me.MonnaieBindingSource.EndEdit()
+            Try
+                Me.MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
+            Catch ex As Exception
+                Me.MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
+            End Try
+        Catch ex As Exception
+            MsgBox("La fiche n'a pas pu être enregistrée :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Enregistrement")
+            EnvoyerPHP2("Erreur_SaveEnregistrement", ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Makes the record numbered NumFiche (Seq) current. An unknown number, such as the -1 given
+    ''' when no row was current, leaves the position unchanged.
+    ''' </summary>
+    Public Sub NaviguerVersFiche(ByVal NumFiche As Integer)
+        Dim position As Integer = MonnaieBindingSource.Find("Seq", NumFiche)
+        If position >= 0 Then MonnaieBindingSource.Position = position
+    End Sub
+
+    ''' <summary>
+    ''' Shows in the status bar the records displayed, the records of the collection and the sum
+    ''' of their prices.
+    ''' </summary>
+    Public Sub maj_total()
+        Dim total As Double = 0
+        For Each ligne As DataRowView In MonnaieBindingSource.List
+            ' Prices are kept as text, with a comma or a dot as the decimal separator.
+            total += Val(Replace(ligne("Valeur estimée").ToString, ",", "."))
+        Next
+        Dim nbFiches As Integer = MonnaieBindingSource.Count
+        Dim nbCollection As Integer = MonnaieTableAdapter.CountCollecType(NOM_COLLEC_COURANTE).Value
+        Dim texte As String = nbFiches & " fiche(s)"
+        If nbFiches <> nbCollection Then texte = nbFiches & " fiche(s) affichée(s) sur " & nbCollection
+        StatusStrip1.Items(0).Text = texte
+        StatusStrip1.Items(1).Text = "Valeur totale : " & Format(total, "0.00") & " " & SYMBOLE_DEVISE
+    End Sub
+
+    ''' <summary>
+    ''' Blanks the detail fields of a new record and puts in the default values chosen in Options
+    ''' ("None" means no default). The record number in IDTextBox is kept.
+    ''' </summary>
+    Public Sub InitChampsABlanc()
+        For Each controle As Control In Me.Controls
+            If TypeOf controle Is TextBox Or TypeOf controle Is ComboBox Then
+                If controle IsNot IDTextBox And controle IsNot TextBoxCollecCourante And controle IsNot TextBoxSearch And controle IsNot TextBoxReperePourCentrerImage Then controle.Text = ""
+            ElseIf TypeOf controle Is CheckBox Then
+                CType(controle, CheckBox).Checked = False
+            End If
+        Next
+        AversPictureBox.Image = Nothing
+        ' The new record belongs to the current collection.
+        MonnaieBindingSource.Current("COL_TYPE") = NOM_COLLEC_COURANTE
+        TextBoxCollecCourante.Text = NOM_COLLEC_COURANTE
+        CheckBoxPossession.Checked = (POSSESSION_DEFAUT = "Oui")
+        If CheckBoxPossession.Checked And NBEXEMPLAIRES_DEFAUT <> "None" Then QuantitéTextBox.Text = NBEXEMPLAIRES_DEFAUT
+        CheckBoxAacheter.Checked = (AACHETER_DEFAUT = "Oui")
+        If PARTICULARITE_DEFAUT <> "None" Then TextBoxGraveur.Text = PARTICULARITE_DEFAUT
+        If SUPPORT_DEFAUT <> "None" Then ComboBoxCategorie.Text = SUPPORT_DEFAUT
+        ' DaD "O": a new record is dated today.
+        If DATE_DEFAUT = "O" Then TxtBoxDateAcq.Text = Today.ToShortDateString
+    End Sub
+
+    ''' <summary>
+    ''' Copies the selected records of the grid into the current collection, each under the next
+    ''' number of the sequence, within the same evaluation limits as copier_fiche.
+    ''' </summary>
+    Private Sub copier_fiche_multiple()
+        Dim ans As String, nbCopies As Integer = 0, SautNumfiche As Integer
+        Dim sources As New List(Of DataRow)
+        For Each row As DataGridViewRow In MonnaieDataGridView.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.OwningRow).Distinct.OrderBy(Function(r) r.Index)
+            If Not row.IsNewRow Then sources.Add(CType(row.DataBoundItem, DataRowView).Row)
+        Next
+        If sources.Count = 0 Then
+            MsgBox("Aucune fiche à copier", MsgBoxStyle.OkOnly)
+            Exit Sub
+        End If
+        SaveEnregistrement()
+        For Each source As DataRow In sources
+            ' The limits are checked before every copy, counting the copies not yet saved.
+            If ComboBoxCategorie.Tag = "0" Or STATUTLICENCE = 1 Then
+                If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbCopies > 40 Then
+                    ans = MsgBox("Cette version d'évaluation est limitée en nombre de fiches." & vbNewLine &
+                                "Pour enlever cette limitation, vous devez acheter la version complète (nombre de fiches illimité)." & vbNewLine &
+                                "Désirez vous acheter la version complète ?", MsgBoxStyle.YesNo, "Version d'évaluation")
+                    If ans = vbYes Then CommanderPro.ShowDialog()
+                    Exit For
+                End If
+            End If
+            If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbCopies > 85 Or Me.MonnaieDataGridView.RowCount > 85 Then
+                If STATUTLICENCE > 1 AndAlso (Not vval() Or Not VCOMP Or ComboBoxCategorie.Tag = "0") Then
+                    Showmsgpi()
+                    Exit For
+                End If
+            End If
+            SautNumfiche = Me.SequenceTableAdapter.MaxSeq(NOM_COLLEC_COURANTE)
+            Call Me.SequenceTableAdapter.MettreAJourSequence(SautNumfiche + 1, NOM_COLLEC_COURANTE)
+            Dim copie As DataRow = MonnaieDBDataSet.Monnaie.NewRow()
+            copie.ItemArray = source.ItemArray
+            copie("ID") = DBNull.Value
+            copie("Seq") = SautNumfiche + 1
+            copie("COL_TYPE") = NOM_COLLEC_COURANTE
+            MonnaieDBDataSet.Monnaie.Rows.Add(copie)
+            nbCopies += 1
+        Next
+        If nbCopies = 0 Then Exit Sub
+        SaveEnregistrement()
+        maj_total()
+        MsgBox(nbCopies & " fiche(s) copiée(s) dans la collection " & NOM_COLLEC_COURANTE, MsgBoxStyle.OkOnly, "Fiches copiées avec succès")
+    End Sub
+
+    ''' <summary>
+    ''' Centres the picture on the hidden TextBoxReperePourCentrerImage, which marks the middle of
+    ''' the picture's column.
+    ''' </summary>
+    Public Sub centrer_image()
+        AversPictureBox.Left = TextBoxReperePourCentrerImage.Left + (TextBoxReperePourCentrerImage.Width - AversPictureBox.Width) \ 2
+    End Sub
+
+    ''' <summary>
+    ''' Applies the picture settings: MAI 0 zoom, 1 stretched, 2 actual size centred; ABI a frame;
+    ''' CFI the background (Blanc, Gris, Noir).
+    ''' </summary>
+    Public Sub affichage_images()
+        Select Case Val(MODE_AFFICHAGE_IMAGE)
+            Case 1
+                AversPictureBox.SizeMode = PictureBoxSizeMode.StretchImage
+            Case 2
+                AversPictureBox.SizeMode = PictureBoxSizeMode.CenterImage
+            Case Else
+                AversPictureBox.SizeMode = PictureBoxSizeMode.Zoom
+        End Select
+        If AFFICHAGE_BORDURE_IMAGE Then
+            AversPictureBox.BorderStyle = BorderStyle.FixedSingle
+        Else
+            AversPictureBox.BorderStyle = BorderStyle.None
+        End If
+        Select Case BACK_COULEUR_IMAGE
+            Case "Gris"
+                AversPictureBox.BackColor = Color.LightGray
+            Case "Noir"
+                AversPictureBox.BackColor = Color.Black
+            Case Else
+                AversPictureBox.BackColor = Color.White
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Drops the saved column widths (LAR-) and gives each column the width of its header.
+    ''' </summary>
+    Public Sub largeurMinimaleColonnes()
+        For Each colonne As DataGridViewColumn In MonnaieDataGridView.Columns
+            If GetSetting("SolriNix", "ListItem", "LAR-" & colonne.Name, "") <> "" Then DeleteSetting("SolriNix", "ListItem", "LAR-" & colonne.Name)
+            colonne.Width = Math.Max(colonne.MinimumWidth, TextRenderer.MeasureText(colonne.HeaderText, MonnaieDataGridView.Font).Width + 20)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the positions and sizes saved by the drag handlers and, once the start layout is
+    ''' known, puts every control back where it was before PositionnerControles.
+    ''' </summary>
+    Public Sub ReinitialiserPositionsControles()
+        For Each controle As Control In Me.Controls
+            For Each appli As String In {"SolriNix", "MlongP"}
+                If GetAllSettings(appli, controle.Name) IsNot Nothing Then DeleteSetting(appli, controle.Name)
+            Next
+            If POSITIONS_DESIGNER IsNot Nothing AndAlso POSITIONS_DESIGNER.ContainsKey(controle) Then controle.Bounds = POSITIONS_DESIGNER(controle)
+        Next
+        EXIST_DEPLACEMENTS = False
+        centrer_image()
+    End Sub
+
+    ''' <summary>
+    ''' Applies the custom labels LIB1 to LIB8 to the field captions and the grid headers; an empty
+    ''' one gives back the original text.
+    ''' </summary>
+    Public Sub LibellePersonnalise()
+        Dim libelles() As String = {LIBELLE_PAYS, LIBELLE_APPRECIATION, LIBELLE_DATEACQUISITION, LIBELLE_NOTESPERSO, LIBELLE_RECOMPENSE, LIBELLE_AACQUERIR, LIBELLE_PARTICULARITE, LIBELLE_SCENARISTE}
+        Dim legendes() As Control = {Label15, EpoqueLabel, Label13, Label18, Label4, CheckBoxAacheter, Label16, Label10}
+        Dim colonnes() As DataGridViewColumn = {Nationalite, Appréciation, DateAcquisition, CommPerso, Recompense, Aacheter, Particularité, Scenariste}
+        If LIBELLES_DESIGNER Is Nothing Then LIBELLES_DESIGNER = legendes.Select(Function(c) c.Text).Concat(colonnes.Select(Function(c) c.HeaderText)).ToArray
+        For i As Integer = 0 To 7
+            legendes(i).Text = If(libelles(i) = "", LIBELLES_DESIGNER(i), libelles(i))
+            colonnes(i).HeaderText = If(libelles(i) = "", LIBELLES_DESIGNER(i + 8), libelles(i))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Read-only mode: the fields and the grid can only be read, and the commands that change
+    ''' records are turned off. The quick search stays usable.
+    ''' </summary>
+    Public Sub UserLectureSeule()
+        For Each controle As Control In Me.Controls
+            If TypeOf controle Is TextBox And controle IsNot TextBoxSearch Then CType(controle, TextBox).ReadOnly = True
+            If TypeOf controle Is ComboBox Or TypeOf controle Is CheckBox Or TypeOf controle Is DateTimePicker Then controle.Enabled = False
+        Next
+        For Each bouton As Button In {Button3, Button4, Button6, Button9, Button11, Button12, BtAvers, Button_Sup_Image, Button_Paste}
+            bouton.Enabled = False
+        Next
+        Dim commandes() As ToolStripItem = {BindingNavigatorAddNewItem, BindingNavigatorDeleteItem, SaisieManuelleToolStripMenuItem, ImportDepuisInternetToolStripMenuItem, ToolStripButton_ImportInternet, ToolStripButton_ImportScan,
+            SupprimerTSMenu, DupliquerTSMenu, DeplacerTSMenu, TransfererTSMenu, CollerLimageToolStripMenuItem, SupprimerLimageToolStripMenuItem, ModificationsEnMasseToolStripMenuItem,
+            RéinitialiserLaBaseDeDonnéeToolStripMenuItem, RestaurerLaBaseDeDonnéeToolStripMenuItem, CopierDansLaBibliothèqueCouranteToolStripMenuItem, DéplacerDansUneAutreVidéothèqueToolStripMenuItem,
+            RenuméroterLaFicheToolStripMenuItem, ToutRenuméroterToolStripMenuItem, NouvelleCollectionToolStripMenuItem, SupprimerUneCollectionToolStripMenuItem, RenommerUneVidéothèqueToolStripMenuItem}
+        For Each commande As ToolStripItem In commandes
+            commande.Enabled = False
+        Next
+        MonnaieDataGridView.ReadOnly = True
+        MonnaieDataGridView.AllowUserToAddRows = False
+        MonnaieDataGridView.AllowUserToDeleteRows = False
+    End Sub
+
+    ''' <summary>
+    ''' Read-only mode for everything but the loans: the loan button and its fields stay usable.
+    ''' </summary>
+    Public Sub UserLectureSeulePrets()
+        UserLectureSeule()
+        Button4.Enabled = True
+        CheckBoxPrétéCaché.Enabled = True
+        TextBoxDatePret.ReadOnly = False
+        DateTimePicker2.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Asks the maker's server (URLPHP setting, this machine by default) for the latest version and
+    ''' announces it when it is newer than this one. Nothing is said when the server does not answer.
+    ''' </summary>
+    Public Async Sub Verif_VersionDisponible_asynchroneNEW()
+        Try
+            Using client As New Net.Http.HttpClient With {.Timeout = TimeSpan.FromSeconds(10)}
+                Dim reponse As String = Await client.GetStringAsync(GetSetting("MlongP", "ListItem", "URLPHP", "http://127.0.0.1:8089/") & "version.php")
+                Dim disponible As Version = Nothing
+                If Version.TryParse(Trim(reponse), disponible) AndAlso disponible > My.Application.Info.Version Then
+                    MsgBox("Une nouvelle version (" & disponible.ToString & ") est disponible." & vbCrLf & "Vous utilisez la version " & My.Application.Info.Version.ToString & ".", MsgBoxStyle.Information, "Mise à jour disponible")
+                End If
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs on its own thread at start: asks the maker's server whether the internet import
+    ''' connectors are blocked (answer "1") and then turns their commands off. Without an answer
+    ''' they stay on.
+    ''' </summary>
+    Public Sub Test_BlocageConnecteurs()
+        Try
+            Using client As New Net.Http.HttpClient With {.Timeout = TimeSpan.FromSeconds(10)}
+                If Trim(client.GetStringAsync(GetSetting("MlongP", "ListItem", "URLPHP", "http://127.0.0.1:8089/") & "connecteurs.php").Result) = "1" Then
+                    Me.BeginInvoke(Sub()
+                                       For Each commande As ToolStripItem In New ToolStripItem() {ImportDepuisInternetToolStripMenuItem, ToolStripButton_ImportInternet, ToolStripButton_ImportScan, ChercherFromISBNMenu, ChercherViaLeTitre}
+                                           commande.Enabled = False
+                                       Next
+                                   End Sub)
+                End If
+            End Using
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Stores the picture file CheminImage, as JPEG, in the Avers column of record Numero of
+    ''' the collection.
+    ''' </summary>
+    Public Sub InsertImage(ByVal Numero As Integer, ByVal Collection As String, ByVal CheminImage As String)
+        Dim flux As New IO.MemoryStream
+        Using img As Image = Image.FromFile(CheminImage)
+            img.Save(flux, Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim cnx As New OleDb.OleDbConnection
+        cnx.ConnectionString = CNXSTRING
+        cnx.Open()
+        Dim cmd As New OleDb.OleDbCommand
+        cmd.Connection = cnx
+        cmd.CommandText = "UPDATE Monnaie SET Avers = ? WHERE Seq = ? AND COL_TYPE = ?"
+        cmd.Parameters.AddWithValue("?", flux.ToArray)
+        cmd.Parameters.AddWithValue("?", Numero)
+        cmd.Parameters.AddWithValue("?", Collection)
+        cmd.ExecuteNonQuery()
+        cnx.Close()
+    End Sub
+
+    Public Sub RafraichirListePublic()
+        ' The list's reload must not change the value the current record shows.
+        Dim texte As String = PaysComboBox.Text
+        Me.PaysTableAdapter.Fill(Me.MonnaieDBDataSet.Pays)
+        PaysComboBox.Text = texte
+    End Sub
+
+    Public Sub RafraichirListeSupport()
+        Dim texte As String = ComboBoxCategorie.Text
+        Me.CategorieTableAdapter.Fill(Me.MonnaieDBDataSet.Categorie)
+        ComboBoxCategorie.Text = texte
+    End Sub
+
+    Public Sub RafraichirListeGenre()
+        Dim texte As String = MatièreComboBox.Text
+        Me.MatièreTableAdapter.Fill(Me.MonnaieDBDataSet.Matière)
+        MatièreComboBox.Text = texte
+    End Sub
+
+    Public Sub RafraichirListeAppreciation()
+        Dim texte As String = CouleurComboBox.Text
+        Me.CouleurTableAdapter.Fill(Me.MonnaieDBDataSet.Couleur)
+        CouleurComboBox.Text = texte
+    End Sub
 
 End Class

@@ -1,0 +1,3 @@
+Public Class Appreciation
+
+End Class

@@ -1,0 +1,3 @@
+Public Class CopierVersAutreBiblio
+
+End Class

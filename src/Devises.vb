@@ -1,0 +1,3 @@
+Public Class Devises
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Export_Catalogue
+
+End Class

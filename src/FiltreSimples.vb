@@ -1,0 +1,3 @@
+Public Class FiltreSimples
+
+End Class

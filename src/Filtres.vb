@@ -1,0 +1,3 @@
+Public Class Filtres
+
+End Class

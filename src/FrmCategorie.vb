@@ -1,0 +1,3 @@
+Public Class FrmCategorie
+
+End Class

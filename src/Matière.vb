@@ -1,0 +1,3 @@
+Public Class Matière
+
+End Class

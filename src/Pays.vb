@@ -1,0 +1,3 @@
+Public Class Pays
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ProgressionImport
+
+End Class

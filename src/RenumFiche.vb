@@ -1,0 +1,3 @@
+Public Class RenumFiche
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Renumerotation
+
+End Class

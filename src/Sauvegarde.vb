@@ -1,0 +1,3 @@
+Public Class Sauvegarde
+
+End Class
