@@ -70,6 +70,7 @@ Partial Public Class Accueil
     End Sub
 
     Private Sub rechercheRapide(TexteRecherche As String)
+        SaveEnregistrement()
 
         ' conserver le numéro courant avant de le risquer de perdre dans la requete
         Try
@@ -120,5 +121,204 @@ Partial Public Class Accueil
         Export_Catalogue.ShowDialog()
     End Sub
 
+    ' -------------------------------------
+    ' Fiches : nouvelle, copie, suppression
+    ' -------------------------------------
+
+    ''' <summary>
+    ''' The evaluation limits of copier_fiche for nbAjouts more records not yet saved: past them the
+    ''' record is refused with the purchase offer (True).
+    ''' </summary>
+    Private Function LimiteFichesAtteinte(ByVal nbAjouts As Integer) As Boolean
+        If ComboBoxCategorie.Tag = "0" Or STATUTLICENCE = 1 Then
+            If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbAjouts > 40 Then
+                If MsgBox("Cette version d'évaluation est limitée en nombre de fiches." & vbNewLine &
+                          "Pour enlever cette limitation, vous devez acheter la version complète (nombre de fiches illimité)." & vbNewLine &
+                          "Désirez vous acheter la version complète ?", MsgBoxStyle.YesNo, "Version d'évaluation") = vbYes Then CommanderPro.ShowDialog()
+                Return True
+            End If
+        End If
+        If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbAjouts > 85 Or Me.MonnaieDataGridView.RowCount > 85 Then
+            If STATUTLICENCE > 1 AndAlso (Not vval() Or Not VCOMP Or ComboBoxCategorie.Tag = "0") Then
+                Showmsgpi()
+                Return True
+            End If
+        End If
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' A blank record of the current collection under the next number of its sequence, with the
+    ''' default values, saved at once.
+    ''' </summary>
+    Private Sub NouvelleFiche(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.ButtonClick, SaisieManuelleToolStripMenuItem.Click
+        If LimiteFichesAtteinte(0) Then Exit Sub
+        SaveEnregistrement()
+        FLAG_SUP_ADD = True
+        Me.MonnaieBindingSource.AddNew()
+        Me.MonnaieBindingSource.Position = Me.MonnaieBindingSource.Count - 1
+        FLAG_SUP_ADD = False
+        Dim SautNumfiche As Integer = Me.SequenceTableAdapter.MaxSeq(NOM_COLLEC_COURANTE)
+        Me.SequenceTableAdapter.MettreAJourSequence(SautNumfiche + 1, NOM_COLLEC_COURANTE)
+        Me.IDTextBox.Text = SautNumfiche + 1
+        InitChampsABlanc()
+        SaveEnregistrement()
+        maj_total()
+        TextBoxParticularite.Focus()
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        SaveEnregistrement()
+    End Sub
+
+    Private Sub DupliquerTSMenu_Click(sender As Object, e As EventArgs) Handles DupliquerTSMenu.Click
+        copier_fiche()
+    End Sub
+
+    Private Sub SupprimerTSMenu_Click(sender As Object, e As EventArgs) Handles SupprimerTSMenu.Click
+        SupprimerFiche()
+    End Sub
+
+    ' -------------------------------------
+    ' Recherche rapide
+    ' -------------------------------------
+
+    Private Sub ToolStripButton_RechercheTextuelle_Click(sender As Object, e As EventArgs) Handles ToolStripButton_RechercheTextuelle.Click
+        TextBoxSearch.BringToFront()
+        PictureBoxSearch_Click(sender, e)
+    End Sub
+
+    Private Sub RéappliquerDerniereRechercheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RéappliquerDerniereRechercheToolStripMenuItem.Click
+        If DERNIERE_RECHERCHE = "simple" Then rechercheRapide(VALEUR_FILTRE)
+    End Sub
+
+    ' -------------------------------------
+    ' Prêt (Prété, PrétéLe, Perso : prêté à, Date1 : retour)
+    ' -------------------------------------
+
+    Private Sub Button4_Pret(sender As Object, e As EventArgs) Handles Button4.Click
+        If MonnaieBindingSource.Current Is Nothing Then Exit Sub
+        If CheckBoxPrétéCaché.Checked Then
+            If MsgBox("Prêté à " & MonnaieBindingSource.Current("Perso").ToString & " le " & TextBoxDatePret.Text & vbCrLf & "Le film a-t-il été rendu ?", MsgBoxStyle.YesNo, "Prêt") <> vbYes Then Exit Sub
+            CheckBoxPrétéCaché.Checked = False
+            TextBoxDateRetour.Text = Today.ToShortDateString
+        Else
+            Dim emprunteur As String = Trim(InputBox("Prêter le film à :", "Prêt"))
+            If emprunteur = "" Then Exit Sub
+            MonnaieBindingSource.Current("Perso") = emprunteur
+            CheckBoxPrétéCaché.Checked = True
+            TextBoxDatePret.Text = Today.ToShortDateString
+            TextBoxDateRetour.Text = ""
+        End If
+        SaveEnregistrement()
+    End Sub
+
+    ' The loan label follows the loan flag and date, as on a change of record.
+    Private Sub Pret_Changed(sender As Object, e As EventArgs) Handles CheckBoxPrétéCaché.CheckedChanged, TextBoxDatePret.TextChanged
+        If Trim(TextBoxDatePret.Text) = "" Then TextBoxDatePret.Text = ""
+        IDTextBox_TextChanged(sender, e)
+    End Sub
+
+    Private Sub DateTimePicker2_Enter(sender As Object, e As EventArgs) Handles DateTimePicker2.Enter
+        If IsDate(TextBoxDatePret.Text) Then DateTimePicker2.Value = CDate(TextBoxDatePret.Text)
+    End Sub
+
+    Private Sub DateTimePicker2_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker2.ValueChanged
+        ' Loans stay editable in the loans-only read-only mode.
+        If LECTURE_SEULE Then Exit Sub
+        TextBoxDatePret.Text = DateTimePicker2.Text
+    End Sub
+
+    ' -------------------------------------
+    ' Chemin, lien, notes
+    ' -------------------------------------
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        OpenFileDialog1.Title = "Fichier de la fiche"
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Tous les fichiers (*.*)|*.*"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then TextBoxChemin.Text = OpenFileDialog1.FileName
+    End Sub
+
+    Private Sub ChampTexte_TextChanged(sender As Object, e As EventArgs) Handles TextBoxChemin.TextChanged, TextBoxCommentaires.TextChanged, TextBoxCommentaires.KeyPress
+        If Trim(CType(sender, TextBox).Text) = "" Then CType(sender, TextBox).Text = ""
+    End Sub
+
+    ' The link shows either its edit box (edition, "-") or the link itself ("+"), as initchamp.
+    Private Sub AfficherLien(ByVal edition As Boolean)
+        txtboxPoid.Visible = edition
+        txtLien.Visible = Not edition
+        ButtonEditer.Text = If(edition, "-", "+")
+    End Sub
+
+    Private Sub ButtonEditer_Click(sender As Object, e As EventArgs) Handles ButtonEditer.Click
+        Dim edition As Boolean = Not txtboxPoid.Visible
+        txtLien.Text = txtboxPoid.Text
+        AfficherLien(edition)
+    End Sub
+
+    Private Sub txtLien_TextChanged(sender As Object, e As EventArgs) Handles txtLien.TextChanged
+        If LIEN_VISIBLE Then AfficherLien(txtLien.Text = "")
+    End Sub
+
+    Private Sub txtLien_Click(sender As Object, e As EventArgs) Handles txtLien.Click
+        If txtLien.Text <> "" Then LancerPageWeb3(txtLien.Text)
+    End Sub
+
+    Private Sub txtLien_MouseHover(sender As Object, e As EventArgs) Handles txtLien.MouseHover
+        txtLien.Cursor = If(AUTORISER_DRAG, Cursors.SizeAll, Cursors.Hand)
+    End Sub
+
+    Private Sub txtboxNbTirages_MouseLeave(sender As Object, e As EventArgs) Handles txtboxNbTirages.MouseLeave
+        txtboxNbTirages_MouseUp(sender, Nothing)
+    End Sub
+
+    ' -------------------------------------
+    ' Image de la fiche (AversPictureBox, ContextMenuStrip1)
+    ' -------------------------------------
+
+    Private Sub RechercherImage_Click(sender As Object, e As EventArgs) Handles ChercherImageTSMenu.Click, RechercherLimageToolStripMenuItem.Click
+        Select Case MsgBox("Rechercher sur internet une image pour « " & TextBoxParticularite.Text & " » ?" & vbCrLf & "(Non : choisir un fichier image)", MsgBoxStyle.YesNoCancel, "Image de la fiche")
+            Case vbYes
+                LancerPageWeb3(GetSetting("MlongP", "ListItem", "URL_RECHERCHE_IMAGE", "https://www.google.com/search?tbm=isch&q=") & Uri.EscapeDataString(TextBoxParticularite.Text))
+            Case vbNo
+                BtAvers_Click(sender, e)
+        End Select
+    End Sub
+
+    Private Sub BtAvers_Click(sender As Object, e As EventArgs) Handles BtAvers.Click
+        OpenFileDialog1.Title = "Image de la fiche"
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Images|*.jpg;*.jpeg;*.png;*.bmp;*.gif;*.JPG;*.JPEG;*.PNG|Tous les fichiers (*.*)|*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Using img As Image = Image.FromFile(OpenFileDialog1.FileName)
+            EnregistrerImage(New Bitmap(img))
+        End Using
+    End Sub
+
+    Private Sub CollerLimage_Click(sender As Object, e As EventArgs) Handles CollerLimageToolStripMenuItem.Click, Button_Paste.Click
+        Dim img As Image = Clipboard.GetImage()
+        If img IsNot Nothing Then EnregistrerImage(img)
+    End Sub
+
+    Private Sub SupprimerLimage_Click(sender As Object, e As EventArgs) Handles SupprimerLimageToolStripMenuItem.Click, Button_Sup_Image.Click
+        EnregistrerImage(Nothing)
+    End Sub
+
+    ' The picture shown becomes the record's (Avers), then the record is saved.
+    Public Sub EnregistrerImage(ByVal img As Image)
+        AversPictureBox.Image = img
+        ' No picture, or the blank one shown for none, leaves Avers empty.
+        If img Is Nothing OrElse img Is AversPictureBox.DataBindings("Image").NullValue Then
+            MonnaieBindingSource.Current("Avers") = DBNull.Value
+        Else
+            AversPictureBox.DataBindings("Image").WriteValue()
+        End If
+        SaveEnregistrement()
+    End Sub
+
+    Private Sub ToolStripMenuItem24_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem24.Click
+        If AversPictureBox.Image IsNot Nothing Then Clipboard.SetImage(AversPictureBox.Image)
+    End Sub
 
 End Class

@@ -275,6 +275,9 @@ Partial Public Class Accueil
     End Sub
 
     Private Sub ExporterVersExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExporterVersExcelToolStripMenuItem.Click
+        ' Position i of the export takes the grid column displayed at i; COLONNES_A_EXPORTER comes from initchamp.
+        ORDRE_EXCEL = Enumerable.Range(0, MonnaieDataGridView.ColumnCount).Select(Function(i) OrdreChamp(i)).ToArray()
+        export_excel(False, 100, 0)
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs)
@@ -312,13 +315,14 @@ Partial Public Class Accueil
 
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs)
+    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+        If Trim(TextBoxChemin.Text) <> "" Then ShellExecute(0, "open", Trim(TextBoxChemin.Text), "", "", SW_SHOWNORMAL)
     End Sub
 
     Private Sub Label4_Click(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Label5_Click(sender As Object, e As EventArgs)
+    Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs)
@@ -351,19 +355,19 @@ Partial Public Class Accueil
         Devises.ShowDialog()
     End Sub
 
-    Private Sub Button9_Click(sender As Object, e As EventArgs)
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         SaveEnregistrement()
 
         FrmCategorie.ShowDialog()
     End Sub
 
-    Private Sub Button11_Click(sender As Object, e As EventArgs)
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
         SaveEnregistrement()
 
         Appreciation.ShowDialog()
     End Sub
 
-    Private Sub Button12_Click(sender As Object, e As EventArgs)
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         SaveEnregistrement()
 
         Matière.ShowDialog()

@@ -146,7 +146,7 @@ Partial Public Class Accueil
     Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
     End Sub
 
-    Private Sub PaysToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub PaysToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
 
         SaveEnregistrement()
         Pays.ShowDialog()
@@ -300,6 +300,8 @@ Partial Public Class Accueil
         ' The flag is raised only for the duration of AddNew.
         FLAG_SUP_ADD = True
         Me.MonnaieBindingSource.AddNew()
+        ' On Mono, AddNew leaves the position on the record that was current.
+        Me.MonnaieBindingSource.Position = Me.MonnaieBindingSource.Count - 1
         FLAG_SUP_ADD = False
         Dim SautNumfiche As Integer
         ' The next number is MaxSeq plus one for the current collection. If MaxSeq is 57, the
@@ -375,6 +377,8 @@ Partial Public Class Accueil
         ' the database. An error here is not reported, and the confirmation below is shown either
         ' way.
         Try
+            ' Writes the values set above into the new record (Mono) and saves it.
+            EnregistrerImage(ch(0))
             Me.Validate()
             Me.MonnaieBindingSource.EndEdit()
             Me.MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
@@ -426,7 +430,7 @@ Partial Public Class Accueil
         Options.ShowDialog()
     End Sub
 
-    Private Sub ToolStripSplitButton1_ButtonClick(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripSplitButton1_ButtonClick(sender As System.Object, e As System.EventArgs) Handles ToolStripSplitButton1.ButtonClick
         AfficherTout()
     End Sub
 
@@ -470,7 +474,8 @@ Partial Public Class Accueil
             but = MsgBox("Voulez-vous supprimer la fiche courante ?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Confirmation de suppression")
             If but = vbYes Then
                 ' The new-row placeholder cannot be removed and is skipped.
-                If Not MonnaieDataGridView.CurrentRow.IsNewRow Then MonnaieDataGridView.Rows.Remove(MonnaieDataGridView.CurrentRow)
+                ' The record is removed through the binding: on Mono, removing the grid's row leaves it in the table.
+                If Not MonnaieDataGridView.CurrentRow.IsNewRow Then MonnaieBindingSource.Remove(MonnaieDataGridView.CurrentRow.DataBoundItem)
 
                 Try
                     Me.Validate()
@@ -499,7 +504,7 @@ Partial Public Class Accueil
             If but = vbYes Then
 
                 For Each row As DataGridViewRow In Me.MonnaieDataGridView.SelectedRows
-                    MonnaieDataGridView.Rows.Remove(row)
+                    MonnaieBindingSource.Remove(row.DataBoundItem)
                 Next
                 Try
                     Me.Validate()
@@ -620,7 +625,7 @@ Partial Public Class Accueil
         End Try
     End Sub
 
-    Private Sub AfficherToutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AfficherToutToolStripMenuItem.Click
+    Private Sub AfficherToutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AfficherToutToolStripMenuItem.Click, LabelAfficherTout.Click
         AfficherTout()
         LabelAfficherTout.Visible = False
     End Sub
@@ -632,6 +637,7 @@ Partial Public Class Accueil
 
     End Sub
     Private Sub MiseÀJourToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MiseÀJourToolStripMenuItem.Click
+        Verif_VersionDisponible_asynchroneNEW()
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem5.Click

@@ -349,4 +349,17 @@ Partial Public Class Accueil
         'Check s'il y a des espaces à gauche et à droite
         If DevisesComboBox.Text <> Trim(DevisesComboBox.Text) Then DevisesComboBox.Text = Trim(DevisesComboBox.Text)
     End Sub
+
+    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
+        ORDRE_EXCEL = Enumerable.Range(0, MonnaieDataGridView.ColumnCount).Select(Function(i) OrdreChamp(i)).ToArray()
+        Export_OpenOffice(0)
+    End Sub
+
+    Private Sub ToolStripButton8_Click(sender As Object, e As EventArgs) Handles ToolStripButton8.Click
+        ImporterListeDepuisOffice()
+    End Sub
+
+    Private Sub ToolStripButton9_Click(sender As Object, e As EventArgs) Handles ToolStripButton9.Click
+        ToolStripButton6_Click(sender, e)
+    End Sub
 End Class

@@ -649,4 +649,72 @@ Partial Public Class Accueil
             End If
         End If
     End Sub
+
+    Private Sub ToolStripButton12_Click(sender As Object, e As EventArgs) Handles ToolStripButton12.Click
+        SaveEnregistrement()
+        Filtres.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem11_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem11.Click
+        SaveEnregistrement()
+        FiltreSimples.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem12.Click
+        SaveEnregistrement()
+        Options.ShowDialog()
+    End Sub
+
+    Private Sub LibéllésPersonnalisésToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LibéllésPersonnalisésToolStripMenuItem.Click
+        Options.TabControl1.SelectTab(4)
+        Options.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' "Déplacer les champs": while checked, the fields are moved (drag) and widened (drag of the
+    ''' right edge); each gesture is saved and PositionnerControles restores it at start.
+    ''' </summary>
+    Private Sub ToolStripMenuItem22_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem22.Click
+        AUTORISER_DRAG = Not AUTORISER_DRAG
+        ToolStripMenuItem22.Checked = AUTORISER_DRAG
+    End Sub
+
+    Private ReadOnly LabelAide As New ToolStripStatusLabel
+
+    Private Sub Commandes_MouseHover(sender As Object, e As EventArgs) Handles ToolStripButton7.MouseHover, ToolStripButton8.MouseHover, ToolStripButton9.MouseHover, ToolStripButton12.MouseHover, ToolStripMenuItem11.MouseHover, ToolStripMenuItem12.MouseHover, ToolStripMenuItem22.MouseHover
+        Dim commande As ToolStripItem = CType(sender, ToolStripItem)
+        If LabelAide.Owner Is Nothing Then StatusStrip1.Items.Add(LabelAide)
+        LabelAide.Text = If(commande.ToolTipText <> "", commande.ToolTipText, commande.Text)
+    End Sub
+
+    Private Sub Commandes_MouseLeave(sender As Object, e As EventArgs) Handles ToolStripButton7.MouseLeave, ToolStripButton8.MouseLeave, ToolStripButton9.MouseLeave, ToolStripButton12.MouseLeave, ToolStripMenuItem11.MouseLeave, ToolStripMenuItem12.MouseLeave, ToolStripMenuItem22.MouseLeave
+        LabelAide.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Filtres and FiltreSimples: shows the records of the collection whose fields (grid column
+    ''' names, joined by "|") each contain their value (joined by "|" in the same order).
+    ''' RéappliquerDerniereRecherche finds them in CHAMPS_FILTRE and VALEUR_FILTRE when
+    ''' DERNIERE_RECHERCHE is "filtre".
+    ''' </summary>
+    Public Sub AppliquerFiltre(ByVal champs As String, ByVal valeurs As String)
+        Dim c() As String = champs.Split("|"c), v() As String = valeurs.Split("|"c)
+        Dim criteres As New List(Of String), titres As New List(Of String)
+        For i As Integer = 0 To c.Length - 1
+            Dim colonne As DataGridViewColumn = MonnaieDataGridView.Columns(c(i))
+            ' In a filter expression a quote is doubled and the wildcards are put in brackets.
+            Dim texte As String = System.Text.RegularExpressions.Regex.Replace(v(i).Replace("'", "''"), "[\[\]*%]", "[$0]")
+            criteres.Add("CONVERT([" & colonne.DataPropertyName & "], 'System.String') LIKE '%" & texte & "%'")
+            titres.Add(colonne.HeaderText)
+        Next
+        AfficherTout(False)
+        MonnaieBindingSource.Filter = String.Join(" AND ", criteres)
+        DERNIERE_RECHERCHE = "filtre"
+        CHAMPS_FILTRE = champs
+        VALEUR_FILTRE = valeurs
+        CHAMPS_FILTRE_RECAP = String.Join(", ", titres)
+        VALEUR_FILTRE_RECAP = String.Join(", ", v)
+        LabelAfficherTout.Visible = True
+        maj_total()
+    End Sub
 End Class

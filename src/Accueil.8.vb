@@ -854,4 +854,61 @@ Partial Public Class Accueil
         End If
     End Sub
 
+    ' -------------------------------------
+    ' Import depuis Internet, liens, fermeture
+    ' -------------------------------------
+
+    ' ChoixSite on the tab of the command: the sites, the EAN code or the title.
+    Private Sub OuvrirChoixSite(ByVal onglet As TabPage)
+        ChoixSite.TabControl1.SelectedTab = onglet
+        ChoixSite.ShowDialog()
+    End Sub
+
+    Private Sub ImportDepuisInternet_Click(sender As Object, e As EventArgs) Handles ImportDepuisInternetToolStripMenuItem.Click, ToolStripButton_ImportInternet.Click
+        OuvrirChoixSite(ChoixSite.TabPage2)
+    End Sub
+
+    Private Sub ImportScan_Click(sender As Object, e As EventArgs) Handles ToolStripButton_ImportScan.Click, ChercherFromISBNMenu.Click
+        OuvrirChoixSite(ChoixSite.TabPage3)
+    End Sub
+
+    Private Sub ChercherViaLeTitre_Click(sender As Object, e As EventArgs) Handles ChercherViaLeTitre.Click
+        ChoixSite.TextBoxTitre.Text = TextBoxParticularite.Text
+        OuvrirChoixSite(ChoixSite.TabPage1)
+    End Sub
+
+    ' The shops' searches for the current title; their addresses come from the settings.
+    Private Sub AmazoncomToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AmazoncomToolStripMenuItem.Click
+        LancerPageWeb3(GetSetting("MlongP", "ListItem", "URL_AMAZON", "https://www.amazon.com/s?k=") & Uri.EscapeDataString(Trim(TextBoxParticularite.Text)))
+    End Sub
+
+    Private Sub CHAPITRECOMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CHAPITRECOMToolStripMenuItem.Click
+        LancerPageWeb3(GetSetting("MlongP", "ListItem", "URL_CHAPITRE", "https://www.chapitre.com/search?q=") & Uri.EscapeDataString(Trim(TextBoxParticularite.Text)))
+    End Sub
+
+    Private Sub FRANCELOISIRSCOMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FRANCELOISIRSCOMToolStripMenuItem.Click
+        LancerPageWeb3(GetSetting("MlongP", "ListItem", "URL_FRANCELOISIRS", "https://www.franceloisirs.com/recherche?q=") & Uri.EscapeDataString(Trim(TextBoxParticularite.Text)))
+    End Sub
+
+    Private Sub PictureSite_Click(sender As Object, e As EventArgs) Handles PictureSite.Click
+        LancerPageWeb3(GetSetting("MlongP", "ListItem", "URL_SITE", "http://127.0.0.1:8089/"))
+    End Sub
+
+    Private Sub SommaireToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SommaireToolStripMenuItem.Click
+        LancerPageWeb3(GetSetting("MlongP", "ListItem", "URL_AIDE", "http://127.0.0.1:8089/aide/"))
+    End Sub
+
+    Private Sub SauvegardesAutomatiquesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SauvegardesAutomatiquesToolStripMenuItem.Click
+        Sauvegarde.TabControl1.SelectTab(0)
+        Sauvegarde.ShowDialog()
+    End Sub
+
+    Private Sub QuitterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles QuitterToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Accueil_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Sauvegarde.SauvegardeAutomatique()
+    End Sub
+
 End Class

@@ -66,20 +66,20 @@ Partial Public Class Accueil
             Me.Cursor = Cursors.Default
             ' SaveSetting writes per-user values. Each key pairs a control name with left, top or
             ' width, so every control moved here gets its own saved entry.
-            SaveSetting("MlongP", "TxtBoxDateAcq", "left", TxtBoxDateAcq.Left)
-            SaveSetting("MlongP", "TxtBoxDateAcq", "top", TxtBoxDateAcq.Top)
-            SaveSetting("MlongP", "Label13", "left", Label13.Left)
-            SaveSetting("MlongP", "Label13", "top", Label13.Top)
-            SaveSetting("MlongP", "DateTimePicker1", "left", DateTimePicker1.Left)
-            SaveSetting("MlongP", "DateTimePicker1", "top", DateTimePicker1.Top)
+            SaveSetting("SolriNix", "TxtBoxDateAcq", "left", TxtBoxDateAcq.Left)
+            SaveSetting("SolriNix", "TxtBoxDateAcq", "top", TxtBoxDateAcq.Top)
+            SaveSetting("SolriNix", "Label13", "left", Label13.Left)
+            SaveSetting("SolriNix", "Label13", "top", Label13.Top)
+            SaveSetting("SolriNix", "DateTimePicker1", "left", DateTimePicker1.Left)
+            SaveSetting("SolriNix", "DateTimePicker1", "top", DateTimePicker1.Top)
         End If
 
         ' A resize changes only the field width and the picker's Left, so only those two values
         ' are saved.
         If isResizing Then
             isResizing = False
-            SaveSetting("MlongP", "TxtBoxDateAcq", "width", TxtBoxDateAcq.Width)
-            SaveSetting("MlongP", "DateTimePicker1", "left", DateTimePicker1.Left)
+            SaveSetting("SolriNix", "TxtBoxDateAcq", "width", TxtBoxDateAcq.Width)
+            SaveSetting("SolriNix", "DateTimePicker1", "left", DateTimePicker1.Left)
         End If
     End Sub
 
@@ -156,19 +156,19 @@ Partial Public Class Accueil
         If isDragging Then
             isDragging = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "ComboBoxCategorie", "left", ComboBoxCategorie.Left)
-            SaveSetting("MlongP", "ComboBoxCategorie", "top", ComboBoxCategorie.Top)
-            SaveSetting("MlongP", "Label12", "left", Label12.Left)
-            SaveSetting("MlongP", "Label12", "top", Label12.Top)
-            SaveSetting("MlongP", "Button9", "left", Button9.Left)
-            SaveSetting("MlongP", "Button9", "top", Button9.Top)
+            SaveSetting("SolriNix", "ComboBoxCategorie", "left", ComboBoxCategorie.Left)
+            SaveSetting("SolriNix", "ComboBoxCategorie", "top", ComboBoxCategorie.Top)
+            SaveSetting("SolriNix", "Label12", "left", Label12.Left)
+            SaveSetting("SolriNix", "Label12", "top", Label12.Top)
+            SaveSetting("SolriNix", "Button9", "left", Button9.Left)
+            SaveSetting("SolriNix", "Button9", "top", Button9.Top)
         End If
 
         If isResizing Then
             isResizing = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "ComboBoxCategorie", "width", ComboBoxCategorie.Width)
-            SaveSetting("MlongP", "Button9", "left", Button9.Left)
+            SaveSetting("SolriNix", "ComboBoxCategorie", "width", ComboBoxCategorie.Width)
+            SaveSetting("SolriNix", "Button9", "left", Button9.Left)
         End If
     End Sub
     Private Sub MatièreComboBox_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MatièreComboBox.MouseDown
@@ -233,18 +233,18 @@ Partial Public Class Accueil
         If isDragging Then
             isDragging = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "MatièreComboBox", "left", MatièreComboBox.Left)
-            SaveSetting("MlongP", "MatièreComboBox", "top", MatièreComboBox.Top)
-            SaveSetting("MlongP", "MatièreLabel", "left", MatièreLabel.Left)
-            SaveSetting("MlongP", "MatièreLabel", "top", MatièreLabel.Top)
-            SaveSetting("MlongP", "Button12", "left", Button12.Left)
-            SaveSetting("MlongP", "Button12", "top", Button12.Top)
+            SaveSetting("SolriNix", "MatièreComboBox", "left", MatièreComboBox.Left)
+            SaveSetting("SolriNix", "MatièreComboBox", "top", MatièreComboBox.Top)
+            SaveSetting("SolriNix", "MatièreLabel", "left", MatièreLabel.Left)
+            SaveSetting("SolriNix", "MatièreLabel", "top", MatièreLabel.Top)
+            SaveSetting("SolriNix", "Button12", "left", Button12.Left)
+            SaveSetting("SolriNix", "Button12", "top", Button12.Top)
         End If
         If isResizing Then
             isResizing = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "MatièreComboBox", "width", MatièreComboBox.Width)
-            SaveSetting("MlongP", "Button12", "left", Button12.Left)
+            SaveSetting("SolriNix", "MatièreComboBox", "width", MatièreComboBox.Width)
+            SaveSetting("SolriNix", "Button12", "left", Button12.Left)
         End If
     End Sub
 
@@ -310,18 +310,18 @@ Partial Public Class Accueil
         If isDragging Then
             isDragging = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "PaysComboBox", "left", PaysComboBox.Left)
-            SaveSetting("MlongP", "PaysComboBox", "top", PaysComboBox.Top)
-            SaveSetting("MlongP", "PaysLabel", "left", PaysLabel.Left)
-            SaveSetting("MlongP", "PaysLabel", "top", PaysLabel.Top)
-            SaveSetting("MlongP", "Button6", "left", Button6.Left)
-            SaveSetting("MlongP", "Button6", "top", Button6.Top)
+            SaveSetting("SolriNix", "PaysComboBox", "left", PaysComboBox.Left)
+            SaveSetting("SolriNix", "PaysComboBox", "top", PaysComboBox.Top)
+            SaveSetting("SolriNix", "PaysLabel", "left", PaysLabel.Left)
+            SaveSetting("SolriNix", "PaysLabel", "top", PaysLabel.Top)
+            SaveSetting("SolriNix", "Button6", "left", Button6.Left)
+            SaveSetting("SolriNix", "Button6", "top", Button6.Top)
         End If
         If isResizing Then
             isResizing = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "PaysComboBox", "width", PaysComboBox.Width)
-            SaveSetting("MlongP", "Button6", "left", Button6.Left)
+            SaveSetting("SolriNix", "PaysComboBox", "width", PaysComboBox.Width)
+            SaveSetting("SolriNix", "Button6", "left", Button6.Left)
 
         End If
 
@@ -392,20 +392,20 @@ Partial Public Class Accueil
         ' matches the other end steps.
         If isDragging Then
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "CouleurComboBox", "left", CouleurComboBox.Left)
-            SaveSetting("MlongP", "CouleurComboBox", "top", CouleurComboBox.Top)
-            SaveSetting("MlongP", "EpoqueLabel", "left", EpoqueLabel.Left)
-            SaveSetting("MlongP", "EpoqueLabel", "top", EpoqueLabel.Top)
-            SaveSetting("MlongP", "Button11", "left", Button11.Left)
-            SaveSetting("MlongP", "Button11", "top", Button11.Top)
+            SaveSetting("SolriNix", "CouleurComboBox", "left", CouleurComboBox.Left)
+            SaveSetting("SolriNix", "CouleurComboBox", "top", CouleurComboBox.Top)
+            SaveSetting("SolriNix", "EpoqueLabel", "left", EpoqueLabel.Left)
+            SaveSetting("SolriNix", "EpoqueLabel", "top", EpoqueLabel.Top)
+            SaveSetting("SolriNix", "Button11", "left", Button11.Left)
+            SaveSetting("SolriNix", "Button11", "top", Button11.Top)
             isDragging = False
 
         End If
         If isResizing Then
             isResizing = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "CouleurComboBox", "width", CouleurComboBox.Width)
-            SaveSetting("MlongP", "Button11", "left", Button11.Left)
+            SaveSetting("SolriNix", "CouleurComboBox", "width", CouleurComboBox.Width)
+            SaveSetting("SolriNix", "Button11", "left", Button11.Left)
             Exit Sub
         End If
     End Sub
@@ -471,23 +471,23 @@ Partial Public Class Accueil
             TextBoxChemin.BringToFront()
             isDragging = False
             Me.Cursor = Cursors.Default
-            SaveSetting("MlongP", "TextBoxChemin", "left", TextBoxChemin.Left)
-            SaveSetting("MlongP", "TextBoxChemin", "top", TextBoxChemin.Top)
+            SaveSetting("SolriNix", "TextBoxChemin", "left", TextBoxChemin.Left)
+            SaveSetting("SolriNix", "TextBoxChemin", "top", TextBoxChemin.Top)
 
-            SaveSetting("MlongP", "Label3", "left", Label3.Left)
-            SaveSetting("MlongP", "Label3", "top", Label3.Top)
+            SaveSetting("SolriNix", "Label3", "left", Label3.Left)
+            SaveSetting("SolriNix", "Label3", "top", Label3.Top)
 
-            SaveSetting("MlongP", "Button3", "left", Button3.Left)
-            SaveSetting("MlongP", "Button3", "top", Button3.Top)
+            SaveSetting("SolriNix", "Button3", "left", Button3.Left)
+            SaveSetting("SolriNix", "Button3", "top", Button3.Top)
 
-            SaveSetting("MlongP", "Button5", "left", Button5.Left)
-            SaveSetting("MlongP", "Button5", "top", Button5.Top)
+            SaveSetting("SolriNix", "Button5", "left", Button5.Left)
+            SaveSetting("SolriNix", "Button5", "top", Button5.Top)
         End If
 
         If isResizing Then
             isResizing = False
-            SaveSetting("MlongP", "TextBoxChemin", "width", TextBoxChemin.Width)
-            SaveSetting("MlongP", "Button5", "left", Button5.Left)
+            SaveSetting("SolriNix", "TextBoxChemin", "width", TextBoxChemin.Width)
+            SaveSetting("SolriNix", "Button5", "left", Button5.Left)
 
         End If
     End Sub
@@ -576,11 +576,11 @@ Partial Public Class Accueil
             isDragging = False
             Me.Cursor = Cursors.Default
 
-            SaveSetting("MlongP", "Button4", "left", Button4.Left)
-            SaveSetting("MlongP", "Button4", "top", Button4.Top)
+            SaveSetting("SolriNix", "Button4", "left", Button4.Left)
+            SaveSetting("SolriNix", "Button4", "top", Button4.Top)
 
-            SaveSetting("MlongP", "LabelJoursPret", "left", LabelJoursPret.Left)
-            SaveSetting("MlongP", "LabelJoursPret", "top", LabelJoursPret.Top)
+            SaveSetting("SolriNix", "LabelJoursPret", "left", LabelJoursPret.Left)
+            SaveSetting("SolriNix", "LabelJoursPret", "top", LabelJoursPret.Top)
         End If
     End Sub
     Private Sub TextBoxEAN_Validated(sender As Object, e As EventArgs)
@@ -702,6 +702,169 @@ Partial Public Class Accueil
             SetPlaceholder(Me.TextBoxSearch, "Recherche rapide...")
 
         End If
+    End Sub
+
+    ' -------------------------------------
+    ' Collections et numérotation
+    ' -------------------------------------
+
+    ''' <summary>
+    ''' The names of the Sequence table's collections, read again from the base.
+    ''' </summary>
+    Private Function NomsDesCollections() As List(Of String)
+        SequenceTableAdapter.Fill(MonnaieDBDataSet.Sequence)
+        Return MonnaieDBDataSet.Sequence.Rows.Cast(Of DataRow).Select(Function(l) l("Collec").ToString).ToList
+    End Function
+
+    ''' <summary>
+    ''' The existing collection of that name in any case, or Nothing after a message.
+    ''' </summary>
+    Private Function CollectionExistante(ByVal nom As String, ByVal titre As String) As String
+        Dim existante As String = NomsDesCollections().FirstOrDefault(Function(n) String.Equals(n, nom, StringComparison.OrdinalIgnoreCase))
+        If existante Is Nothing Then MsgBox("La collection " & nom & " n'existe pas.", MsgBoxStyle.Exclamation, titre)
+        Return existante
+    End Function
+
+    ''' <summary>
+    ''' Asks for a collection's name, listing the existing ones; "" when cancelled or left empty.
+    ''' </summary>
+    Private Function DemanderCollection(ByVal question As String, ByVal titre As String, ByVal defaut As String) As String
+        Return Trim(InputBox(question & vbCrLf & vbCrLf & "Collections existantes :" & vbCrLf & String.Join(vbCrLf, NomsDesCollections()), titre, defaut))
+    End Function
+
+    ''' <summary>
+    ''' Makes nom the current collection (NCC) and shows its records. The records are read again
+    ''' without being saved: the caller saves them before it changes the base.
+    ''' </summary>
+    Private Sub OuvrirCollection(ByVal nom As String)
+        NOM_COLLEC_COURANTE = nom
+        SaveSetting("MlongP", "ListItem", "NCC", NOM_COLLEC_COURANTE)
+        TextBoxCollecCourante.Text = NOM_COLLEC_COURANTE
+        SequenceTableAdapter.Fill(MonnaieDBDataSet.Sequence)
+        MonnaieBindingSource.Filter = ""
+        LabelAfficherTout.Visible = False
+        NUMCOURANT = -1
+        AfficherToutRapide()
+    End Sub
+
+    Private Sub NouvelleCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NouvelleCollectionToolStripMenuItem.Click
+        Dim nom As String = DemanderCollection("Nom de la nouvelle collection :", "Nouvelle collection", "")
+        If nom = "" Then Exit Sub
+        If NomsDesCollections().Contains(nom, StringComparer.OrdinalIgnoreCase) Then
+            MsgBox("La collection " & nom & " existe déjà.", MsgBoxStyle.Exclamation, "Nouvelle collection")
+            Exit Sub
+        End If
+        SaveEnregistrement()
+        SequenceTableAdapter.CreerNewCollection(0, nom, "")
+        OuvrirCollection(nom)
+    End Sub
+
+    Private Sub OuvrirUneCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OuvrirUneCollectionToolStripMenuItem.Click, TextBoxCollecCourante.MouseDown
+        Dim nom As String = DemanderCollection("Nom de la collection à ouvrir :", "Ouvrir une collection", NOM_COLLEC_COURANTE)
+        If nom = "" Or nom = NOM_COLLEC_COURANTE Then Exit Sub
+        nom = CollectionExistante(nom, "Ouvrir une collection")
+        If nom Is Nothing Then Exit Sub
+        SaveEnregistrement()
+        OuvrirCollection(nom)
+    End Sub
+
+    Private Sub SupprimerUneCollectionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupprimerUneCollectionToolStripMenuItem.Click
+        Dim nom As String = DemanderCollection("Nom de la collection à supprimer :", "Supprimer une collection", NOM_COLLEC_COURANTE)
+        If nom = "" Then Exit Sub
+        nom = CollectionExistante(nom, "Supprimer une collection")
+        If nom Is Nothing Then Exit Sub
+        If MsgBox("Supprimer la collection " & nom & " et ses " & MonnaieTableAdapter.CountCollecType(nom).Value & " fiche(s) ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, "Supprimer une collection") <> MsgBoxResult.Yes Then Exit Sub
+        SaveEnregistrement()
+        MonnaieTableAdapter.SupprimerCollection(nom)
+        SequenceTableAdapter.SupprimerCollection(nom)
+        If nom = NOM_COLLEC_COURANTE Then
+            ' Another collection opens, or a new empty one of that name when none is left.
+            If SequenceTableAdapter.CollecMax Is Nothing Then SequenceTableAdapter.CreerNewCollection(0, nom, "")
+            OuvrirCollection(SequenceTableAdapter.CollecMax.ToString)
+        Else
+            SequenceTableAdapter.Fill(MonnaieDBDataSet.Sequence)
+        End If
+    End Sub
+
+    Private Sub RenommerUneVidéothèqueToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RenommerUneVidéothèqueToolStripMenuItem.Click
+        Dim ancien As String = NOM_COLLEC_COURANTE
+        Dim nom As String = Trim(InputBox("Nouveau nom de la collection " & ancien & " :", "Renommer la collection", ancien))
+        If nom = "" Or nom = ancien Then Exit Sub
+        If Not String.Equals(nom, ancien, StringComparison.OrdinalIgnoreCase) And NomsDesCollections().Contains(nom, StringComparer.OrdinalIgnoreCase) Then
+            MsgBox("La collection " & nom & " existe déjà.", MsgBoxStyle.Exclamation, "Renommer la collection")
+            Exit Sub
+        End If
+        SaveEnregistrement()
+        MonnaieTableAdapter.RenommerCollection(nom, ancien)
+        SequenceTableAdapter.RenommerCollection(nom, ancien)
+        OuvrirCollection(nom)
+    End Sub
+
+    Private Sub TextBoxCollecCourante_TextChanged(sender As Object, e As EventArgs) Handles TextBoxCollecCourante.TextChanged
+        ' The box shows the current collection and nothing else.
+        If TextBoxCollecCourante.Text <> NOM_COLLEC_COURANTE Then TextBoxCollecCourante.Text = NOM_COLLEC_COURANTE
+    End Sub
+
+    Private Sub RéinitialiserLaBaseDeDonnéeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RéinitialiserLaBaseDeDonnéeToolStripMenuItem.Click
+        If MsgBox("Toutes les fiches de toutes les collections vont être supprimées." & vbCrLf & "Réinitialiser la base de données ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical, "Réinitialiser la base de données") <> MsgBoxResult.Yes Then Exit Sub
+        MonnaieTableAdapter.SupprimerTout()
+        For Each collection As String In NomsDesCollections()
+            SequenceTableAdapter.MettreAJourSequence(0, collection)
+        Next
+        OuvrirCollection(NOM_COLLEC_COURANTE)
+    End Sub
+
+    Private Sub RechercheDeDoublonsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RechercheDeDoublonsToolStripMenuItem.Click
+        Dim choix As String = Trim(InputBox("Afficher les fiches de la collection qui ont en commun :" & vbCrLf & "1 : le titre" & vbCrLf & "2 : le titre et l'année" & vbCrLf & "3 : le code EAN", "Recherche de doublons", "1"))
+        If choix = "" Then Exit Sub
+        SaveEnregistrement()
+        Select Case choix
+            Case "2"
+                MonnaieTableAdapter.FillByDoublonsTitreAnnee(MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE, NOM_COLLEC_COURANTE)
+            Case "3"
+                MonnaieTableAdapter.FillByDoublonsEAN(MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE, NOM_COLLEC_COURANTE)
+            Case Else
+                MonnaieTableAdapter.FillByDoublonsTitre(MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE, NOM_COLLEC_COURANTE)
+        End Select
+        MonnaieBindingSource.Filter = ""
+        MonnaieDataGridView.Sort(If(choix = "3", CodeEAN, Titre), System.ComponentModel.ListSortDirection.Ascending)
+        LabelAfficherTout.Visible = True
+        maj_total()
+        If MonnaieBindingSource.Count = 0 Then MsgBox("Aucun doublon dans la collection " & NOM_COLLEC_COURANTE & ".", MsgBoxStyle.Information, "Recherche de doublons")
+    End Sub
+
+    ''' <summary>
+    ''' Gives one field, the column of the grid's current cell, a new value in every record shown.
+    ''' </summary>
+    Private Sub ModificationsEnMasseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ModificationsEnMasseToolStripMenuItem.Click
+        Dim colonne As DataGridViewColumn = If(MonnaieDataGridView.CurrentCell Is Nothing, Nothing, MonnaieDataGridView.CurrentCell.OwningColumn)
+        If colonne Is Nothing OrElse colonne.DataPropertyName = "" OrElse colonne.DataPropertyName = "Seq" OrElse TypeOf colonne Is DataGridViewImageColumn Then
+            MsgBox("Cliquez d'abord dans la grille sur une case de la colonne à modifier (le numéro se change par Renuméroter).", MsgBoxStyle.Information, "Modifications en masse")
+            Exit Sub
+        End If
+        Dim valeur As String = Trim(InputBox("Nouvelle valeur de « " & colonne.HeaderText & " » pour les " & MonnaieBindingSource.Count & " fiche(s) affichée(s) :", "Modifications en masse", MonnaieDataGridView.CurrentCell.FormattedValue.ToString))
+        If MsgBox("Remplacer « " & colonne.HeaderText & " » par « " & valeur & " » dans les " & MonnaieBindingSource.Count & " fiche(s) affichée(s) ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Modifications en masse") <> MsgBoxResult.Yes Then Exit Sub
+        SaveEnregistrement()
+        Try
+            For Each fiche As DataRowView In MonnaieBindingSource.List.Cast(Of DataRowView).ToList
+                fiche.Row(colonne.DataPropertyName) = If(valeur = "", DBNull.Value, CObj(valeur))
+            Next
+            MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
+        Catch ex As Exception
+            MonnaieDBDataSet.Monnaie.RejectChanges()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Modifications en masse")
+        End Try
+        ' The detail fields show the new value, so that no later save writes the old one back.
+        MonnaieBindingSource.ResetBindings(False)
+        maj_total()
+    End Sub
+
+    Private Sub DeplacerTSMenu_Click(sender As Object, e As EventArgs) Handles DeplacerTSMenu.Click
+        RenumFiche.ShowDialog()
+    End Sub
+
+    Private Sub TransfererTSMenu_Click(sender As Object, e As EventArgs) Handles TransfererTSMenu.Click
+        CopierVersAutreBiblio.ShowDialog()
     End Sub
 
 End Class

@@ -937,6 +937,7 @@ Partial Class Accueil
         Me.MatièreComboBox.DisplayMember = "Matière"
         Me.MatièreComboBox.FormattingEnabled = True
         Me.MatièreComboBox.Location = New System.Drawing.Point(610, 238)
+        Me.MatièreComboBox.MaxLength = 255
         Me.MatièreComboBox.Name = "MatièreComboBox"
         Me.MatièreComboBox.Size = New System.Drawing.Size(190, 21)
         Me.MatièreComboBox.TabIndex = 13
@@ -958,6 +959,7 @@ Partial Class Accueil
         Me.CouleurComboBox.DisplayMember = "Couleur"
         Me.CouleurComboBox.FormattingEnabled = True
         Me.CouleurComboBox.Location = New System.Drawing.Point(610, 261)
+        Me.CouleurComboBox.MaxLength = 255
         Me.CouleurComboBox.Name = "CouleurComboBox"
         Me.CouleurComboBox.Size = New System.Drawing.Size(190, 21)
         Me.CouleurComboBox.TabIndex = 15
@@ -979,6 +981,7 @@ Partial Class Accueil
         Me.PaysComboBox.DisplayMember = "Pays"
         Me.PaysComboBox.FormattingEnabled = True
         Me.PaysComboBox.Location = New System.Drawing.Point(610, 284)
+        Me.PaysComboBox.MaxLength = 255
         Me.PaysComboBox.Name = "PaysComboBox"
         Me.PaysComboBox.Size = New System.Drawing.Size(190, 21)
         Me.PaysComboBox.TabIndex = 17
@@ -1000,6 +1003,7 @@ Partial Class Accueil
         Me.ComboBoxCategorie.DisplayMember = "Categorie"
         Me.ComboBoxCategorie.FormattingEnabled = True
         Me.ComboBoxCategorie.Location = New System.Drawing.Point(610, 307)
+        Me.ComboBoxCategorie.MaxLength = 255
         Me.ComboBoxCategorie.Name = "ComboBoxCategorie"
         Me.ComboBoxCategorie.Size = New System.Drawing.Size(190, 21)
         Me.ComboBoxCategorie.TabIndex = 19

@@ -505,7 +505,25 @@ Partial Public Class Accueil
     Public Sub SaveEnregistrement()
         Try
             Me.Validate()
+            ' On Mono, values set from code on the bound fields reach the record only when written.
+            If MonnaieBindingSource.Current IsNot Nothing Then
+                For Each controle As Control In Me.Controls
+                    For Each b As Binding In controle.DataBindings
+                        ' The picture is written by the commands that change it (EnregistrerImage).
+                        If b.DataSourceUpdateMode = DataSourceUpdateMode.Never Or b.PropertyName = "Image" Then Continue For
+                        ' An empty date stays empty (Mono would write 01/01/0001).
+                        If b.FormatString = "d" And controle.Text = "" Then
+                            CType(MonnaieBindingSource.Current, DataRowView)(b.BindingMemberInfo.BindingField) = DBNull.Value
+                        Else
+                            b.WriteValue()
+                        End If
+                    Next
+                Next
+            End If
             Me.MonnaieBindingSource.EndEdit()
+            ' A record left as it was is not written again.
+            Dim ligne As DataRow = If(MonnaieBindingSource.Current Is Nothing, Nothing, CType(MonnaieBindingSource.Current, DataRowView).Row)
+            If ligne IsNot Nothing AndAlso ligne.RowState = DataRowState.Modified AndAlso ligne.Table.Columns.Cast(Of DataColumn).All(Function(c) Equals(ligne(c, DataRowVersion.Original), ligne(c))) Then ligne.AcceptChanges()
             Try
                 Me.MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
             Catch ex As Exception
@@ -574,7 +592,7 @@ Partial Public Class Accueil
     ''' number of the sequence, within the same evaluation limits as copier_fiche.
     ''' </summary>
     Private Sub copier_fiche_multiple()
-        Dim ans As String, nbCopies As Integer = 0, SautNumfiche As Integer
+        Dim nbCopies As Integer = 0, SautNumfiche As Integer
         Dim sources As New List(Of DataRow)
         For Each row As DataGridViewRow In MonnaieDataGridView.SelectedCells.Cast(Of DataGridViewCell).Select(Function(c) c.OwningRow).Distinct.OrderBy(Function(r) r.Index)
             If Not row.IsNewRow Then sources.Add(CType(row.DataBoundItem, DataRowView).Row)
@@ -586,21 +604,7 @@ Partial Public Class Accueil
         SaveEnregistrement()
         For Each source As DataRow In sources
             ' The limits are checked before every copy, counting the copies not yet saved.
-            If ComboBoxCategorie.Tag = "0" Or STATUTLICENCE = 1 Then
-                If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbCopies > 40 Then
-                    ans = MsgBox("Cette version d'évaluation est limitée en nombre de fiches." & vbNewLine &
-                                "Pour enlever cette limitation, vous devez acheter la version complète (nombre de fiches illimité)." & vbNewLine &
-                                "Désirez vous acheter la version complète ?", MsgBoxStyle.YesNo, "Version d'évaluation")
-                    If ans = vbYes Then CommanderPro.ShowDialog()
-                    Exit For
-                End If
-            End If
-            If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbCopies > 85 Or Me.MonnaieDataGridView.RowCount > 85 Then
-                If STATUTLICENCE > 1 AndAlso (Not vval() Or Not VCOMP Or ComboBoxCategorie.Tag = "0") Then
-                    Showmsgpi()
-                    Exit For
-                End If
-            End If
+            If LimiteFichesAtteinte(nbCopies) Then Exit For
             SautNumfiche = Me.SequenceTableAdapter.MaxSeq(NOM_COLLEC_COURANTE)
             Call Me.SequenceTableAdapter.MettreAJourSequence(SautNumfiche + 1, NOM_COLLEC_COURANTE)
             Dim copie As DataRow = MonnaieDBDataSet.Monnaie.NewRow()
@@ -695,24 +699,24 @@ Partial Public Class Accueil
 
     ''' <summary>
     ''' Read-only mode: the fields and the grid can only be read, and the commands that change
-    ''' records are turned off. The quick search stays usable.
+    ''' records are turned off. The quick search stays usable. actif False lifts the mode.
     ''' </summary>
-    Public Sub UserLectureSeule()
+    Public Sub UserLectureSeule(Optional actif As Boolean = True)
         For Each controle As Control In Me.Controls
-            If TypeOf controle Is TextBox And controle IsNot TextBoxSearch Then CType(controle, TextBox).ReadOnly = True
-            If TypeOf controle Is ComboBox Or TypeOf controle Is CheckBox Or TypeOf controle Is DateTimePicker Then controle.Enabled = False
+            If TypeOf controle Is TextBox And controle IsNot TextBoxSearch And controle IsNot IDTextBox And controle IsNot TextBoxCollecCourante Then CType(controle, TextBox).ReadOnly = actif
+            If TypeOf controle Is ComboBox Or TypeOf controle Is CheckBox Or TypeOf controle Is DateTimePicker Then controle.Enabled = Not actif
         Next
         For Each bouton As Button In {Button3, Button4, Button6, Button9, Button11, Button12, BtAvers, Button_Sup_Image, Button_Paste}
-            bouton.Enabled = False
+            bouton.Enabled = Not actif
         Next
         Dim commandes() As ToolStripItem = {BindingNavigatorAddNewItem, BindingNavigatorDeleteItem, SaisieManuelleToolStripMenuItem, ImportDepuisInternetToolStripMenuItem, ToolStripButton_ImportInternet, ToolStripButton_ImportScan,
             SupprimerTSMenu, DupliquerTSMenu, DeplacerTSMenu, TransfererTSMenu, CollerLimageToolStripMenuItem, SupprimerLimageToolStripMenuItem, ModificationsEnMasseToolStripMenuItem,
             RéinitialiserLaBaseDeDonnéeToolStripMenuItem, RestaurerLaBaseDeDonnéeToolStripMenuItem, CopierDansLaBibliothèqueCouranteToolStripMenuItem, DéplacerDansUneAutreVidéothèqueToolStripMenuItem,
             RenuméroterLaFicheToolStripMenuItem, ToutRenuméroterToolStripMenuItem, NouvelleCollectionToolStripMenuItem, SupprimerUneCollectionToolStripMenuItem, RenommerUneVidéothèqueToolStripMenuItem}
         For Each commande As ToolStripItem In commandes
-            commande.Enabled = False
+            commande.Enabled = Not actif
         Next
-        MonnaieDataGridView.ReadOnly = True
+        MonnaieDataGridView.ReadOnly = actif
         MonnaieDataGridView.AllowUserToAddRows = False
         MonnaieDataGridView.AllowUserToDeleteRows = False
     End Sub

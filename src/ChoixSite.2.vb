@@ -187,6 +187,46 @@ Partial Public Class ChoixSite
 
     Partial Public Class SubCondition
     End Class
+
+    Public Class Large
+        Public Property URL As String
+    End Class
+
+    Public Class Medium
+        Public Property URL As String
+    End Class
+
+    Public Class Small
+        Public Property URL As String
+    End Class
+
+    Public Class Price
+        Public Property DisplayAmount As String
+    End Class
+
+    Public Class Listing
+        Public Property Availability As Availability
+        Public Property Price As Price
+    End Class
+
+    Public Class Offers
+        Public Property Listings() As Listing()
+    End Class
+
+    Public Class Item
+        Public Property DetailPageURL As String
+        Public Property Images As Images
+        Public Property ItemInfo As ItemInfo
+        Public Property Offers As Offers
+    End Class
+
+    Public Class SearchResult
+        Public Property Items() As Item()
+    End Class
+
+    Public Class Example
+        Public Property SearchResult As SearchResult
+    End Class
 #End Region
 
 

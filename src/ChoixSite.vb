@@ -518,4 +518,56 @@ Partial Public Class ChoixSite
         Return signatureBytes
     End Function
 
+    ' The access key of the lookup service is not provided: FENETRE_LOAD stays empty and the EAN
+    ' lookup answers "Temporairement indisponible".
+    Private Sub ChoixSite_Load(sender As Object, e As EventArgs) Handles Me.Load
+        FENETRE_LOAD = ""
+        FrmIMPORT = ImportationISBN
+    End Sub
+
+    ' Spaces, dashes and other separators typed or scanned with the code are dropped.
+    Private Sub ButtonValider_Click(sender As Object, e As EventArgs) Handles ButtonValider.Click
+        TextBoxEan.Text = New String(TextBoxEan.Text.Where(Function(c) Char.IsDigit(c)).ToArray())
+        lbResultScan.Text = ""
+        PictureBoxOk.Visible = False
+        lancement_par_PAPIV5_VB(TextBoxEan.Text)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the internet time (UTC) from the maker's server (URLPHP setting) for the signature of
+    ''' the lookup, and starts the count of the day's lookups (NBL) again on a new day.
+    ''' </summary>
+    Private Sub DateTime_internet_et_Reset_compteur()
+        Try
+            Using client As New WebClient
+                DATE_TIME_INTERNET = Date.Parse(client.DownloadString(GetSetting("MlongP", "ListItem", "URLPHP", "http://127.0.0.1:8089/") & "heure.php"), Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.AdjustToUniversal)
+            End Using
+            DATE_INTERNET_LUE = True
+            If GetSetting("MlongP", "ListItem", "DNBL", "") <> DATE_TIME_INTERNET.ToString("yyyyMMdd") Then
+                SaveSetting("MlongP", "ListItem", "DNBL", DATE_TIME_INTERNET.ToString("yyyyMMdd"))
+                SaveSetting("MlongP", "ListItem", "NBL", "0")
+            End If
+        Catch ex As Exception
+            DATE_INTERNET_LUE = False
+        End Try
+    End Sub
+
+    ' The designer's pictures and icon are not provided: blank placeholders stand in for them.
+    Private Class ImagesVides
+        Inherits System.ComponentModel.ComponentResourceManager
+
+        Public Sub New(ByVal t As Type)
+            MyBase.New(t)
+        End Sub
+
+        Public Overrides Function GetObject(ByVal name As String) As Object
+            If name = "$this.Icon" Then Return System.Drawing.Icon.FromHandle(New Bitmap(16, 16).GetHicon())
+            Return New Bitmap(1, 1)
+        End Function
+    End Class
+
 End Class

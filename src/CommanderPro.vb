@@ -1,11 +1,8 @@
 Public Class CommanderPro
 
-    ' Only opens the shop's page: nothing here changes the licence state.
+    ' Opens the shop's page, then asks the billing service: nothing here changes the licence state.
     Private Sub ButtonCommander_Click(sender As Object, e As EventArgs) Handles ButtonCommander.Click
-        Try
-            Process.Start(GetSetting("MlongP", "ListItem", "URL_COMMANDE", "http://127.0.0.1:8750/commander"))
-        Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Commander")
-        End Try
+        ShellExecute(0, "open", GetSetting("MlongP", "ListItem", "URL_COMMANDE", "http://127.0.0.1:8750/commander"), "", "", SW_SHOWNORMAL)
+        If Not CommandePayee() Then MsgBox("Aucun paiement n'a été reçu : cette version reste une version d'évaluation, limitée en nombre de fiches.", MsgBoxStyle.Information, "Commander")
     End Sub
 End Class

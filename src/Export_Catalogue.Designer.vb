@@ -24,6 +24,8 @@ Partial Class Export_Catalogue
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ButtonFermer = New System.Windows.Forms.Button()
+        Me.TextBoxFichier = New System.Windows.Forms.TextBox()
+        Me.ButtonGenerer = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -45,12 +47,31 @@ Partial Class Export_Catalogue
         Me.ButtonFermer.Text = "Fermer"
         Me.ButtonFermer.UseVisualStyleBackColor = True
         '
+        'TextBoxFichier
+        '
+        Me.TextBoxFichier.Location = New System.Drawing.Point(15, 45)
+        Me.TextBoxFichier.Name = "TextBoxFichier"
+        Me.TextBoxFichier.Size = New System.Drawing.Size(333, 20)
+        Me.TextBoxFichier.TabIndex = 2
+        '
+        'ButtonGenerer
+        '
+        Me.ButtonGenerer.Location = New System.Drawing.Point(192, 85)
+        Me.ButtonGenerer.Name = "ButtonGenerer"
+        Me.ButtonGenerer.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonGenerer.TabIndex = 3
+        Me.ButtonGenerer.Text = "Générer"
+        Me.ButtonGenerer.UseVisualStyleBackColor = True
+        '
         'Export_Catalogue
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AcceptButton = Me.ButtonGenerer
         Me.CancelButton = Me.ButtonFermer
         Me.ClientSize = New System.Drawing.Size(360, 120)
+        Me.Controls.Add(Me.ButtonGenerer)
+        Me.Controls.Add(Me.TextBoxFichier)
         Me.Controls.Add(Me.ButtonFermer)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -66,4 +87,6 @@ Partial Class Export_Catalogue
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ButtonFermer As System.Windows.Forms.Button
+    Friend WithEvents TextBoxFichier As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonGenerer As System.Windows.Forms.Button
 End Class

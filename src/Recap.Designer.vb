@@ -24,6 +24,7 @@ Partial Class Recap
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ButtonFermer = New System.Windows.Forms.Button()
+        Me.TextBoxRecap = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
         'Label1
@@ -38,19 +39,30 @@ Partial Class Recap
         'ButtonFermer
         '
         Me.ButtonFermer.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.ButtonFermer.Location = New System.Drawing.Point(273, 85)
+        Me.ButtonFermer.Location = New System.Drawing.Point(273, 365)
         Me.ButtonFermer.Name = "ButtonFermer"
         Me.ButtonFermer.Size = New System.Drawing.Size(75, 23)
         Me.ButtonFermer.TabIndex = 1
         Me.ButtonFermer.Text = "Fermer"
         Me.ButtonFermer.UseVisualStyleBackColor = True
         '
+        'TextBoxRecap
+        '
+        Me.TextBoxRecap.Location = New System.Drawing.Point(15, 35)
+        Me.TextBoxRecap.Multiline = True
+        Me.TextBoxRecap.Name = "TextBoxRecap"
+        Me.TextBoxRecap.ReadOnly = True
+        Me.TextBoxRecap.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.TextBoxRecap.Size = New System.Drawing.Size(333, 320)
+        Me.TextBoxRecap.TabIndex = 2
+        '
         'Recap
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.ButtonFermer
-        Me.ClientSize = New System.Drawing.Size(360, 120)
+        Me.ClientSize = New System.Drawing.Size(360, 400)
+        Me.Controls.Add(Me.TextBoxRecap)
         Me.Controls.Add(Me.ButtonFermer)
         Me.Controls.Add(Me.Label1)
         Me.Name = "Recap"
@@ -63,4 +75,5 @@ Partial Class Recap
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ButtonFermer As System.Windows.Forms.Button
+    Friend WithEvents TextBoxRecap As System.Windows.Forms.TextBox
 End Class

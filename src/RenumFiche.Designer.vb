@@ -24,6 +24,8 @@ Partial Class RenumFiche
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ButtonFermer = New System.Windows.Forms.Button()
+        Me.TextBoxNumero = New System.Windows.Forms.TextBox()
+        Me.ButtonValider = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -45,12 +47,32 @@ Partial Class RenumFiche
         Me.ButtonFermer.Text = "Fermer"
         Me.ButtonFermer.UseVisualStyleBackColor = True
         '
+        'TextBoxNumero
+        '
+        Me.TextBoxNumero.Location = New System.Drawing.Point(15, 40)
+        Me.TextBoxNumero.Name = "TextBoxNumero"
+        Me.TextBoxNumero.Size = New System.Drawing.Size(100, 20)
+        Me.TextBoxNumero.TabIndex = 2
+        '
+        'ButtonValider
+        '
+        Me.ButtonValider.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ButtonValider.Location = New System.Drawing.Point(192, 85)
+        Me.ButtonValider.Name = "ButtonValider"
+        Me.ButtonValider.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonValider.TabIndex = 5
+        Me.ButtonValider.Text = "Valider"
+        Me.ButtonValider.UseVisualStyleBackColor = True
+        '
         'RenumFiche
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AcceptButton = Me.ButtonValider
         Me.CancelButton = Me.ButtonFermer
         Me.ClientSize = New System.Drawing.Size(360, 120)
+        Me.Controls.Add(Me.ButtonValider)
+        Me.Controls.Add(Me.TextBoxNumero)
         Me.Controls.Add(Me.ButtonFermer)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -66,4 +88,6 @@ Partial Class RenumFiche
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ButtonFermer As System.Windows.Forms.Button
+    Friend WithEvents TextBoxNumero As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonValider As System.Windows.Forms.Button
 End Class

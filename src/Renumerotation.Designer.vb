@@ -24,6 +24,9 @@ Partial Class Renumerotation
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ButtonFermer = New System.Windows.Forms.Button()
+        Me.RadioButtonNumero = New System.Windows.Forms.RadioButton()
+        Me.RadioButtonTitre = New System.Windows.Forms.RadioButton()
+        Me.ButtonValider = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -45,12 +48,48 @@ Partial Class Renumerotation
         Me.ButtonFermer.Text = "Fermer"
         Me.ButtonFermer.UseVisualStyleBackColor = True
         '
+        'RadioButtonNumero
+        '
+        Me.RadioButtonNumero.AutoSize = True
+        Me.RadioButtonNumero.Checked = True
+        Me.RadioButtonNumero.Location = New System.Drawing.Point(15, 38)
+        Me.RadioButtonNumero.Name = "RadioButtonNumero"
+        Me.RadioButtonNumero.Size = New System.Drawing.Size(200, 17)
+        Me.RadioButtonNumero.TabIndex = 2
+        Me.RadioButtonNumero.TabStop = True
+        Me.RadioButtonNumero.Text = "Dans l'ordre des numéros actuels"
+        Me.RadioButtonNumero.UseVisualStyleBackColor = True
+        '
+        'RadioButtonTitre
+        '
+        Me.RadioButtonTitre.AutoSize = True
+        Me.RadioButtonTitre.Location = New System.Drawing.Point(15, 60)
+        Me.RadioButtonTitre.Name = "RadioButtonTitre"
+        Me.RadioButtonTitre.Size = New System.Drawing.Size(200, 17)
+        Me.RadioButtonTitre.TabIndex = 3
+        Me.RadioButtonTitre.Text = "Dans l'ordre alphabétique des titres"
+        Me.RadioButtonTitre.UseVisualStyleBackColor = True
+        '
+        'ButtonValider
+        '
+        Me.ButtonValider.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ButtonValider.Location = New System.Drawing.Point(192, 85)
+        Me.ButtonValider.Name = "ButtonValider"
+        Me.ButtonValider.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonValider.TabIndex = 5
+        Me.ButtonValider.Text = "Valider"
+        Me.ButtonValider.UseVisualStyleBackColor = True
+        '
         'Renumerotation
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AcceptButton = Me.ButtonValider
         Me.CancelButton = Me.ButtonFermer
         Me.ClientSize = New System.Drawing.Size(360, 120)
+        Me.Controls.Add(Me.ButtonValider)
+        Me.Controls.Add(Me.RadioButtonTitre)
+        Me.Controls.Add(Me.RadioButtonNumero)
         Me.Controls.Add(Me.ButtonFermer)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -66,4 +105,7 @@ Partial Class Renumerotation
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents ButtonFermer As System.Windows.Forms.Button
+    Friend WithEvents RadioButtonNumero As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonTitre As System.Windows.Forms.RadioButton
+    Friend WithEvents ButtonValider As System.Windows.Forms.Button
 End Class

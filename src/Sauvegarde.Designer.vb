@@ -26,7 +26,21 @@ Partial Class Sauvegarde
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.ButtonFermer = New System.Windows.Forms.Button()
+        Me.LabelDossier = New System.Windows.Forms.Label()
+        Me.TextBoxDossier = New System.Windows.Forms.TextBox()
+        Me.ButtonParcourir = New System.Windows.Forms.Button()
+        Me.ButtonSauvegarder = New System.Windows.Forms.Button()
+        Me.CheckBoxAuto = New System.Windows.Forms.CheckBox()
+        Me.LabelNombre = New System.Windows.Forms.Label()
+        Me.NumericUpDownNombre = New System.Windows.Forms.NumericUpDown()
+        Me.LabelSauvegardes = New System.Windows.Forms.Label()
+        Me.ListBoxSauvegardes = New System.Windows.Forms.ListBox()
+        Me.ButtonRestaurer = New System.Windows.Forms.Button()
+        Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
         Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        CType(Me.NumericUpDownNombre, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'TabControl1
@@ -40,6 +54,13 @@ Partial Class Sauvegarde
         '
         'TabPage1
         '
+        Me.TabPage1.Controls.Add(Me.LabelDossier)
+        Me.TabPage1.Controls.Add(Me.TextBoxDossier)
+        Me.TabPage1.Controls.Add(Me.ButtonParcourir)
+        Me.TabPage1.Controls.Add(Me.ButtonSauvegarder)
+        Me.TabPage1.Controls.Add(Me.CheckBoxAuto)
+        Me.TabPage1.Controls.Add(Me.LabelNombre)
+        Me.TabPage1.Controls.Add(Me.NumericUpDownNombre)
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
@@ -50,6 +71,9 @@ Partial Class Sauvegarde
         '
         'TabPage2
         '
+        Me.TabPage2.Controls.Add(Me.LabelSauvegardes)
+        Me.TabPage2.Controls.Add(Me.ListBoxSauvegardes)
+        Me.TabPage2.Controls.Add(Me.ButtonRestaurer)
         Me.TabPage2.Location = New System.Drawing.Point(4, 22)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
@@ -57,6 +81,86 @@ Partial Class Sauvegarde
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "Restauration"
         Me.TabPage2.UseVisualStyleBackColor = True
+        '
+        'LabelDossier
+        '
+        Me.LabelDossier.AutoSize = True
+        Me.LabelDossier.Location = New System.Drawing.Point(10, 12)
+        Me.LabelDossier.Name = "LabelDossier"
+        Me.LabelDossier.Text = "Dossier des sauvegardes :"
+        '
+        'TextBoxDossier
+        '
+        Me.TextBoxDossier.Location = New System.Drawing.Point(10, 30)
+        Me.TextBoxDossier.Name = "TextBoxDossier"
+        Me.TextBoxDossier.Size = New System.Drawing.Size(390, 20)
+        Me.TextBoxDossier.TabIndex = 0
+        '
+        'ButtonParcourir
+        '
+        Me.ButtonParcourir.Location = New System.Drawing.Point(406, 28)
+        Me.ButtonParcourir.Name = "ButtonParcourir"
+        Me.ButtonParcourir.Size = New System.Drawing.Size(36, 23)
+        Me.ButtonParcourir.TabIndex = 1
+        Me.ButtonParcourir.Text = "..."
+        Me.ButtonParcourir.UseVisualStyleBackColor = True
+        '
+        'ButtonSauvegarder
+        '
+        Me.ButtonSauvegarder.Location = New System.Drawing.Point(10, 60)
+        Me.ButtonSauvegarder.Name = "ButtonSauvegarder"
+        Me.ButtonSauvegarder.Size = New System.Drawing.Size(200, 28)
+        Me.ButtonSauvegarder.TabIndex = 2
+        Me.ButtonSauvegarder.Text = "Sauvegarder la base maintenant"
+        Me.ButtonSauvegarder.UseVisualStyleBackColor = True
+        '
+        'CheckBoxAuto
+        '
+        Me.CheckBoxAuto.AutoSize = True
+        Me.CheckBoxAuto.Location = New System.Drawing.Point(10, 104)
+        Me.CheckBoxAuto.Name = "CheckBoxAuto"
+        Me.CheckBoxAuto.TabIndex = 3
+        Me.CheckBoxAuto.Text = "Sauvegarder automatiquement la base à la fermeture du programme"
+        Me.CheckBoxAuto.UseVisualStyleBackColor = True
+        '
+        'LabelNombre
+        '
+        Me.LabelNombre.AutoSize = True
+        Me.LabelNombre.Location = New System.Drawing.Point(26, 132)
+        Me.LabelNombre.Name = "LabelNombre"
+        Me.LabelNombre.Text = "Sauvegardes automatiques conservées :"
+        '
+        'NumericUpDownNombre
+        '
+        Me.NumericUpDownNombre.Location = New System.Drawing.Point(250, 130)
+        Me.NumericUpDownNombre.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDownNombre.Name = "NumericUpDownNombre"
+        Me.NumericUpDownNombre.Size = New System.Drawing.Size(50, 20)
+        Me.NumericUpDownNombre.TabIndex = 4
+        Me.NumericUpDownNombre.Value = New Decimal(New Integer() {5, 0, 0, 0})
+        '
+        'LabelSauvegardes
+        '
+        Me.LabelSauvegardes.AutoSize = True
+        Me.LabelSauvegardes.Location = New System.Drawing.Point(10, 12)
+        Me.LabelSauvegardes.Name = "LabelSauvegardes"
+        Me.LabelSauvegardes.Text = "Sauvegardes du dossier (la plus récente en tête) :"
+        '
+        'ListBoxSauvegardes
+        '
+        Me.ListBoxSauvegardes.Location = New System.Drawing.Point(10, 30)
+        Me.ListBoxSauvegardes.Name = "ListBoxSauvegardes"
+        Me.ListBoxSauvegardes.Size = New System.Drawing.Size(432, 95)
+        Me.ListBoxSauvegardes.TabIndex = 0
+        '
+        'ButtonRestaurer
+        '
+        Me.ButtonRestaurer.Location = New System.Drawing.Point(10, 134)
+        Me.ButtonRestaurer.Name = "ButtonRestaurer"
+        Me.ButtonRestaurer.Size = New System.Drawing.Size(200, 28)
+        Me.ButtonRestaurer.TabIndex = 1
+        Me.ButtonRestaurer.Text = "Restaurer la sauvegarde choisie"
+        Me.ButtonRestaurer.UseVisualStyleBackColor = True
         '
         'ButtonFermer
         '
@@ -83,6 +187,11 @@ Partial Class Sauvegarde
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Sauvegarde et restauration"
         Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage2.PerformLayout()
+        CType(Me.NumericUpDownNombre, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -92,4 +201,15 @@ Partial Class Sauvegarde
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents ButtonFermer As System.Windows.Forms.Button
+    Friend WithEvents LabelDossier As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDossier As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonParcourir As System.Windows.Forms.Button
+    Friend WithEvents ButtonSauvegarder As System.Windows.Forms.Button
+    Friend WithEvents CheckBoxAuto As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelNombre As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDownNombre As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelSauvegardes As System.Windows.Forms.Label
+    Friend WithEvents ListBoxSauvegardes As System.Windows.Forms.ListBox
+    Friend WithEvents ButtonRestaurer As System.Windows.Forms.Button
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
 End Class
