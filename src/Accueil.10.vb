@@ -190,6 +190,7 @@ Partial Public Class Accueil
 
     Private Sub RéappliquerDerniereRechercheToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RéappliquerDerniereRechercheToolStripMenuItem.Click
         If DERNIERE_RECHERCHE = "simple" Then rechercheRapide(VALEUR_FILTRE)
+        If DERNIERE_RECHERCHE = "filtre" Then AppliquerFiltre(CHAMPS_FILTRE, VALEUR_FILTRE)
     End Sub
 
     ' -------------------------------------

@@ -143,6 +143,10 @@ Public Class OptionsTests
         Repondre(DialogResult.OK)
         Assert.Equal("Brazil", Sur(Function() a.MonnaieBindingSource.Current("Particularite")))
         Assert.Equal(1, Sur(Function() a.MonnaieBindingSource.Count))
+        ' "Réappliquer la dernière recherche" filters again.
+        Sur(Sub() a.AfficherTout())
+        Sur(Sub() a.RéappliquerDerniereRechercheToolStripMenuItem.PerformClick())
+        Assert.Equal(1, Sur(Function() a.MonnaieBindingSource.Count))
         Sur(Sub() a.AfficherTout())
     End Sub
 
