@@ -14,7 +14,7 @@ Public Class MaintenanceTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        SaveSetting("MlongP", "ListItem", "URLPHP", "http://127.0.0.1:8089/")
+        SaveSetting("MlongP", "ListItem", "URLPHP", UrlEditeur)
         Sur(Sub()
                 Dim t As New Collec.MonnaieDBDataSet.MonnaieDataTable()
                 A.MonnaieTableAdapter.FillByCOLLECTYPE(t, DEMO)

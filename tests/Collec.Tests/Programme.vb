@@ -10,10 +10,13 @@ Imports System.Windows.Forms
 Public Module Programme
     Public Const DEMO As String = "films demo"
     Public Dossier As String
+    Public UrlEditeur As String
     Private Instance As Collec.Accueil
+    Private Echec As String
 
     Public Function Fenetre() As Collec.Accueil
         If Instance IsNot Nothing Then Return Instance
+        If Echec IsNot Nothing Then Throw New InvalidOperationException(Echec)
         Dossier = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Dossier)
         For Each application In {"MlongP", "SolriNix"}
@@ -23,6 +26,12 @@ Public Module Programme
             End Try
         Next
         SaveSetting("MlongP", "ListItem", "CHB", Dossier)
+        ' The maker's server: a free port of this machine, where nothing answers unless a test starts it.
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        UrlEditeur = "http://127.0.0.1:" & CType(libre.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        libre.Stop()
+        SaveSetting("MlongP", "ListItem", "URLPHP", UrlEditeur)
         ' The collection the evaluation version opens holds two films.
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataMoviesDB.mdb"), Path.Combine(Dossier, "DataMoviesDB.mdb"))
         Dim cnx = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Dossier & "\DataMoviesDB.mdb"
@@ -42,7 +51,13 @@ Public Module Programme
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
         ui.Start()
-        Attendre(Function() Instance IsNot Nothing)
+        Try
+            Attendre(Function() Instance IsNot Nothing)
+        Catch ex As TimeoutException
+            ' What stopped the start: the dialogs open then.
+            Echec = "Accueil not shown; open: " & String.Join(" | ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & " '" & f.Text & "'"))
+            Throw New TimeoutException(Echec)
+        End Try
         Return Instance
     End Function
 
