@@ -908,6 +908,7 @@ Partial Public Class Accueil
     End Sub
 
     Private Sub Accueil_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        SaveEnregistrement()
         Sauvegarde.SauvegardeAutomatique()
     End Sub
 
