@@ -129,7 +129,7 @@ Partial Public Class Accueil
     ''' The evaluation limits of copier_fiche for nbAjouts more records not yet saved: past them the
     ''' record is refused with the purchase offer (True).
     ''' </summary>
-    Private Function LimiteFichesAtteinte(ByVal nbAjouts As Integer) As Boolean
+    Friend Function LimiteFichesAtteinte(ByVal nbAjouts As Integer) As Boolean
         If ComboBoxCategorie.Tag = "0" Or STATUTLICENCE = 1 Then
             If Me.MonnaieTableAdapter.CountDeMonnaie().Value + nbAjouts > 40 Then
                 If MsgBox("Cette version d'évaluation est limitée en nombre de fiches." & vbNewLine &

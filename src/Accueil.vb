@@ -473,18 +473,7 @@ Partial Public Class Accueil
     Private Sub Accueil_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         If Not PROPOSER_OUVRIR_COLLECTION Then Exit Sub
         PROPOSER_OUVRIR_COLLECTION = False
-        Dim noms As New List(Of String)
-        For Each ligne As DataRow In MonnaieDBDataSet.Sequence.Rows
-            noms.Add(ligne("Collec").ToString)
-        Next
-        Dim nom As String = Trim(InputBox("Collection ouverte : " & NOM_COLLEC_COURANTE & vbCrLf & vbCrLf & "Collections existantes :" & vbCrLf & String.Join(vbCrLf, noms) & vbCrLf & vbCrLf & "Nom de la collection à ouvrir :", "Ouvrir une collection", NOM_COLLEC_COURANTE))
-        If nom <> NOM_COLLEC_COURANTE And noms.Contains(nom) Then
-            NOM_COLLEC_COURANTE = nom
-            SaveSetting("MlongP", "ListItem", "NCC", NOM_COLLEC_COURANTE)
-            TextBoxCollecCourante.Text = NOM_COLLEC_COURANTE
-            AfficherTout(False)
-            maj_total()
-        End If
+        OuvrirUneCollectionToolStripMenuItem_Click(sender, e)
     End Sub
 
     Private Sub Accueil_Resize(sender As Object, e As EventArgs) Handles Me.Resize

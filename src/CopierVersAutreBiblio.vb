@@ -30,10 +30,7 @@ Public Class CopierVersAutreBiblio
         Dim numero As Integer
         For Each fiche As DataRow In fiches
             ' Copies add records: the evaluation limit of copier_fiche applies to them.
-            If RadioButtonCopier.Checked And (Accueil.ComboBoxCategorie.Tag = "0" Or STATUTLICENCE = 1) AndAlso Accueil.MonnaieTableAdapter.CountDeMonnaie().Value > 40 Then
-                If MsgBox("Cette version d'évaluation est limitée en nombre de fiches." & vbNewLine & "Désirez vous acheter la version complète ?", MsgBoxStyle.YesNo, "Version d'évaluation") = MsgBoxResult.Yes Then CommanderPro.ShowDialog()
-                Exit For
-            End If
+            If RadioButtonCopier.Checked AndAlso Accueil.LimiteFichesAtteinte(0) Then Exit For
             numero = Accueil.SequenceTableAdapter.MaxSeq(cible).GetValueOrDefault + 1
             Accueil.SequenceTableAdapter.MettreAJourSequence(numero, cible)
             If RadioButtonCopier.Checked Then

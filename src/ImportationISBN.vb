@@ -23,7 +23,7 @@ Public Class ImportationISBN
             If CheckPrix.Checked Then .ValeurEstimeeTextBox.Text = TextPrix.Text
             If CheckLien.Checked Then .txtboxPoid.Text = TextURL.Text
             If CheckEAN.Checked Then .TextBoxEAN.Text = TextEAN.Text
-            If CheckImage.Checked Then .AversPictureBox.Image = PictureBoxLivre.Image
+            If CheckImage.Checked Then .EnregistrerImage(PictureBoxLivre.Image)
             .SaveEnregistrement()
         End With
     End Sub
