@@ -202,11 +202,13 @@ Partial Public Class Accueil
         If CheckBoxPrétéCaché.Checked Then
             If MsgBox("Prêté à " & MonnaieBindingSource.Current("Perso").ToString & " le " & TextBoxDatePret.Text & vbCrLf & "Le film a-t-il été rendu ?", MsgBoxStyle.YesNo, "Prêt") <> vbYes Then Exit Sub
             CheckBoxPrétéCaché.Checked = False
+            MonnaieBindingSource.Current("Prété") = 0
             TextBoxDateRetour.Text = Today.ToShortDateString
         Else
             Dim emprunteur As String = Trim(InputBox("Prêter le film à :", "Prêt"))
             If emprunteur = "" Then Exit Sub
             MonnaieBindingSource.Current("Perso") = emprunteur
+            MonnaieBindingSource.Current("Prété") = 1
             CheckBoxPrétéCaché.Checked = True
             TextBoxDatePret.Text = Today.ToShortDateString
             TextBoxDateRetour.Text = ""
@@ -228,6 +230,7 @@ Partial Public Class Accueil
         ' Loans stay editable in the loans-only read-only mode.
         If LECTURE_SEULE Then Exit Sub
         TextBoxDatePret.Text = DateTimePicker2.Text
+        TextBoxDatePret.DataBindings("Text").WriteValue()
     End Sub
 
     ' -------------------------------------

@@ -132,14 +132,17 @@ Public Class FichesTests
         Assert.Equal("Prété depuis 10 jours", Sur(Function() A.LabelJoursPret.Text))
         Assert.True(Sur(Function() A.LabelJoursPret.Visible))
         Sur(Sub() A.SaveEnregistrement())
-        Assert.Equal("Paul", Sur(Function()
-                                     Dim t As New Collec.MonnaieDBDataSet.MonnaieDataTable()
-                                     A.MonnaieTableAdapter.FillByCOLLECTYPE(t, DEMO)
-                                     Return t.Single(Function(f) f.Seq = 1).Perso
-                                 End Function))
+        Dim pret = Function() Sur(Function()
+                                      Dim t As New Collec.MonnaieDBDataSet.MonnaieDataTable()
+                                      A.MonnaieTableAdapter.FillByCOLLECTYPE(t, DEMO)
+                                      Dim f = t.Single(Function(l) l.Seq = 1)
+                                      Return f.Perso & " " & f("Prété").ToString
+                                  End Function)
+        Assert.Equal("Paul 1", pret())
         Lancer(Sub() A.Button4.PerformClick())
         Assert.Contains("Paul", Repondre(DialogResult.Yes))
         Assert.False(Sur(Function() A.CheckBoxPrétéCaché.Checked Or A.LabelJoursPret.Visible))
+        Assert.Equal("Paul 0", pret())
     End Sub
 
     <Fact>
