@@ -300,9 +300,15 @@ Partial Public Class Accueil
         End Using
     End Sub
 
+    ' Mono's clipboard gives no picture back and ends the program on a PNG of another program: xclip carries it.
     Private Sub CollerLimage_Click(sender As Object, e As EventArgs) Handles CollerLimageToolStripMenuItem.Click, Button_Paste.Click
-        Dim img As Image = Clipboard.GetImage()
-        If img IsNot Nothing Then EnregistrerImage(img)
+        Dim png As New IO.MemoryStream()
+        Dim lecture As Task = Process.Start(New ProcessStartInfo("xclip", "-selection clipboard -t image/png -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.BaseStream.CopyToAsync(png)
+        ' The window answers xclip while it reads, when the clipboard is the program's own.
+        Do Until lecture.Wait(50)
+            Application.DoEvents()
+        Loop
+        If png.Length > 0 Then EnregistrerImage(New Bitmap(Image.FromStream(png)))
     End Sub
 
     Private Sub SupprimerLimage_Click(sender As Object, e As EventArgs) Handles SupprimerLimageToolStripMenuItem.Click, Button_Sup_Image.Click
@@ -322,7 +328,10 @@ Partial Public Class Accueil
     End Sub
 
     Private Sub ToolStripMenuItem24_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem24.Click
-        If AversPictureBox.Image IsNot Nothing Then Clipboard.SetImage(AversPictureBox.Image)
+        If AversPictureBox.Image Is Nothing Then Exit Sub
+        Dim fichier As String = IO.Path.Combine(IO.Path.GetTempPath(), "Collec-image.png")
+        AversPictureBox.Image.Save(fichier, Imaging.ImageFormat.Png)
+        Process.Start(New ProcessStartInfo("xclip", "-selection clipboard -t image/png -i """ & fichier & """") With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
 End Class
