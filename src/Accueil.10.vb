@@ -334,4 +334,19 @@ Partial Public Class Accueil
         Process.Start(New ProcessStartInfo("xclip", "-selection clipboard -t image/png -i """ & fichier & """") With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
+    ' -------------------------------------
+    ' Grille
+    ' -------------------------------------
+
+    ' Mono draws a check box of the grid from a Boolean only: the 0/1 of Vu, Possession, À voir and Prêté is drawn here.
+    Private Sub MonnaieDataGridView_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles MonnaieDataGridView.CellPainting
+        If e.RowIndex < 0 OrElse Not TypeOf e.Value Is Integer Then Exit Sub
+        ' A box just clicked is drawn by the grid from its edited value.
+        Dim cellule As DataGridViewCheckBoxCell = TryCast(MonnaieDataGridView(e.ColumnIndex, e.RowIndex), DataGridViewCheckBoxCell)
+        If cellule Is Nothing OrElse cellule.EditingCellValueChanged Then Exit Sub
+        e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+        CheckBoxRenderer.DrawCheckBox(e.Graphics, New Point(e.CellBounds.X + (e.CellBounds.Width - 13) \ 2, e.CellBounds.Y + (e.CellBounds.Height - 13) \ 2), If(CInt(e.Value) = 0, VisualStyles.CheckBoxState.UncheckedNormal, VisualStyles.CheckBoxState.CheckedNormal))
+        e.Handled = True
+    End Sub
+
 End Class
