@@ -121,13 +121,16 @@ Partial Public Class Accueil
             ' keeps the designer order.
             COL(i) = GetSetting("SolriNix", "ListItem", "POS" & Str(i), Str(i))
         Next i
-        ' Positions are assigned in ascending order, since setting a DisplayIndex shifts the other
-        ' columns. Hidden columns are not placed.
-        For j = 1 To MonnaieDataGridView.ColumnCount - 1
+        ' Positions are taken from the last to the first, each column put in front (DisplayIndex 0):
+        ' .NET shifts the other columns, Mono re-sorts them and puts a tie in the order of the
+        ' columns' indexes, so after column 0. Column 0 is put back in front at the end, and the
+        ' shown columns follow in the order of their positions. Hidden columns are not placed.
+        For j = MonnaieDataGridView.ColumnCount - 1 To 1 Step -1
             For i = 1 To MonnaieDataGridView.ColumnCount - 1
-                If j = COL(i) And OfieldVisible(i) Then MonnaieDataGridView.Columns(i).DisplayIndex = COL(i)
+                If j = COL(i) And OfieldVisible(i) Then MonnaieDataGridView.Columns(i).DisplayIndex = 0
             Next i
         Next j
+        MonnaieDataGridView.Columns(0).DisplayIndex = 0
         Dim LAR As Integer
         For i = 0 To MonnaieDataGridView.ColumnCount - 1
             nomR = "LAR-" & MonnaieDataGridView.Columns(i).Name

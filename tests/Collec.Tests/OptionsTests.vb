@@ -93,6 +93,22 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub Initchamp_MontreLOrdreEnregistre()
+        Dim a = Fenetre()
+        Dim n = Sur(Function() a.MonnaieDataGridView.ColumnCount)
+        Dim ordre = Function(position As Func(Of Integer, Integer))
+                        For i = 1 To n - 1
+                            SaveSetting("SolriNix", "ListItem", "POS" & Str(i), CStr(position(i)))
+                        Next
+                        Sur(Sub() a.initchamp())
+                        Return Sur(Function() a.MonnaieDataGridView.Columns.Cast(Of DataGridViewColumn).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.Index).ToArray)
+                    End Function
+        ' The saved positions reversed: after column 0, the last column first.
+        Assert.Equal(Enumerable.Range(0, n).Select(Function(k) (n - k) Mod n), ordre(Function(i) n - i))
+        Assert.Equal(Enumerable.Range(0, n), ordre(Function(i) i))
+    End Sub
+
+    <Fact>
     Public Sub Options_LectureSeuleRefuseLesModifications()
         Dim a = Fenetre()
         Options(Sub(o) o.CheckBoxLectureSeulePrets.Checked = True)
