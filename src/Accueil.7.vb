@@ -662,6 +662,7 @@ Partial Public Class Accueil
 
     Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem12.Click
         SaveEnregistrement()
+        Options.TabControl1.SelectTab(0)
         Options.ShowDialog()
     End Sub
 

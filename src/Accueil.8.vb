@@ -861,6 +861,7 @@ Partial Public Class Accueil
     ' ChoixSite on the tab of the command: the sites, the EAN code or the title.
     Private Sub OuvrirChoixSite(ByVal onglet As TabPage)
         ChoixSite.TabControl1.SelectedTab = onglet
+        MontrerOngletChoisi(ChoixSite.TabControl1)
         ChoixSite.ShowDialog()
     End Sub
 

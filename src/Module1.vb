@@ -140,4 +140,12 @@ Public Module Module1
         Return Texte.Trim(" "c, ","c)
     End Function
 
+    ' Fenêtre rouverte sur un autre onglet : Mono y laisse visible la page de l'ouverture précédente,
+    ' seule celle de l'onglet choisi le reste
+    Public Sub MontrerOngletChoisi(ByVal Onglets As TabControl)
+        For Each page As TabPage In Onglets.TabPages
+            If page IsNot Onglets.SelectedTab Then page.Hide()
+        Next
+    End Sub
+
 End Module

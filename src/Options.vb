@@ -29,6 +29,7 @@ Public Class Options
     ''' </summary>
     Private Sub Options_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub
+        MontrerOngletChoisi(TabControl1)
         If CasesCouleur(0) Is Nothing Then CreerLignes()
         Dim n As Integer = CInt(Val(GetSetting("MlongP", "ListItem", "NTH", "5")))
         ComboBoxTheme.SelectedIndex = If(n >= 0 And n <= 9, n, 9)

@@ -42,6 +42,7 @@ Public Class Sauvegarde
 
     Private Sub Sauvegarde_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         If Not Visible Then Exit Sub
+        MontrerOngletChoisi(TabControl1)
         TextBoxDossier.Text = Dossier()
         CheckBoxAuto.Checked = (GetSetting("MlongP", "ListItem", "SVA", "0") = "1")
         NumericUpDownNombre.Value = CInt(GetSetting("MlongP", "ListItem", "NSV", "5"))
