@@ -910,6 +910,10 @@ Partial Public Class Accueil
 
     Private Sub Accueil_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         SaveEnregistrement()
+        ' The column widths, read again by initchamp at the next start.
+        For Each colonne As DataGridViewColumn In MonnaieDataGridView.Columns
+            SaveSetting("SolriNix", "ListItem", "LAR-" & colonne.Name, colonne.Width)
+        Next
         Sauvegarde.SauvegardeAutomatique()
     End Sub
 
