@@ -119,17 +119,32 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
-    Public Sub ListeDesGenres_AjoutVisibleDansLaListe()
+    Public Sub ListeDesGenres_AjouterRenommerSupprimer()
         Dim a = Fenetre()
-        Dim m = Ouvrir(Of Collec.Matière)(Sub() a.Button12.PerformClick())
-        Sur(Sub() m.MonnaieDBDataSet.Matière.Rows.Add(Nothing, "Giallo"))
-        Repondre(DialogResult.OK)
-        Dim present = Function() Sur(Function() a.MatièreComboBox.Items.Cast(Of Object).Any(Function(x) a.MatièreComboBox.GetItemText(x) = "Giallo"))
-        Assert.True(present())
-        m = Ouvrir(Of Collec.Matière)(Sub() a.Button12.PerformClick())
-        Sur(Sub() m.MonnaieDBDataSet.Matière.Select("Matière = 'Giallo'")(0).Delete())
-        Repondre(DialogResult.OK)
-        Assert.False(present())
+        Dim editer = Function(action As Action(Of Collec.Matière))
+                         Dim m = Ouvrir(Of Collec.Matière)(Sub() a.Button12.PerformClick())
+                         Sur(Sub() action(m))
+                         Repondre(DialogResult.OK)
+                         Return Sur(Function() a.MatièreComboBox.Items.Cast(Of Object).Select(Function(x) a.MatièreComboBox.GetItemText(x)).ToArray)
+                     End Function
+        ' The entry chosen in the list, the name typed, the button clicked.
+        Dim cliquer = Sub(m As Collec.Matière, choisi As String, nom As String, bouton As Button)
+                          m.ListBoxValeurs.SelectedIndex = m.ListBoxValeurs.FindStringExact(choisi)
+                          m.TextBoxValeur.Text = nom
+                          bouton.PerformClick()
+                      End Sub
+        Dim genres = editer(Sub(m)
+                                cliquer(m, "", "Giallo", m.ButtonAjouter)
+                                cliquer(m, "", " ", m.ButtonAjouter)
+                            End Sub)
+        Assert.Contains("Giallo", genres)
+        Assert.DoesNotContain("", genres)
+        genres = editer(Sub(m)
+                            cliquer(m, "Giallo", "", m.ButtonRenommer)
+                            cliquer(m, "Giallo", "Polar", m.ButtonRenommer)
+                        End Sub)
+        Assert.Equal({False, True, False}, {genres.Contains("Giallo"), genres.Contains("Polar"), genres.Contains("")})
+        Assert.DoesNotContain("Polar", editer(Sub(m) cliquer(m, "Polar", "", m.ButtonSupprimer)))
     End Sub
 
     <Fact>

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Matière
+Partial Class ListeEditeur
     Inherits System.Windows.Forms.Form
 
     'Form remplace la méthode Dispose pour nettoyer la liste des composants.
@@ -22,18 +22,14 @@ Partial Class Matière
     'Ne la modifiez pas à l'aide de l'éditeur de code.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.ButtonFermer = New System.Windows.Forms.Button()
+        Me.ListBoxValeurs = New System.Windows.Forms.ListBox()
+        Me.TextBoxValeur = New System.Windows.Forms.TextBox()
+        Me.ButtonAjouter = New System.Windows.Forms.Button()
+        Me.ButtonRenommer = New System.Windows.Forms.Button()
+        Me.ButtonSupprimer = New System.Windows.Forms.Button()
         Me.ButtonOK = New System.Windows.Forms.Button()
-        Me.ListeDataGridView = New System.Windows.Forms.DataGridView()
-        Me.ColonneValeur = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.ListeBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MonnaieDBDataSet = New Collec.MonnaieDBDataSet()
-        Me.MatièreTableAdapter = New Collec.MonnaieDBDataSetTableAdapters.MatièreTableAdapter()
-        CType(Me.ListeDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ListeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.MonnaieDBDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ButtonFermer = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label1
@@ -43,37 +39,48 @@ Partial Class Matière
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(200, 13)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Liste des genres : ajoutez, modifiez ou supprimez (touche Suppr) une ligne."
+        Me.Label1.Text = "Choisissez une ligne, tapez un nom, puis Ajouter, Renommer ou Supprimer."
         '
-        'ListeDataGridView
+        'ListBoxValeurs
         '
-        Me.ListeDataGridView.AutoGenerateColumns = False
-        Me.ListeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ColonneValeur})
-        Me.ListeDataGridView.DataSource = Me.ListeBindingSource
-        Me.ListeDataGridView.Location = New System.Drawing.Point(12, 40)
-        Me.ListeDataGridView.Name = "ListeDataGridView"
-        Me.ListeDataGridView.Size = New System.Drawing.Size(456, 260)
-        Me.ListeDataGridView.TabIndex = 1
+        Me.ListBoxValeurs.Location = New System.Drawing.Point(12, 40)
+        Me.ListBoxValeurs.Name = "ListBoxValeurs"
+        Me.ListBoxValeurs.Size = New System.Drawing.Size(456, 225)
+        Me.ListBoxValeurs.TabIndex = 1
         '
-        'ColonneValeur
+        'TextBoxValeur
         '
-        Me.ColonneValeur.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
-        Me.ColonneValeur.DataPropertyName = "Matière"
-        Me.ColonneValeur.HeaderText = "Genre"
-        Me.ColonneValeur.Name = "ColonneValeur"
+        Me.TextBoxValeur.Location = New System.Drawing.Point(12, 277)
+        Me.TextBoxValeur.Name = "TextBoxValeur"
+        Me.TextBoxValeur.Size = New System.Drawing.Size(213, 20)
+        Me.TextBoxValeur.TabIndex = 2
         '
-        'ListeBindingSource
+        'ButtonAjouter
         '
-        Me.ListeBindingSource.DataMember = "Matière"
-        Me.ListeBindingSource.DataSource = Me.MonnaieDBDataSet
+        Me.ButtonAjouter.Location = New System.Drawing.Point(231, 275)
+        Me.ButtonAjouter.Name = "ButtonAjouter"
+        Me.ButtonAjouter.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonAjouter.TabIndex = 3
+        Me.ButtonAjouter.Text = "Ajouter"
+        Me.ButtonAjouter.UseVisualStyleBackColor = True
         '
-        'MonnaieDBDataSet
+        'ButtonRenommer
         '
-        Me.MonnaieDBDataSet.DataSetName = "MonnaieDBDataSet"
+        Me.ButtonRenommer.Location = New System.Drawing.Point(312, 275)
+        Me.ButtonRenommer.Name = "ButtonRenommer"
+        Me.ButtonRenommer.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonRenommer.TabIndex = 4
+        Me.ButtonRenommer.Text = "Renommer"
+        Me.ButtonRenommer.UseVisualStyleBackColor = True
         '
-        'MatièreTableAdapter
+        'ButtonSupprimer
         '
-        Me.MatièreTableAdapter.ClearBeforeFill = True
+        Me.ButtonSupprimer.Location = New System.Drawing.Point(393, 275)
+        Me.ButtonSupprimer.Name = "ButtonSupprimer"
+        Me.ButtonSupprimer.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonSupprimer.TabIndex = 5
+        Me.ButtonSupprimer.Text = "Supprimer"
+        Me.ButtonSupprimer.UseVisualStyleBackColor = True
         '
         'ButtonOK
         '
@@ -81,7 +88,7 @@ Partial Class Matière
         Me.ButtonOK.Location = New System.Drawing.Point(312, 310)
         Me.ButtonOK.Name = "ButtonOK"
         Me.ButtonOK.Size = New System.Drawing.Size(75, 23)
-        Me.ButtonOK.TabIndex = 2
+        Me.ButtonOK.TabIndex = 6
         Me.ButtonOK.Text = "Enregistrer"
         Me.ButtonOK.UseVisualStyleBackColor = True
         '
@@ -91,40 +98,40 @@ Partial Class Matière
         Me.ButtonFermer.Location = New System.Drawing.Point(393, 310)
         Me.ButtonFermer.Name = "ButtonFermer"
         Me.ButtonFermer.Size = New System.Drawing.Size(75, 23)
-        Me.ButtonFermer.TabIndex = 3
+        Me.ButtonFermer.TabIndex = 7
         Me.ButtonFermer.Text = "Annuler"
         Me.ButtonFermer.UseVisualStyleBackColor = True
         '
-        'Matière
+        'ListeEditeur
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.ButtonFermer
         Me.ClientSize = New System.Drawing.Size(480, 345)
-        Me.Controls.Add(Me.ListeDataGridView)
+        Me.Controls.Add(Me.ListBoxValeurs)
+        Me.Controls.Add(Me.TextBoxValeur)
+        Me.Controls.Add(Me.ButtonAjouter)
+        Me.Controls.Add(Me.ButtonRenommer)
+        Me.Controls.Add(Me.ButtonSupprimer)
         Me.Controls.Add(Me.ButtonOK)
         Me.Controls.Add(Me.ButtonFermer)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "Matière"
+        Me.Name = "ListeEditeur"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "Liste des genres"
-        CType(Me.ListeDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ListeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MonnaieDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ButtonFermer As System.Windows.Forms.Button
+    Friend WithEvents ListBoxValeurs As System.Windows.Forms.ListBox
+    Friend WithEvents TextBoxValeur As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonAjouter As System.Windows.Forms.Button
+    Friend WithEvents ButtonRenommer As System.Windows.Forms.Button
+    Friend WithEvents ButtonSupprimer As System.Windows.Forms.Button
     Friend WithEvents ButtonOK As System.Windows.Forms.Button
-    Friend WithEvents ListeDataGridView As System.Windows.Forms.DataGridView
-    Friend WithEvents ColonneValeur As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents ListeBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents MonnaieDBDataSet As Collec.MonnaieDBDataSet
-    Friend WithEvents MatièreTableAdapter As Collec.MonnaieDBDataSetTableAdapters.MatièreTableAdapter
+    Friend WithEvents ButtonFermer As System.Windows.Forms.Button
 End Class
