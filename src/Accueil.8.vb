@@ -861,6 +861,7 @@ Partial Public Class Accueil
     ' ChoixSite on the tab of the command: the sites, the EAN code or the title.
     Private Sub OuvrirChoixSite(ByVal onglet As TabPage)
         ChoixSite.TabControl1.SelectedTab = onglet
+        MontrerOngletChoisi(ChoixSite.TabControl1)
         ChoixSite.ShowDialog()
     End Sub
 
@@ -909,6 +910,10 @@ Partial Public Class Accueil
 
     Private Sub Accueil_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         SaveEnregistrement()
+        ' The column widths, read again by initchamp at the next start.
+        For Each colonne As DataGridViewColumn In MonnaieDataGridView.Columns
+            SaveSetting("SolriNix", "ListItem", "LAR-" & colonne.Name, colonne.Width)
+        Next
         Sauvegarde.SauvegardeAutomatique()
     End Sub
 
