@@ -99,11 +99,11 @@ Partial Public Class Accueil
             Dim c2 As Integer
             c = 0
             For i = 0 To MonnaieDataGridView.Columns.Count - 1
-                ' The position i selects both the export flag and the grid column; with
+                ' The position i selects the grid column and its number the export flag; with
                 ' ORDRE_EXCEL = {4, 0, ...}, position 0 writes grid column 4 if
-                ' COLONNES_A_EXPORTER(0) is set. Both arrays need at least Columns.Count entries.
+                ' COLONNES_A_EXPORTER(4) is set. Both arrays need at least Columns.Count entries.
                 c2 = ORDRE_EXCEL(i)
-                If COLONNES_A_EXPORTER(i) Then
+                If COLONNES_A_EXPORTER(c2) Then
 
                     wSheet.Cells(decalY2, c + 1 + decal).Value = MonnaieDataGridView.Columns(c2).HeaderText
                     Try
@@ -145,7 +145,7 @@ Partial Public Class Accueil
 
                     For i2 As Integer = 0 To MonnaieDataGridView.Columns.Count - 1
                         c3 = ORDRE_EXCEL(i2)
-                        If COLONNES_A_EXPORTER(i2) Then
+                        If COLONNES_A_EXPORTER(c3) Then
                             Try
                                 data = MonnaieDataGridView(c3, i).Value.ToString
                             Catch ex As Exception
@@ -275,7 +275,7 @@ Partial Public Class Accueil
     End Sub
 
     Private Sub ExporterVersExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExporterVersExcelToolStripMenuItem.Click
-        ' Position i of the export takes the grid column displayed at i; COLONNES_A_EXPORTER comes from initchamp.
+        ' Position i of the export takes the grid column displayed at i; COLONNES_A_EXPORTER, from initchamp, is indexed by column number.
         ORDRE_EXCEL = Enumerable.Range(0, MonnaieDataGridView.ColumnCount).Select(Function(i) OrdreChamp(i)).ToArray()
         export_excel(False, 100, 0)
     End Sub

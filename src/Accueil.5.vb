@@ -106,13 +106,13 @@ Partial Public Class Accueil
             Dim s As String
 
             For j = 0 To MonnaieDataGridView.Columns.Count - 1
-                ' ORDRE_EXCEL maps output position j to a source grid column, but
-                ' COLONNES_A_EXPORTER is indexed by the position j, not by the source column. Both
-                ' arrays need at least Columns.Count entries.
+                ' ORDRE_EXCEL maps output position j to a source grid column, and
+                ' COLONNES_A_EXPORTER is indexed by that source column. Both arrays need at least
+                ' Columns.Count entries.
                 oColIdxDest = ORDRE_EXCEL(j)
                 '     Output the header
 
-                If COLONNES_A_EXPORTER(j) = True Then
+                If COLONNES_A_EXPORTER(oColIdxDest) = True Then
 
                     oSheet.getCellByPosition(iCountSheetRow, oRowIndex).SetString(MonnaieDataGridView.Columns(oColIdxDest).HeaderText)
 
@@ -138,7 +138,7 @@ Partial Public Class Accueil
                     For j = 0 To MonnaieDataGridView.Columns.Count - 1
                         oColIdxDest = ORDRE_EXCEL(j)
 
-                        If COLONNES_A_EXPORTER(j) = True Then
+                        If COLONNES_A_EXPORTER(oColIdxDest) = True Then
 
 
                             s = MonnaieDataGridView(oColIdxDest, i).Value.ToString()

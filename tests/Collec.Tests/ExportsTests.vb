@@ -9,14 +9,25 @@ Imports <xmlns:text="urn:oasis:names:tc:opendocument:xmlns:text:1.0">
 
 Public Class ExportsTests
     ' The exports' text tables (Excel and Calc stand-ins): title row, headers of the visible columns in the
-    ' grid's order, one row per record with Oui/Non flags.
+    ' grid's order, one row per record with Oui/Non flags. Réalisateur (column 3) is hidden (HFR 3) and
+    ' displayed last: the columns after it change places, not their export flags.
     Private Function Exporter(bouton As ToolStripItem, prefixe As String) As String()
         Dim dossier = Path.Combine(Programme.Dossier, prefixe)
         SaveSetting("MlongP", "ListItem", "DOSSIER_EXCEL", dossier)
-        Sur(Sub() bouton.PerformClick())
-        Dim lignes = File.ReadAllLines(Directory.GetFiles(dossier, prefixe & "*").Single())
+        SaveSetting("SolriNix", "ListItem", "HFR 3", "False")
         Dim accueil = Fenetre()
-        Dim entetes = Sur(Function() accueil.MonnaieDataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToArray())
+        Dim entetes = Sur(Function()
+                              accueil.initchamp()
+                              accueil.Realisateur.DisplayIndex = accueil.MonnaieDataGridView.ColumnCount - 1
+                              bouton.PerformClick()
+                              Return accueil.MonnaieDataGridView.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToArray()
+                          End Function)
+        SaveSetting("SolriNix", "ListItem", "HFR 3", "True")
+        Sur(Sub()
+                accueil.Realisateur.DisplayIndex = 3
+                accueil.initchamp()
+            End Sub)
+        Dim lignes = File.ReadAllLines(Directory.GetFiles(dossier, prefixe & "*").Single())
         Assert.Equal(DEMO, lignes(0).TrimEnd(ControlChars.Tab))
         Assert.Equal(String.Join(vbTab, entetes), lignes(1))
         Assert.Equal(4, lignes.Length)
