@@ -617,6 +617,8 @@ Partial Public Class Accueil
                         Else
                             MonnaieTableAdapter.InsertDepuisExcel_2SansDate(NumVal, NOM_COLLEC_COURANTE, Titre, Editeur, Auteur, Distrib, Support, Autre, Publication, Particularite, Minim, Couleur, Graveur, CInt(numausval), CInt(EstPreteval), Valeur, Conservation, xFicheMedia, Duree, CategorieDeBase, EstPrete, CInt(Exist429val), CoteEan, CInt(numEstPreteval), NotesPerso, Chemin)
                         End If
+                        ' The Sequence follows the numbers given, so the next new record comes after the imported ones.
+                        SequenceTableAdapter.MettreAJourSequence(NumVal, NOM_COLLEC_COURANTE)
                     Catch
                         nbErreurs = nbErreurs + 1
                     End Try

@@ -71,7 +71,7 @@ Public Class ExportsTests
             End Sub)
     End Sub
 
-    ' Removes the records after the two films and the list values the import added.
+    ' Removes the records after the two films, and their numbers from the Sequence.
     Private Function Titres() As String()
         Dim accueil = Fenetre()
         Return Sur(Function()
@@ -79,6 +79,7 @@ Public Class ExportsTests
                        Dim importes = films.Where(Function(f) f.Seq > 2).Select(Function(f) f.Particularite).ToArray()
                        films.Where(Function(f) f.Seq > 2).ToList().ForEach(Sub(f) f.Delete())
                        accueil.MonnaieTableAdapter.Update(films)
+                       accueil.SequenceTableAdapter.MettreAJourSequence(2, DEMO)
                        accueil.AfficherTout()
                        Return importes
                    End Function)
@@ -104,6 +105,7 @@ Public Class ExportsTests
     Public Sub Import_EnTeteLigne1_FinAuxLignesVides()
         Importer(Tableur("Ma liste", "Titre;Réalisateur", "Alien;Scott", "Ran;Kurosawa", "", "", "", "", "Oublié;X"))
         Assert.Contains("2 ligne(s) importée(s)", Repondre(DialogResult.OK))
+        Assert.Equal(4, Sur(Function() Fenetre().SequenceTableAdapter.MaxSeq(DEMO).Value))
         Assert.Equal({"Alien", "Ran"}, Titres())
     End Sub
 
