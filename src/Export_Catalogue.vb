@@ -24,7 +24,12 @@ Public Class Export_Catalogue
                 html.Append("<td>" & WebUtility.HtmlEncode(texte) & "</td>")
             Next
         Next
-        File.WriteAllText(TextBoxFichier.Text, html.Append("</tr></table></body></html>").ToString())
+        Try
+            File.WriteAllText(TextBoxFichier.Text, html.Append("</tr></table></body></html>").ToString())
+        Catch ex As Exception
+            MsgBox("Catalogue impossible : " & ex.Message, MsgBoxStyle.Exclamation, "Générer le catalogue")
+            Exit Sub
+        End Try
         Accueil.LancerPageWeb3(TextBoxFichier.Text)
         Close()
     End Sub
