@@ -63,6 +63,8 @@ Public Class Sauvegarde
     End Sub
 
     Private Sub NumericUpDownNombre_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDownNombre.ValueChanged
+        ' InitializeComponent's Value = 5 comes before the form is shown: only the user's choice is saved.
+        If Not Visible Then Exit Sub
         SaveSetting("MlongP", "ListItem", "NSV", NumericUpDownNombre.Value.ToString)
     End Sub
 
