@@ -28,6 +28,11 @@ Public Class FiltreSimples
 
     Private Sub FiltreSimples_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-        Accueil.AppliquerFiltre(colonnes(ComboBoxChamp.SelectedIndex).Name, ComboBoxValeur.Text)
+        ' As in Filtres, an empty value shows every record.
+        If Trim(ComboBoxValeur.Text) = "" Then
+            Accueil.AfficherTout()
+        Else
+            Accueil.AppliquerFiltre(colonnes(ComboBoxChamp.SelectedIndex).Name, ComboBoxValeur.Text)
+        End If
     End Sub
 End Class
