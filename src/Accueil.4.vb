@@ -455,6 +455,9 @@ Partial Public Class Accueil
     Private Sub SupprimerFiche()
         Dim but As String, sn As Integer, sl As Integer, i As Integer, j As Integer
         If MonnaieDataGridView.Rows.Count = 0 Then Exit Sub
+        ' A cell being edited is ended first: on Mono its value would go into the record taking the
+        ' deleted one's place.
+        MonnaieDataGridView.EndEdit()
         ' Stays raised while rows are removed and saved, and is cleared at the end.
         FLAG_SUP_ADD = True
         ' A row whose cells are selected is marked as a selected row, so a cell-only selection
@@ -527,6 +530,9 @@ Partial Public Class Accueil
             End If
         End If
         FLAG_SUP_ADD = False
+        ' On Mono the grid moves to the next row before removing one, and the record shown to the
+        ' row after it: the record shown follows the grid.
+        If MonnaieDataGridView.CurrentRow IsNot Nothing Then MonnaieBindingSource.Position = MonnaieDataGridView.CurrentRow.Index
         MonnaieDataGridView.ClearSelection()
 
     End Sub
