@@ -510,6 +510,8 @@ Partial Public Class Accueil
                 Next
             End If
             Me.MonnaieBindingSource.EndEdit()
+            ' On Mono the grid adds a committed new record a second time, as an empty line.
+            If MonnaieDataGridView.RowCount > MonnaieBindingSource.Count Then MonnaieBindingSource.ResetBindings(False)
             ' A record left as it was is not written again.
             Dim ligne As DataRow = If(MonnaieBindingSource.Current Is Nothing, Nothing, CType(MonnaieBindingSource.Current, DataRowView).Row)
             If ligne IsNot Nothing AndAlso ligne.RowState = DataRowState.Modified AndAlso ligne.Table.Columns.Cast(Of DataColumn).All(Function(c) Equals(ligne(c, DataRowVersion.Original), ligne(c))) Then ligne.AcceptChanges()
