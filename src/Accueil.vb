@@ -492,19 +492,29 @@ Partial Public Class Accueil
     ''' Monnaie table to the database.
     ''' </summary>
     Public Sub SaveEnregistrement()
+        Dim refus As Exception = Nothing
         Try
             Me.Validate()
+            ' Mono does not implement Validate: the grid's cell being edited is ended here.
+            MonnaieDataGridView.EndEdit()
             ' On Mono, values set from code on the bound fields reach the record only when written.
             If MonnaieBindingSource.Current IsNot Nothing Then
                 For Each controle As Control In Me.Controls
                     For Each b As Binding In controle.DataBindings
                         ' The picture is written by the commands that change it (EnregistrerImage).
                         If b.DataSourceUpdateMode = DataSourceUpdateMode.Never Or b.PropertyName = "Image" Then Continue For
-                        ' An empty date stays empty (Mono would write 01/01/0001).
-                        If b.FormatString = "d" And controle.Text = "" Then
+                        ' An empty date or number stays empty (Mono would write 01/01/0001, or refuse it).
+                        If b.PropertyName = "Text" And controle.Text = "" And MonnaieDBDataSet.Monnaie.Columns(b.BindingMemberInfo.BindingField).DataType IsNot GetType(String) Then
                             CType(MonnaieBindingSource.Current, DataRowView)(b.BindingMemberInfo.BindingField) = DBNull.Value
                         Else
-                            b.WriteValue()
+                            ' A value that cannot be read leaves the field as stored, as a binding does;
+                            ' the rest is saved and the refusal shown after.
+                            Try
+                                b.WriteValue()
+                            Catch ex As Exception
+                                b.ReadValue()
+                                refus = ex
+                            End Try
                         End If
                     Next
                 Next
@@ -520,6 +530,7 @@ Partial Public Class Accueil
             Catch ex As Exception
                 Me.MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
             End Try
+            If refus IsNot Nothing Then Throw refus
         Catch ex As Exception
             MsgBox("La fiche n'a pas pu être enregistrée :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Enregistrement")
             EnvoyerPHP2("Erreur_SaveEnregistrement", ex.Message)

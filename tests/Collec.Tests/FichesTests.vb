@@ -92,6 +92,21 @@ Public Class FichesTests
     End Sub
 
     <Fact>
+    Public Sub Enregistrer_NombreIllisibleGarde_VideNul_EditionDeLaGrilleFinie()
+        Nouvelle("Alien")
+        Sur(Sub() A.QuantitéTextBox.Text = "abc")
+        Sur(Function() A.MonnaieDataGridView.BeginEdit(True))
+        Lancer(Sub() A.SaveEnregistrement())
+        Assert.Contains("enregistrée", Repondre(DialogResult.OK))
+        Dim apres = Sur(Function() A.QuantitéTextBox.Text) & " / " & Base()
+        Sur(Sub() A.QuantitéTextBox.Text = "")
+        Sur(Sub() A.ToolStripSplitButton1.PerformButtonClick())
+        Assert.Equal("1 / 1 Brazil,2 Metropolis,3 Alien", apres)
+        Assert.Equal(3, Sur(Function() A.MonnaieDataGridView.RowCount))
+        Assert.True(Sur(Function() A.MonnaieDBDataSet.Monnaie.Single(Function(f) f.Seq = 3).IsQtiteNull()))
+    End Sub
+
+    <Fact>
     Public Sub Dupliquer_EtCopierDansLaCollection()
         Choisir(0)
         Lancer(Sub() A.DupliquerTSMenu.PerformClick())
