@@ -627,6 +627,7 @@ Partial Public Class Accueil
             CHAMPS_FILTRE_RECAP = "Afficher tout"
             VALEUR_FILTRE_RECAP = ""
             If naviguer Then NaviguerVersFiche(Oninc)
+            maj_total()
         Catch    ex As Exception
         End Try
     End Sub
