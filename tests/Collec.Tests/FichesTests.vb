@@ -75,17 +75,35 @@ Public Class FichesTests
         Nouvelle("Alien")
         Nouvelle("Dune")
         Nouvelle("Solaris")
-        Choisir(4)
+        ' After Afficher tout, Alien clicked again: its cell is being edited.
+        Sur(Sub() A.ToolStripSplitButton1.PerformButtonClick())
+        Choisir(2)
+        Sur(Function() A.MonnaieDataGridView.BeginEdit(True))
         Lancer(Sub() A.SupprimerTSMenu.PerformClick())
         Repondre(DialogResult.Yes)
-        Assert.Equal("1 Brazil,2 Metropolis,3 Alien,4 Dune", Base())
-        Assert.Equal(4, Sequence())
+        Assert.Equal("1 Brazil,2 Metropolis,4 Dune,5 Solaris", Base())
+        Assert.Equal("4 4", Sur(Function() A.MonnaieDataGridView.CurrentRow.Cells("Num").Value & " " & A.IDTextBox.Text))
         Choisir(2, 3)
         Lancer(Sub() A.BindingNavigatorDeleteItem.PerformClick())
         Assert.Contains("2 fiches", Repondre(DialogResult.Yes))
         Assert.Equal("1 Brazil,2 Metropolis", Base())
         Assert.Equal("1 Brazil,2 Metropolis", Grille())
         Assert.Equal(2, Sequence())
+    End Sub
+
+    <Fact>
+    Public Sub Enregistrer_NombreIllisibleGarde_VideNul_EditionDeLaGrilleFinie()
+        Nouvelle("Alien")
+        Sur(Sub() A.QuantitéTextBox.Text = "abc")
+        Sur(Function() A.MonnaieDataGridView.BeginEdit(True))
+        Lancer(Sub() A.SaveEnregistrement())
+        Assert.Contains("enregistrée", Repondre(DialogResult.OK))
+        Dim apres = Sur(Function() A.QuantitéTextBox.Text) & " / " & Base()
+        Sur(Sub() A.QuantitéTextBox.Text = "")
+        Sur(Sub() A.ToolStripSplitButton1.PerformButtonClick())
+        Assert.Equal("1 / 1 Brazil,2 Metropolis,3 Alien", apres)
+        Assert.Equal(3, Sur(Function() A.MonnaieDataGridView.RowCount))
+        Assert.True(Sur(Function() A.MonnaieDBDataSet.Monnaie.Single(Function(f) f.Seq = 3).IsQtiteNull()))
     End Sub
 
     <Fact>
