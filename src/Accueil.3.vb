@@ -288,7 +288,7 @@ Partial Public Class Accueil
         MsgBox(MonnaieDataGridView.Columns(3).DisplayIndex)
     End Sub
 
-    Private Sub DateTimePicker1_Enter(sender As Object, e As EventArgs)
+    Private Sub DateTimePicker1_Enter(sender As Object, e As EventArgs) Handles DateTimePicker1.Enter
         If IsDate(TxtBoxDateAcq.Text) Then
 
             DateTimePicker1.Value = CDate(TxtBoxDateAcq.Text)
@@ -301,10 +301,11 @@ Partial Public Class Accueil
     Private Sub DateTimePicker1_RegionChanged(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub DateTimePicker1_ValueChanged_1(sender As Object, e As EventArgs)
+    Private Sub DateTimePicker1_ValueChanged_1(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged
         ' In either read-only mode the picker never writes back to the text box.
         If LECTURE_SEULE Or LECTURE_SEULE_PRETS Then Exit Sub
         Me.TxtBoxDateAcq.Text = DateTimePicker1.Text
+        TxtBoxDateAcq.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub TxtBoxDateAcq_TextChanged(sender As Object, e As EventArgs)
