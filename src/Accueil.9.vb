@@ -867,4 +867,19 @@ Partial Public Class Accueil
         CopierVersAutreBiblio.ShowDialog()
     End Sub
 
+    ' Mono's grid selects the cell under a right click: the selection the context menu acts on is kept, as on .NET.
+    Private SelectionAvantMenu As DataGridViewCell()
+
+    Private Sub MonnaieDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles MonnaieDataGridView.MouseDown
+        If e.Button = MouseButtons.Right Then SelectionAvantMenu = MonnaieDataGridView.SelectedCells.Cast(Of DataGridViewCell).ToArray()
+    End Sub
+
+    Private Sub ContextMenuStrip2_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip2.Opening
+        If SelectionAvantMenu Is Nothing Then Exit Sub
+        For Each cellule As DataGridViewCell In SelectionAvantMenu
+            cellule.Selected = True
+        Next
+        SelectionAvantMenu = Nothing
+    End Sub
+
 End Class
