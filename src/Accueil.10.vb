@@ -338,6 +338,20 @@ Partial Public Class Accueil
     ' Grille
     ' -------------------------------------
 
+    ' Mono's check box reads the 0/1 of the record as unticked: the click writes the reverse of the record's value.
+    Private Sub MonnaieDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles MonnaieDataGridView.CellContentClick
+        Dim cellule As DataGridViewCheckBoxCell = TryCast(MonnaieDataGridView(e.ColumnIndex, e.RowIndex), DataGridViewCheckBoxCell)
+        If cellule Is Nothing OrElse Not TypeOf cellule.Value Is Integer Then Exit Sub
+        cellule.EditingCellFormattedValue = (CInt(cellule.Value) = 0)
+        cellule.Value = If(CInt(cellule.Value) = 0, 1, 0)
+        ' The detail panel shows it, so that saving does not write the old value back.
+        For Each controle As Control In Me.Controls
+            For Each b As Binding In controle.DataBindings
+                If b.BindingMemberInfo.BindingField = cellule.OwningColumn.DataPropertyName Then b.ReadValue()
+            Next
+        Next
+    End Sub
+
     ' Mono draws a check box of the grid from a Boolean only: the 0/1 of Vu, Possession, À voir and Prêté is drawn here.
     Private Sub MonnaieDataGridView_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs) Handles MonnaieDataGridView.CellPainting
         If e.RowIndex < 0 OrElse Not TypeOf e.Value Is Integer Then Exit Sub

@@ -164,6 +164,24 @@ Public Class FichesTests
     End Sub
 
     <Fact>
+    Public Sub CaseVuDeLaGrille_CocheeSeDecoche()
+        Nouvelle("Alien")
+        Sur(Sub() A.CheckBoxPercee.Checked = True)
+        Sur(Sub() A.ToolStripSplitButton1.PerformButtonClick())
+        ' A click on the box, as the grid hands it on: the cell first, then the program's handler.
+        Sur(Sub()
+                A.MonnaieDataGridView.CurrentCell = A.MonnaieDataGridView.Rows(2).Cells("Lu")
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(A.MonnaieDataGridView, {New DataGridViewCellEventArgs(A.MonnaieDataGridView.CurrentCell.ColumnIndex, 2)})
+            End Sub)
+        Sur(Sub() A.ToolStripSplitButton1.PerformButtonClick())
+        Assert.Equal("0", Sur(Function()
+                                  Dim t As New Collec.MonnaieDBDataSet.MonnaieDataTable()
+                                  A.MonnaieTableAdapter.FillByCOLLECTYPE(t, DEMO)
+                                  Return t.Single(Function(f) f.Seq = 3)("Percee").ToString
+                              End Function))
+    End Sub
+
+    <Fact>
     Public Sub Image_AfficheePuisEffacee()
         Dim fichier = IO.Path.Combine(Dossier, "affiche.png")
         Call New Bitmap(8, 6).Save(fichier, Imaging.ImageFormat.Png)
