@@ -105,7 +105,11 @@ Partial Public Class Accueil
 
         Catch ex As Exception
             ' si TexteRecherche ne renferme aucun caractère ayant une valeur numérique --> Erreur !
-            Me.MonnaieTableAdapter.FillByParticularite(Me.MonnaieDBDataSet.Monnaie, TexteRecherche, TexteRecherche, NOM_COLLEC_COURANTE)
+            Try
+                Me.MonnaieTableAdapter.FillByParticularite(Me.MonnaieDBDataSet.Monnaie, TexteRecherche, TexteRecherche, NOM_COLLEC_COURANTE)
+            Catch ex2 As Exception
+                MsgBox("La recherche n'a pas pu être faite :" & vbCrLf & ex2.Message, MsgBoxStyle.Exclamation, "Recherche")
+            End Try
         End Try
 
         Me.MonnaieTableAdapter.Dispose()

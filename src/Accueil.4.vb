@@ -377,8 +377,7 @@ Partial Public Class Accueil
             Me.CheckBoxPrétéCaché.Checked = False
         End If
         ' Validate commits the focused control, EndEdit commits the row, then Update writes it to
-        ' the database. An error here is not reported, and the confirmation below is shown either
-        ' way.
+        ' the database. An error here is reported, and the confirmation below is not shown.
         Try
             ' Writes the values set above into the new record (Mono) and saves it.
             EnregistrerImage(ch(0))
@@ -387,7 +386,9 @@ Partial Public Class Accueil
             Me.MonnaieTableAdapter.Update(MonnaieDBDataSet.Monnaie)
             maj_total()
 
-        Catch
+        Catch ex As Exception
+            MsgBox("La fiche n'a pas pu être copiée :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Copie")
+            Exit Sub
         End Try
 
 
@@ -503,6 +504,7 @@ Partial Public Class Accueil
                         Call Me.SequenceTableAdapter.MettreAJourSequence(sn, NOM_COLLEC_COURANTE)
                     End Try
                 Catch ex As Exception
+                    MsgBox("La suppression n'a pas pu être enregistrée :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Suppression")
                 End Try
             End If
         Else
@@ -529,6 +531,7 @@ Partial Public Class Accueil
                         Call Me.SequenceTableAdapter.MettreAJourSequence(sn, NOM_COLLEC_COURANTE)
                     End Try
                 Catch ex As Exception
+                    MsgBox("La suppression n'a pas pu être enregistrée :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Suppression")
                 End Try
             End If
         End If
@@ -632,6 +635,7 @@ Partial Public Class Accueil
             If naviguer Then NaviguerVersFiche(Oninc)
             maj_total()
         Catch    ex As Exception
+            MsgBox("Les fiches n'ont pas pu être relues :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Afficher tout")
         End Try
     End Sub
 

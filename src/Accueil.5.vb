@@ -43,7 +43,7 @@ Partial Public Class Accueil
         End Try
 
 
-        ' Any exception from here on ends the export with no message and leaves the partly filled
+        ' Any exception from here on ends the export with its message and leaves the partly filled
         ' sheet open.
         Try
 
@@ -57,8 +57,9 @@ Partial Public Class Accueil
             oSheet.getCellByPosition(0, 0).SetString(NOM_COLLEC_COURANTE)
             ' 150 is the bold weight in UNO font weights.
             oSheet.getCellByPosition(0, 0).CharWeight = 150
-            ' RGB treats any component above 255 as 255.
-            oSheet.getcellbyposition(0, 0).setPropertyValue("CharColor", RGB(300, 50, 35))
+            ' RGB treats any component above 255 as 255. Calc reads a colour as &HRRGGBB, the
+            ' reverse of RGB's, so blue is given first and red last.
+            oSheet.getcellbyposition(0, 0).setPropertyValue("CharColor", RGB(35, 50, 300))
 
             'Init du tableau
             oRowIndex = oRowIndex + 1
@@ -69,12 +70,12 @@ Partial Public Class Accueil
             Dim vBorder As Object
             vBoarderLine = serviceManager.Bridge_GetStruct("com.sun.star.table.BorderLine")
 
-            vBoarderLine.Color = RGB(0, 0, 255)
+            vBoarderLine.Color = RGB(255, 0, 0)
             vBoarderLine.InnerLineWidth = 0
             vBoarderLine.OuterLineWidth = 26
             vBoarderLine.LineDistance = 24
             vBorderLine_Inner = serviceManager.Bridge_GetStruct("com.sun.star.table.BorderLine")
-            vBoarderLine.Color = RGB(0, 0, 255)
+            vBoarderLine.Color = RGB(255, 0, 0)
             vBoarderLine.InnerLineWidth = 0
             vBoarderLine.OuterLineWidth = 0
             vBoarderLine.LineDistance = 0
@@ -117,7 +118,7 @@ Partial Public Class Accueil
                     oSheet.getCellByPosition(iCountSheetRow, oRowIndex).SetString(MonnaieDataGridView.Columns(oColIdxDest).HeaderText)
 
                     '     Apply special format to the header row
-                    oSheet.getcellbyposition(iCountSheetRow, oRowIndex).SetPropertyValue("CellBackColor", RGB(66, 239, 249))
+                    oSheet.getcellbyposition(iCountSheetRow, oRowIndex).SetPropertyValue("CellBackColor", RGB(249, 239, 66))
                     oSheet.getCellByPosition(iCountSheetRow, oRowIndex).CharWeight = 150
                     oSheet.getCellByPosition(iCountSheetRow, oRowIndex).tableBorder = vBorder
 
@@ -192,7 +193,7 @@ Partial Public Class Accueil
 
 
         Catch ex As Exception
-
+            MsgBox("L'export n'a pas pu être terminé :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Export Calc")
         End Try
 
 

@@ -101,6 +101,7 @@ Partial Public Class Accueil
             End Try
             If checklicence = False Then
                 MsgBox("Cette fonction nécessite OpenOffice Calc sur votre PC." & vbCrLf & "Vérifiez que l'application est correctement installée.")
+                ObjConnection.Close()
                 Exit Sub
             End If
 
@@ -124,6 +125,8 @@ Partial Public Class Accueil
                 oSheet = oDocument.Sheets.getByIndex(0)
             Catch
                 MsgBox("format de fichier non valide", MsgBoxStyle.OkOnly)
+                If oDocument IsNot Nothing Then oDocument.close(True)
+                ObjConnection.Close()
                 Exit Sub
             End Try
 
@@ -133,13 +136,13 @@ Partial Public Class Accueil
             ligne1 = 0
             NumeroCollection = 0
 
-            ' Over columns 1 to 5, with column 0 left out, this counts the filled cells in row 0
+            ' Over columns 0 to 4, this counts the filled cells in row 0
             ' (ligne1) and in row 1 (NumeroCollection). The header test below uses these counts to
             ' pass over a lone title cell sitting above the real header.
             While nbrelignes < 5
                 nbrelignes = nbrelignes + 1
-                If Trim(oSheet.getcellbyposition(nbrelignes, 0).String) <> "" Then ligne1 = ligne1 + 1
-                If Trim(oSheet.getcellbyposition(nbrelignes, 1).String) <> "" Then NumeroCollection = NumeroCollection + 1
+                If Trim(oSheet.getcellbyposition(nbrelignes - 1, 0).String) <> "" Then ligne1 = ligne1 + 1
+                If Trim(oSheet.getcellbyposition(nbrelignes - 1, 1).String) <> "" Then NumeroCollection = NumeroCollection + 1
             End While
 
 
@@ -229,7 +232,7 @@ Partial Public Class Accueil
                 ' A header row is accepted when at least one of these fourteen columns was found.
                 ' Lien, Vu, Possession, EAN, Chemin, date, prix, année, exemplaires, notes, "à
                 ' voir" and image alone do not qualify. Row 0 is still rejected when it has
-                ' exactly one filled cell in columns 1 to 5 while row 1 has more than one.
+                ' exactly one filled cell in columns 0 to 4 while row 1 has more than one.
                 If Not (ColTitre = 0 And ColPublic = 0 And ColSupport = 0 And ColGenre = 0 And ColPays = 0 And ColResume = 0 And ColActeurs = 0 And ColParticularite = 0 And ColAppreciation = 0 And ColRealisateur = 0 And ColTitreOriginal = 0 And ColDuree = 0 And ColScenariste = 0 And ColRecompense = 0) Then
                     If Not (iLigneValide = 1 And ligne1 = 1 And NumeroCollection > 1) Then
                         DecalageLigne = iLigneValide - 1
@@ -639,6 +642,7 @@ Partial Public Class Accueil
                 MsgBox("Le fichier ne contient aucune colonne à importer." & vbCrLf & vbCrLf & "-Le tableau doit contenir au moins une colonne ayant pour titre TITRE, AUTEUR, EDITEUR, GENRE, COLLECTION, ou ISBN" & vbCrLf & vbCrLf & "-L'entête (titres des colonnes) doit obligatoirement être située sur la toute première ligne du tableau.", MsgBoxStyle.OkOnly)
             End If
             ProgressionImport.Close()
+            oDocument.close(True)
 
             ' The combo lists are reloaded once here, and only for the lookup tables that received
             ' a new value.
@@ -663,15 +667,16 @@ Partial Public Class Accueil
 
             MonnaieTableAdapter.Dispose()
 
-            ' The number shown counts processed rows, failed inserts included. The message appears
+            ' The number shown leaves out the failed inserts, counted apart. The message appears
             ' only when processed rows outnumber nbErreurs.
             If ligneimportée - 2 - nbErreurs > 0 Then
                 AfficherTout(True)
-                MsgBox(Str(ligneimportée - 2) & " ligne(s) importée(s) avec succès")
+                MsgBox(Str(ligneimportée - 2 - nbErreurs) & " ligne(s) importée(s) avec succès" & If(nbErreurs > 0, vbCrLf & Str(nbErreurs) & " ligne(s) en erreur", ""))
             End If
 
 
         End If
+        ObjConnection.Close()
 
     End Sub
 

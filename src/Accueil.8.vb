@@ -17,10 +17,10 @@ Partial Public Class Accueil
     ''' </summary>
     Private initialCheckedState As Boolean
     ''' <summary>
-    ''' This is an Integer, so the Double from Math.Sqrt is rounded on assignment. A box at Left 10,
-    ''' Top 10 stores 14, not 14.14.
+    ''' The place of the control being dragged, read at MouseDown, to tell at MouseUp whether it
+    ''' has moved.
     ''' </summary>
-    Private initialPosition As Integer
+    Private initialPosition As Point
     Private startY As Integer
     Private startHeight As Integer
     ''' <summary>
@@ -443,7 +443,7 @@ Partial Public Class Accueil
             offsetX = e.X
             offsetY = e.Y
             Me.Cursor = Cursors.SizeAll
-            initialPosition = Math.Sqrt(txtLien.Left ^ 2 + txtLien.Top ^ 2)
+            initialPosition = txtLien.Location
         End If
     End Sub
 
@@ -495,7 +495,7 @@ Partial Public Class Accueil
             ' restore it after a move.
             initialCheckedState = CheckBoxPossession.Checked
             ' This is the distance from the form origin, rounded. Left 30, Top 40 gives 50.
-            initialPosition = Math.Sqrt(CheckBoxPossession.Left ^ 2 + CheckBoxPossession.Top ^ 2)
+            initialPosition = CheckBoxPossession.Location
         End If
     End Sub
 
@@ -526,7 +526,7 @@ Partial Public Class Accueil
             SaveSetting("SolriNix", "CheckBoxPossession", "top", CheckBoxPossession.Top)
 
             ' Vérifie si la case à cocher a été déplacée
-            Dim newPosition As Integer = Math.Sqrt(CheckBoxPossession.Left ^ 2 + CheckBoxPossession.Top ^ 2)
+            Dim newPosition As Point = CheckBoxPossession.Location
             ' The state from MouseDown is put back only when the box has moved. A plain click
             ' without movement keeps its normal toggle.
             If initialPosition <> newPosition Then
@@ -548,7 +548,7 @@ Partial Public Class Accueil
             offsetY = e.Y
             Me.Cursor = Cursors.SizeAll
             initialCheckedState = CheckBoxAacheter.Checked
-            initialPosition = Math.Sqrt(CheckBoxAacheter.Left ^ 2 + CheckBoxAacheter.Top ^ 2)
+            initialPosition = CheckBoxAacheter.Location
         End If
     End Sub
 
@@ -576,7 +576,7 @@ Partial Public Class Accueil
             SaveSetting("SolriNix", "CheckBoxAacheter", "top", CheckBoxAacheter.Top)
 
             ' Vérifie si la case à cocher a été déplacée
-            Dim newPosition As Integer = Math.Sqrt(CheckBoxAacheter.Left ^ 2 + CheckBoxAacheter.Top ^ 2)
+            Dim newPosition As Point = CheckBoxAacheter.Location
             If initialPosition <> newPosition Then
                 ' Annule la coche automatique
                 CheckBoxAacheter.Checked = initialCheckedState
@@ -595,7 +595,7 @@ Partial Public Class Accueil
             offsetY = e.Y
             Me.Cursor = Cursors.SizeAll
             initialCheckedState = CheckBoxPercee.Checked
-            initialPosition = Math.Sqrt(CheckBoxPercee.Left ^ 2 + CheckBoxPercee.Top ^ 2)
+            initialPosition = CheckBoxPercee.Location
         End If
     End Sub
 
@@ -622,7 +622,7 @@ Partial Public Class Accueil
             SaveSetting("SolriNix", "CheckBoxPercee", "top", CheckBoxPercee.Top)
 
             ' Vérifie si la case à cocher a été déplacée
-            Dim newPosition As Integer = Math.Sqrt(CheckBoxPercee.Left ^ 2 + CheckBoxPercee.Top ^ 2)
+            Dim newPosition As Point = CheckBoxPercee.Location
             If initialPosition <> newPosition Then
                 ' Annule la coche automatique
                 CheckBoxPercee.Checked = initialCheckedState

@@ -549,9 +549,8 @@ Partial Public Class Accueil
                 offsetY = e.Y
                 Me.Cursor = Cursors.SizeAll
                 isDragging = True
-                ' initialPosition is the button's straight-line distance from the form origin,
-                ' rounded by CInt. With Left=30 and Top=40 it is 50.
-                initialPosition = CInt(Math.Sqrt(Math.Pow(Button4.Left, 2) + Math.Pow(Button4.Top, 2)))
+                ' initialPosition is the button's place on the form.
+                initialPosition = Button4.Location
             End If
         End If
     End Sub
@@ -648,20 +647,21 @@ Partial Public Class Accueil
         Catch ex As Exception
             Seq_ValeurExistante = 0
         End Try
+        ConnexionBase.Close()
     End Function
     Public Sub AfficherToutRapide(Optional naviguer As Boolean = True)
         Try
             Try
                 Try
                     ' The fill for the current collection is tried twice. If the second attempt
-                    ' fails, the error is swallowed and the rest of the method still runs on
+                    ' fails, the error is shown and the rest of the method still runs on
                     ' whatever data the table already holds.
                     Me.MonnaieTableAdapter.FillByCOLLECTYPE(Me.MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE)
                 Catch ex As Exception
                     Me.MonnaieTableAdapter.FillByCOLLECTYPE(Me.MonnaieDBDataSet.Monnaie, NOM_COLLEC_COURANTE)
                 End Try
             Catch ex As Exception
-
+                MsgBox("Les fiches n'ont pas pu être relues :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Afficher tout")
             End Try
 
             ' The caller passes False to reload the records without moving away from the current

@@ -12,6 +12,8 @@ Partial Public Class ChoixSite
     Public FENETRE_LOAD As String
     Public FLAG_EVAL As String
     Public DATE_TIME_INTERNET As Date
+    ' The PC's clock (UTC) when DATE_TIME_INTERNET was read.
+    Public DATE_PC_INTERNET As Date
     Public DATE_INTERNET_LUE As Boolean
     Public BLOCAGE_METHODE_INTERNET As Boolean
     Public BLOCAGE_METHODE_SYSTEME As Boolean
@@ -101,7 +103,7 @@ Partial Public Class ChoixSite
                     Try
                         ' ECART_SECONDES is positive when the PC clock is ahead of the internet
                         ' time.
-                        ECART_SECONDES = DateDiff(DateInterval.Second, DATE_TIME_INTERNET, DateTime.UtcNow)
+                        ECART_SECONDES = DateDiff(DateInterval.Second, DATE_TIME_INTERNET, DATE_PC_INTERNET)
                     Catch ex As Exception
                         ECART_SECONDES = 0
                         DATE_INTERNET_LUE = False
@@ -361,7 +363,7 @@ Partial Public Class ChoixSite
             If IMAGE_GD.Length > 5 Then
                 Try
                     Dim MonStreamGD As l.Stream = clientImage.OpenRead(IMAGE_GD)
-                    FrmIMPORT.PictureBoxLivre.Image = System.Drawing.Image.FromStream(MonStreamGD)
+                    FrmIMPORT.PictureBoxLivre.Image = New Bitmap(System.Drawing.Image.FromStream(MonStreamGD))
                     MonStreamGD.Dispose()
                 Catch ex As Exception
                     FrmIMPORT.PictureBoxLivre.Image = Nothing
@@ -404,7 +406,7 @@ Partial Public Class ChoixSite
             If LIEN_PRODUIT.Length <= FrmIMPORT.TextURL.MaxLength Then
                 FrmIMPORT.TextURL.Text = LIEN_PRODUIT
             End If
-            FrmIMPORT.CheckLien.Checked = (LIEN_PRODUIT <> "")
+            FrmIMPORT.CheckLien.Checked = (FrmIMPORT.TextURL.Text <> "")
             If EAN_PRODUIT <> "" Then
                 FrmIMPORT.TextEAN.Text = EAN_PRODUIT
             End If
@@ -545,6 +547,7 @@ Partial Public Class ChoixSite
         Try
             Using client As New WebClient
                 DATE_TIME_INTERNET = Date.Parse(client.DownloadString(GetSetting("MlongP", "ListItem", "URLPHP", "http://127.0.0.1:8089/") & "heure.php"), Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.AdjustToUniversal)
+                DATE_PC_INTERNET = DateTime.UtcNow
             End Using
             DATE_INTERNET_LUE = True
             If GetSetting("MlongP", "ListItem", "DNBL", "") <> DATE_TIME_INTERNET.ToString("yyyyMMdd") Then

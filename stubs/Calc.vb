@@ -81,6 +81,10 @@ Namespace Calc
         Public Sub setVisible(visible As Boolean)
         End Sub
 
+        ' Nothing stays open: loadComponentFromURL has read the file whole.
+        Public Sub close(livrerLaPropriete As Boolean)
+        End Sub
+
         Public Function getByIndex(index As Integer) As Document
             Return Me
         End Function

@@ -47,6 +47,22 @@ Public Class FichesTests
             End Sub)
     End Sub
 
+    ' Runs SQL on the program's database from a connection of its own, as another program would.
+    Private Sub Sql(texte As String, ParamArray valeurs() As Object)
+        Dim cnx = New Collec.MonnaieDBDataSetTableAdapters.MonnaieTableAdapter().Connection
+        cnx.ConnectionString = Sur(Function() A.MonnaieTableAdapter.Connection.ConnectionString)
+        cnx.Open()
+        Dim commande = cnx.CreateCommand()
+        commande.CommandText = texte
+        For Each valeur In valeurs
+            Dim parametre = commande.CreateParameter()
+            parametre.Value = valeur
+            commande.Parameters.Add(parametre)
+        Next
+        commande.ExecuteNonQuery()
+        cnx.Close()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Sur(Sub()
                 A.AfficherTout(False)
@@ -117,6 +133,39 @@ Public Class FichesTests
         Assert.Equal("1 Brazil,2 Metropolis,3 Brazil,4 Brazil,5 Metropolis", Base())
         Assert.Equal(Base(), Grille())
         Assert.Equal(5, Sequence())
+    End Sub
+
+    <Fact>
+    Public Sub Dupliquer_RefuseParLaBase_SansMessageDeSucces()
+        Sql("CREATE TRIGGER refus BEFORE INSERT ON Monnaie BEGIN SELECT RAISE(ABORT, 'refus'); END")
+        Try
+            Choisir(0)
+            Lancer(Sub() A.DupliquerTSMenu.PerformClick())
+            Assert.Contains("n'a pas pu être enregistrée", Repondre(DialogResult.OK))
+            Assert.Contains("n'a pas pu être copiée", Repondre(DialogResult.OK))
+        Finally
+            Sql("DROP TRIGGER refus")
+        End Try
+        Assert.Equal("1 Brazil,2 Metropolis", Base())
+    End Sub
+
+    <Fact>
+    Public Sub RechercheRapide_BaseInjoignable_Message()
+        Dim cnx = A.MonnaieTableAdapter.Connection
+        Dim chaine = cnx.ConnectionString
+        ' The data folder is gone while the search reads it, and back before the message is answered.
+        cnx.ConnectionString = chaine.Replace("DataMoviesDB.mdb", "absente.mdb")
+        Try
+            Lancer(Sub()
+                       A.TextBoxSearch.Text = "Brazil"
+                       A.TextBoxSearch.ForeColor = Color.Black
+                       A.ToolStripButton_RechercheTextuelle.PerformClick()
+                   End Sub)
+            Attendre(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal AndAlso f.Visible))
+        Finally
+            cnx.ConnectionString = chaine
+        End Try
+        Assert.Contains("La recherche n'a pas pu être faite", Repondre(DialogResult.OK))
     End Sub
 
     <Fact>
