@@ -494,7 +494,7 @@ Partial Public Class Accueil
             ' The state is read before the release can toggle the box, so the MouseUp handler can
             ' restore it after a move.
             initialCheckedState = CheckBoxPossession.Checked
-            ' This is the distance from the form origin, rounded. Left 30, Top 40 gives 50.
+            ' This is the box's place on the form, compared with its place at MouseUp.
             initialPosition = CheckBoxPossession.Location
         End If
     End Sub
