@@ -1,6 +1,6 @@
 ' Stands in for OpenOffice/LibreOffice Calc reached through its UNO service manager
 ' (CreateObject("com.sun.star.ServiceManager")), which this machine lacks: the members Export_OpenOffice
-' (Accueil.5.vb) and ImporterListeDepuisOffice (Accueil.6.vb) call late bound. A sheet keeps its cells in an
+' (Accueil.ExportCalc.vb) and ImporterListeDepuisOffice (Accueil.ImportTableur.vb) call late bound. A sheet keeps its cells in an
 ' Excel stand-in worksheet (stubs/Excel.vb): a new document's sheet is written, as tab-separated text, to
 ' <DOSSIER_EXCEL setting>\Calc-<yyyyMMdd-HHmmss-fff>.txt each time a column's OptimalWidth is set (the export's
 ' last step); a loaded file gives the text of its first sheet (XLS, XLSX through ExcelDataReader; ODS from

@@ -1,5 +1,5 @@
 ' Stands in for Microsoft Excel driven through its interop (Microsoft.Office.Interop.Excel, Microsoft.Office.Core),
-' which this machine lacks, under the names export_excel (Accueil.3.vb) uses: Excel.* and Office.MsoTriState.
+' which this machine lacks, under the names export_excel (Accueil.ExportExcel.vb) uses: Excel.* and Office.MsoTriState.
 ' Cells are kept per worksheet; when Excel is made visible, each workbook's sheet is written as tab-separated
 ' text to <DOSSIER_EXCEL setting>\Classeur<n>-<yyyyMMdd-HHmmss-fff>.txt. Formatting is only stored.
 Imports System.IO
