@@ -39,7 +39,7 @@ Partial Public Class ChoixSite
             Catch ex As Exception
             End Try
             ' This gives the thread started above time to finish before the date fields are read.
-            ' The correction at 86 only uses DATE_TIME_INTERNET once DATE_INTERNET_LUE is True;
+            ' The clock correction below only uses DATE_TIME_INTERNET once DATE_INTERNET_LUE is True;
             ' until then the system clock is used.
             Threading.Thread.Sleep(1300)
         End If
@@ -66,24 +66,24 @@ Partial Public Class ChoixSite
 
         ' REF_CLIENT fills the service slot of the credential scope
         ' (date/region/REF_CLIENT/aws4_request). It must be used in that same role in
-        ' stringToSign, getSignatureKey4 and the Authorization header, or the signatures will not
+        ' stringToSign, getSignatureV4 and the Authorization header, or the signatures will not
         ' match.
         REF_CLIENT = Accueil.PrintSc("Cii]qaqn[p^nrff`h`wNF")
         Dim payload2 As String
 
         payload2 = "{""Keywords"": """ + ean + Accueil.PrintSc(""", ""E\mhqp`Xj"":U""unmtf\Hh`cFa]i.unmtf\Hh`cp"",""oiipocKb[_Bjdl.oiipocKb[_l.wl`Xjnhn"",""zobnm^JmaXzh_k.zobnm^JmaXj.MZhcpEXhd"",""xpljj_Gkbbve`h.Sc_f`n^O_iXjLZji"",""zhjnhicoE\pbaup.pfogp"",""ArfkifapOXmc^sq.PgXlK]rfa^"",""Cf]ebf.Glbi_ol.JgZhj"",""F`Xa^o.No\d[ku.KbW`of"",""Ek^Z\m.IngjTis.E]pdX"",""zgZccp.IXlb]lqf.JgZhj"",""F`Xa^o.T^e`[gpq.JX[cni"",""GjT^_l.R_o\Xhmo.J^e^_"",""Bpcjve`h.xwI\e_Bjdl"",""vk_fElcb.tigpckgzh_k"",""GqXdCgbm.zben^jrOTkcgc"",""GqXdCgbm.z_XmledfVXnbklp"",""vk_fElcb.vrmapkTcC]o"",""GqXdCgbm.CXXnnncp"",""vk_fElcb.D[gqd^VkokaGkYf"",""CmakFa]i.InmahZnBjdl"",""vk_fElcb.K_\dlfVXfBjdl"",""vk_fElcb.Kcmhc"",""Fg\gBjdl.Gi[]aGkve`h"",""KdcXim.Eeqq\eal.wt^\c[[ejfgp.GZtMoW\lJq_kg`nr"",""KdcXim.Eeqq\eal.wt^\c[[ejfgp.G^oq^Z\"",""I_bcof.CclpgkZj.uo]giTYceerv.z`hHnbbeHoZjrfgp"",""I_bcof.CclpgkZj.uo]giTYceerv.Gpj^"",""KdcXim.Eeqq\eal.ymkW`nbkl"",""LY]_ko.Jffkcgcq.zbe^bpgla.Jo[ymkW`nbkl"",""LY]_ko.Jffkcgcq.AXccoapvve`h.Eqx`XthjDr_]cehca"",""B]`^nq.I\jnbjep.q\fbrcolzh_k.Gpsi_^OffcgcgcCi\^c[hc"",""LY]_ko.Jffkcgcq.AXccoapvve`h.EqMe`g^AjfZ`\ea"",""McY\ll.Hgpg`h`o.Bb_`p^nwFa]i.Ldgmc`h`yf^e^_l"",""KdcXim.Eeqq\eal.EqyhpvhtUfae_k"",""KdcXim.Eeqq\eal.HmvTcnrLmfakm.Ikgkgj"",""I_bcof.CclpgkZj.G^naeTenBjdl"",""B]`^nq.I\jnbjep.Cic\a"",""McY\ll.Hgpg`h`o.Nob^lZiCi\^c[ejfgp.ClLpf`\yq_jrf`p^"",""KdcXim.Eeqq\eal.LplZi[fAjfZ`\bhgql.zmIngjXG[gppv"",""B]`^nq.I\jnbjep.Ciifkrfbem"",""Hbdbej.Fborfa^m.L]tfa^vZogp"",""B]`^nq.PhdgZngbf.yc`dcpgGlb_c"",""LY]_ko.Qr`d[kecp.yfq^orMe`]^"",""KdcXim.LqkjTic^o.McY\lvkskg"",""G[kalqnJCG"",""NckgXfHbdbej.Fborfa^m.tr_f_X\bhgql.D[qKpaXiKn]lq\ks"",""KalqTcI_bcof.CclpgkZj.uo]giTYceerv.z\ml]eb"",""E\hm]jLY]_ko.Jffkcgcq.xiXce]`f_`nr.IgkBi^^nOrTenbpw"",""OXenZhMcY\ll.Hgpg`h`o.ysT`fZ^gi\ks.Munb"",""E\hm]jLY]_ko.Jffkcgcq.yTj_Ing`X"",""I_gp_iB]`^nq.I\jnbjep.pfh]erfbe"",""L^jr^_F`_app.y`mmeldf.tig`gq\fh.Lq`zbe^bpgla"",""I_gp_iB]`^nq.I\jnbjep.q\fbrcolzh_k.Gpnd[sklChc`bhjbW"",""I_gp_iB]`^nq.I\jnbjep.q\fbrcolzh_k.Gpsi_^OffcgcgcCi\^c[hc"",""OXenZhMcY\ll.Hgpg`h`o.Bb_`p^nwFa]i.BoNo\d_xhgd\Yf^"",""NckgXfHbdbej.Fborfa^m.wajfi\lrElcb.Jbblnfa^wa]pdXj"",""L^jr^_F`_app.y`mmeldf.D_k_f^akCgbm"",""PXXl\dPbY`h^ickgj"" W, ""I]pqa\lM]e"": ""pb]n\nc^g`-21"", ""JZnrkXiNrlc"": ""xfji\e_qXj"", ""GZnibggfZ_c"": ""tjn.[f]xla.]l""}")
-        ' payload2 is hashed at 110 and these same bytes are sent as the body. Any change to the
+        ' payload2 is hashed below and these same bytes are sent as the body. Any change to the
         ' body after hashing invalidates the signature.
         Dim payloadData As Byte() = Encoding.UTF8.GetBytes(payload2)
-        ' endpoint is a signed header, so it must equal the host in strUri and the Host set at
-        ' 124.
+        ' endpoint is a signed header, so it must equal the host in strUri and the Host set on
+        ' the request.
         Dim endpoint As String = Accueil.PrintSc("j\\laps\Z_l.]k^mfh._n")
         Dim uri As String = Accueil.PrintSc("/cX[ie5/qbTi]aerb`j")
         Dim strUri As String = Accueil.PrintSc("[knio://ubUj_krg`Xj.[f]xla.]l/i]_m\5/j_Znae\k_fo")
         Dim region As String = Accueil.PrintSc("Xl-q^or-1")
-        ' Despite its name, serviceName holds the scope terminator that AWS Signature Version 4
-        ' requires as the last part of the scope.
-        Dim serviceName As String = "aws4_request"
+        ' scopeTerminator is the scope terminator that AWS Signature Version 4 requires as the last
+        ' part of the scope.
+        Dim scopeTerminator As String = "aws4_request"
         Dim algorithm As String = "AWS4-HMAC-SHA256"
         Dim methode As String = "systeme"
         Dim ddate As String
@@ -129,22 +129,18 @@ Partial Public Class ChoixSite
             End If
             Dim req As HttpWebRequest = WebRequest.Create(strUri)
             Dim amz_target As String = Accueil.PrintSc("k-Xgs-p_oZ\n:\kk.^`Xthj.n^Tgc5.o1.LplWl]mwbsXinbogkZrJBr1.QbTi]aErb`j")
-            Dim canonicalHeaders As String
+            Dim canonicalRequest As String
             ' This is the canonical request: method, path, an empty query string, one "name:value"
             ' line per signed header, a blank line, the signed header list, and the payload hash.
-            ' The header names and values must match exactly what is added at 122-127.
-            canonicalHeaders = "POST" & vbLf & uri & vbLf & vbLf & "content-encoding:amz-1.0" + vbLf & "content-type:application/json; charset=utf-8" & vbLf & "host:" & endpoint & vbLf & "x-amz-date:" & Isodate & vbLf & amz_target & vbLf & vbLf & Accueil.PrintSc("Vfhmalq-Xe]h`gkZ;Zigpckg-ksia;flfk;r-Zix-aTk_;q-]kw-gXl`ar") & vbLf & generateHex(payload2)
+            ' The header names and values must match exactly what is added to the request below.
+            canonicalRequest = "POST" & vbLf & uri & vbLf & vbLf & "content-encoding:amz-1.0" + vbLf & "content-type:application/json; charset=utf-8" & vbLf & "host:" & endpoint & vbLf & "x-amz-date:" & Isodate & vbLf & amz_target & vbLf & vbLf & Accueil.PrintSc("Vfhmalq-Xe]h`gkZ;Zigpckg-ksia;flfk;r-Zix-aTk_;q-]kw-gXl`ar") & vbLf & generateHex(payload2)
 
             Dim stringToSign As String
-            ' The scope date must be the same ddate that goes into the Authorization header at
-            ' 127.
-            stringToSign = algorithm & vbLf & Isodate & vbLf & ddate & "/" + region + "/" + REF_CLIENT + "/" & serviceName & vbLf & generateHex(canonicalHeaders)
+            ' The scope date must be the same ddate that goes into the Authorization header.
+            stringToSign = algorithm & vbLf & Isodate & vbLf & ddate & "/" + region + "/" + REF_CLIENT + "/" & scopeTerminator & vbLf & generateHex(canonicalRequest)
 
             ' FormatePrix() supplies the secret from which the signing key is derived.
-            Dim signatureKey2 As String = getSignatureKey4(stringToSign, FormatePrix(), ddate, region, REF_CLIENT)
-
-            Dim canonicalHeaders3 As String
-            canonicalHeaders3 = "content-encoding:amz-1.0" + vbLf & "content-type:application/json; charset=utf-8" & vbLf & "host:" & endpoint & vbLf & "x-amz-date:" & Isodate & vbLf & amz_target & vbLf & "Authorization:" & algorithm & vbLf & "Credential=" & FENETRE_LOAD & "/" + ddate & "/" + region + "/" + REF_CLIENT & "/" & serviceName & ",SignedHeaders=content-encoding;content-type;host;x-amz-date;x-amz-target,Signature=" & signatureKey2
+            Dim signature As String = getSignatureV4(stringToSign, FormatePrix(), ddate, region, REF_CLIENT)
 
             req.Method = "POST"
             req.KeepAlive = True
@@ -153,7 +149,7 @@ Partial Public Class ChoixSite
             req.Host = endpoint
             req.Headers.Add("x-amz-date: " & Isodate)
             req.Headers.Add(amz_target)
-            req.Headers.Add(Accueil.PrintSc("nlnakpfmXnbkl: xJJ4-BFwA-Pur256 wkabbakcZh=") & FENETRE_LOAD & "/" & ddate & Accueil.PrintSc("/Xl-q^or-1/Mef^n_rxWm_kpgp\eatLG/^jj4YkaorXjn,LeekX[B^]bbej=]hjrbak-_g_ma\ea;\klqXen-munb;[fmm;t-_jm-[[ma;v-^`q-nZnebg,Jc`j_qhi_=") & signatureKey2)
+            req.Headers.Add(Accueil.PrintSc("nlnakpfmXnbkl: xJJ4-BFwA-Pur256 wkabbakcZh=") & FENETRE_LOAD & "/" & ddate & Accueil.PrintSc("/Xl-q^or-1/Mef^n_rxWm_kpgp\eatLG/^jj4YkaorXjn,LeekX[B^]bbej=]hjrbak-_g_ma\ea;\klqXen-munb;[fmm;t-_jm-[[ma;v-^`q-nZnebg,Jc`j_qhi_=") & signature)
             ' The length is the UTF-8 byte count, not the character count of payload2.
             req.ContentLength = payloadData.Length
             Dim streamData As l.Stream = req.GetRequestStream()
@@ -165,7 +161,8 @@ Partial Public Class ChoixSite
             CONTENU_COMMANDE_JSON2 = reader2.ReadToEnd()
             reader2.Close()
             response.Close()
-            ' The time source that succeeded is kept for the following requests; see 85 and 100.
+            ' The time source that succeeded is kept for the following requests, through the
+            ' BLOCAGE_METHODE_* flags tested above.
             If methode = "internet" Then
                 BLOCAGE_METHODE_INTERNET = True
                 BLOCAGE_METHODE_SYSTEME = False
@@ -175,7 +172,7 @@ Partial Public Class ChoixSite
             End If
         Catch ex As Exception
             ' Only a 401 is handled here and read as a clock problem. Any other failure leaves
-            ' CONTENU_COMMANDE_JSON2 empty and ends in the "not found" branch at 388.
+            ' CONTENU_COMMANDE_JSON2 empty and ends in the "not found" branch below.
             If ex.Message.Contains("(401)") Then
                 EnvoyerPHP_EAN("PAS_TROUVE-DATE-INCORRECTE?", "APIV5-VB Amaz", "methode=" & methode & "|" & Isodate & "|" & ex.Message)
                 Threading.Thread.Sleep(500)
@@ -223,7 +220,7 @@ Partial Public Class ChoixSite
             Dim COMPTEUR_SELECTION As Integer = 0
 
             ' Each item is scored by completeness: title 5, large image 5, EAN 1, first
-            ' contributor 1, for a maximum of 12. The strict comparison at 222 keeps the earliest
+            ' contributor 1, for a maximum of 12. The strict comparison below keeps the earliest
             ' item on a tie. With one item, or if every item scores 0, item 0 is used.
             If COMPTEUR > 1 Then
                 Dim NotationMax As Integer = 0
@@ -359,7 +356,7 @@ Partial Public Class ChoixSite
             FrmIMPORT.PictureBoxLivre.Image = Nothing
             Dim clientImage As New WebClient
             ' An empty image URL skips the download. A failed download leaves the image empty, and
-            ' CheckImage at 321 follows the result.
+            ' CheckImage follows the result.
             If IMAGE_GD.Length > 5 Then
                 Try
                     Dim MonStreamGD As l.Stream = clientImage.OpenRead(IMAGE_GD)
@@ -457,7 +454,7 @@ Partial Public Class ChoixSite
     ''' service and "aws4_request", starting from "AWS4" + key. The final HMAC of stringToSign with
     ''' that key is the signature.
     ''' </summary>
-    Private Function getSignatureKey4(ByVal stringToSign As String, ByVal key As String, ByVal ddate As String, ByVal regionName As String, ByVal serviceName As String) As String
+    Private Function getSignatureV4(ByVal stringToSign As String, ByVal key As String, ByVal ddate As String, ByVal regionName As String, ByVal serviceName As String) As String
         Dim kSecret As String = "AWS4" + key
         ' hash_hmac and hash_hmacB take the message first and the key second.
         Dim kDate As Byte() = hash_hmac(ddate, kSecret)
@@ -465,14 +462,10 @@ Partial Public Class ChoixSite
         Dim kService As Byte() = hash_hmacB(serviceName, kRegion)
         Dim kSigning As Byte() = hash_hmacB("aws4_request", kService)
 
-        Dim str As String = System.Text.Encoding.UTF8.GetString(kSigning)
-
         Dim encoding As New System.Text.UTF8Encoding
         Dim messageBytes As Byte() = encoding.GetBytes(stringToSign)
         Dim secretBytes As New HMACSHA256(kSigning)
         Dim signatureBytes As Byte() = secretBytes.ComputeHash(messageBytes)
-
-        Dim stringBytes As Byte() = hash_hmacB(stringToSign, kSigning)
 
         ' The result is 64 lower-case hex digits with no dashes, which is the form the
         ' Authorization header expects.
@@ -512,10 +505,9 @@ Partial Public Class ChoixSite
 
     Private Function hash_hmac(ByVal strASigner As String, ByVal SignKey As String) As Byte()
         Dim encoding As New System.Text.UTF8Encoding
-        Dim key As String = SignKey
-        Dim kinBktes As Byte() = encoding.GetBytes(key)
+        Dim keyBytes As Byte() = encoding.GetBytes(SignKey)
         Dim messageBytes As Byte() = encoding.GetBytes(strASigner)
-        Dim secretBytes As New HMACSHA256(kinBktes)
+        Dim secretBytes As New HMACSHA256(keyBytes)
         Dim signatureBytes As Byte() = secretBytes.ComputeHash(messageBytes)
         Return signatureBytes
     End Function
