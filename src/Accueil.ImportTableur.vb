@@ -23,29 +23,29 @@ Partial Public Class Accueil
         Dim DecalageLigne As Integer
 
         Dim Titre As String = ""
-        Dim Editeur As String = ""
-        Dim Auteur As String = ""
-        Dim Distrib As String = ""
-        Dim Support As String = ""
-        Dim Autre As String = ""
-        Dim Publication As String = ""
+        Dim PublicVal As String = ""
+        Dim SupportVal As String = ""
+        Dim GenreVal As String = ""
+        Dim PaysVal As String = ""
+        Dim ResumeVal As String = ""
+        Dim ActeursVal As String = ""
         Dim Particularite As String = ""
-        Dim Minim As String = ""
-        Dim Couleur As String = ""
-        Dim Graveur As String = ""
+        Dim AppreciationVal As String = ""
+        Dim RealisateurVal As String = ""
+        Dim TitreOriginalVal As String = ""
         Dim DateAchatImport As String = ""
-        Dim Valeur As String = ""
-        Dim Conservation As String = ""
-        Dim xFicheMedia As String = ""
+        Dim PrixVal As String = ""
+        Dim AnneeVal As String = ""
+        Dim LienVal As String = ""
         Dim Duree As String = ""
-        Dim CategorieDeBase As String = ""
-        Dim EstPrete As String = ""
+        Dim ScenaristeVal As String = ""
+        Dim RecompenseVal As String = ""
         Dim CheminImage As String = ""
-        Dim numausval As String = "0"
-        Dim EstPreteval As String = "0"
-        Dim Exist429val As String = "0"
+        Dim NbExemplairesVal As String = "0"
+        Dim PossessionVal As String = "0"
+        Dim VuVal As String = "0"
         Dim NotesPerso As String = ""
-        Dim numEstPreteval As String = "0"
+        Dim AVoirVal As String = "0"
         Dim CoteEan As String = ""
         Dim Chemin As String = ""
         Dim Ligne0val As String
@@ -56,27 +56,27 @@ Partial Public Class Accueil
         Dim cGenre As String = ""
         Dim ligneimportée As Integer = 2
         Dim i As Integer
-        Dim couleurcell As String
-        Dim ensaplus As Boolean = False
-        Dim ensaplus2 As Boolean = False
-        Dim ensaplus3 As Boolean = False
-        Dim ensaplus4 As Boolean = False
+        Dim entete As String
+        Dim PublicAjoute As Boolean = False
+        Dim SupportAjoute As Boolean = False
+        Dim GenreAjoute As Boolean = False
+        Dim AppreciationAjoutee As Boolean = False
         Dim ObjDataReader As OleDbDataReader
         Dim ObjConnection As New OleDbConnection
         ObjConnection.ConnectionString = CNXSTRING
         Dim ObjCommand As New OleDbCommand
         ObjConnection.Open()
         Dim erreurmacro As String = ""
-        Dim checklicence As Boolean = True
-        Dim oDesktop, oDocument, oSheet, ex As Object
+        Dim calcDisponible As Boolean = True
+        Dim oDesktop, oDocument, oSheet, oServiceManager As Object
 
 
         Dim oProprietes(-1) As Object
 
-        Dim MSPathDesktop As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim DossierDocuments As String = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
         ' The last folder used is stored with GetSetting/SaveSetting and defaults to the Documents
         ' folder. It is saved again only after a file is chosen.
-        Dim pathtoSearch As String = GetSetting("MlongP", "ListItem", "CHFE", MSPathDesktop)
+        Dim pathtoSearch As String = GetSetting("MlongP", "ListItem", "CHFE", DossierDocuments)
         OpenFileDialog1.Title = "Importer depuis un fichier Excel ou Open Office"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.InitialDirectory = pathtoSearch
@@ -94,19 +94,19 @@ Partial Public Class Accueil
             Try
                 ' OpenOffice is needed to read Excel files too. If the ServiceManager or the
                 ' Desktop cannot be created, the import stops before the sheet is touched.
-                ex = CreateObject("com.sun.star.ServiceManager")
-                oDesktop = ex.createInstance("com.sun.star.frame.Desktop")
+                oServiceManager = CreateObject("com.sun.star.ServiceManager")
+                oDesktop = oServiceManager.createInstance("com.sun.star.frame.Desktop")
             Catch ex2 As Exception
-                checklicence = False
+                calcDisponible = False
             End Try
-            If checklicence = False Then
+            If calcDisponible = False Then
                 MsgBox("Cette fonction nécessite OpenOffice Calc sur votre PC." & vbCrLf & "Vérifiez que l'application est correctement installée.")
                 ObjConnection.Close()
                 Exit Sub
             End If
 
-            Dim NumeroCollection As Integer
-            Dim nbrelignes, ligne1 As Integer
+            Dim NbCellulesLigne1 As Integer
+            Dim colonne, NbCellulesLigne0 As Integer
 
             Dim FilXL00 As New FileInfo(filexl)
             Dim ScFilexl As Integer = FilXL00.Length
@@ -132,17 +132,17 @@ Partial Public Class Accueil
 
             SaveEnregistrement()
 
-            nbrelignes = 0
-            ligne1 = 0
-            NumeroCollection = 0
+            colonne = 0
+            NbCellulesLigne0 = 0
+            NbCellulesLigne1 = 0
 
-            ' Over columns 0 to 4, this counts the filled cells in row 0
-            ' (ligne1) and in row 1 (NumeroCollection). The header test below uses these counts to
+            ' Over columns 0 to 4, this counts the filled cells in row 0 (NbCellulesLigne0) and in
+            ' row 1 (NbCellulesLigne1). The header test below uses these counts to
             ' pass over a lone title cell sitting above the real header.
-            While nbrelignes < 5
-                nbrelignes = nbrelignes + 1
-                If Trim(oSheet.getcellbyposition(nbrelignes - 1, 0).String) <> "" Then ligne1 = ligne1 + 1
-                If Trim(oSheet.getcellbyposition(nbrelignes - 1, 1).String) <> "" Then NumeroCollection = NumeroCollection + 1
+            While colonne < 5
+                colonne = colonne + 1
+                If Trim(oSheet.getcellbyposition(colonne - 1, 0).String) <> "" Then NbCellulesLigne0 = NbCellulesLigne0 + 1
+                If Trim(oSheet.getcellbyposition(colonne - 1, 1).String) <> "" Then NbCellulesLigne1 = NbCellulesLigne1 + 1
             End While
 
 
@@ -153,13 +153,13 @@ Partial Public Class Accueil
             For iLigneValide = 1 To 2
                 i = 0
                 While True
-                    couleurcell = LCase(Trim(oSheet.getcellbyposition(i, iLigneValide - 1).String))
+                    entete = LCase(Trim(oSheet.getcellbyposition(i, iLigneValide - 1).String))
                     ' Blank header cells are skipped, so gaps between headers are allowed. Only
                     ' columns 0 to 79 are examined, and the scan ends once the search reaches
                     ' column 80.
-                    While couleurcell = "" And i < 80
+                    While entete = "" And i < 80
                         i = i + 1
-                        couleurcell = LCase(Trim(oSheet.getcellbyposition(i, iLigneValide - 1).String))
+                        entete = LCase(Trim(oSheet.getcellbyposition(i, iLigneValide - 1).String))
                     End While
 
                     If Not (i < 80) Then
@@ -171,57 +171,57 @@ Partial Public Class Accueil
                     ' titre branch because of "ori" and lands on "original". Only a header exactly
                     ' equal to "vu" sets ColVu. Each column is stored one-based, so 0 means
                     ' absent, and readers subtract 1.
-                    If couleurcell.Contains("lien") Then
+                    If entete.Contains("lien") Then
                         ColLien = i + 1
-                    ElseIf couleurcell.Contains("titre") And Not couleurcell.Contains("ori") Then
+                    ElseIf entete.Contains("titre") And Not entete.Contains("ori") Then
                         ColTitre = i + 1
-                    ElseIf couleurcell.Contains("public") Then
+                    ElseIf entete.Contains("public") Then
                         ColPublic = i + 1
-                    ElseIf couleurcell.Contains("support") Then
+                    ElseIf entete.Contains("support") Then
                         ColSupport = i + 1
-                    ElseIf couleurcell.Contains("genre") Then
+                    ElseIf entete.Contains("genre") Then
                         ColGenre = i + 1
-                    ElseIf couleurcell = "vu" Then
+                    ElseIf entete = "vu" Then
                         ColVu = i + 1
-                    ElseIf couleurcell.Contains("possession") Then
+                    ElseIf entete.Contains("possession") Then
                         ColPossession = i + 1
-                    ElseIf (couleurcell.Contains("nb") Or couleurcell.Contains("nbre") Or couleurcell.Contains("nombre")) And couleurcell.Contains("exemplaire") Then
+                    ElseIf (entete.Contains("nb") Or entete.Contains("nbre") Or entete.Contains("nombre")) And entete.Contains("exemplaire") Then
                         ColNbExemplaires = i + 1
-                    ElseIf couleurcell.Contains("code") And couleurcell.Contains("ean") Then
+                    ElseIf entete.Contains("code") And entete.Contains("ean") Then
                         ColEan = i + 1
-                    ElseIf couleurcell.Contains("chemin") Then
+                    ElseIf entete.Contains("chemin") Then
                         ColChemin = i + 1
-                    ElseIf If(LIBELLE_PAYS = "", couleurcell.Contains("pays"), couleurcell.Contains(LCase(LIBELLE_PAYS))) Then
+                    ElseIf If(LIBELLE_PAYS = "", entete.Contains("pays"), entete.Contains(LCase(LIBELLE_PAYS))) Then
                         ColPays = i + 1
-                    ElseIf couleurcell.Contains("resum") Or couleurcell.Contains("résum") Then
+                    ElseIf entete.Contains("resum") Or entete.Contains("résum") Then
                         ColResume = i + 1
-                    ElseIf couleurcell.Contains("acteur") Then
+                    ElseIf entete.Contains("acteur") Then
                         ColActeurs = i + 1
-                    ElseIf If(LIBELLE_PARTICULARITE = "", couleurcell.Contains("particularit"), couleurcell.Contains(LCase(LIBELLE_PARTICULARITE))) Then
+                    ElseIf If(LIBELLE_PARTICULARITE = "", entete.Contains("particularit"), entete.Contains(LCase(LIBELLE_PARTICULARITE))) Then
                         ColParticularite = i + 1
-                    ElseIf If(LIBELLE_APPRECIATION = "", couleurcell.Contains("appreciat") Or couleurcell.Contains("appréciat"), couleurcell.Contains(LCase(LIBELLE_APPRECIATION))) Then
+                    ElseIf If(LIBELLE_APPRECIATION = "", entete.Contains("appreciat") Or entete.Contains("appréciat"), entete.Contains(LCase(LIBELLE_APPRECIATION))) Then
                         ColAppreciation = i + 1
-                    ElseIf couleurcell.Contains("realisat") Or couleurcell.Contains("réalisat") Then
+                    ElseIf entete.Contains("realisat") Or entete.Contains("réalisat") Then
                         ColRealisateur = i + 1
-                    ElseIf couleurcell.Contains("original") Then
+                    ElseIf entete.Contains("original") Then
                         ColTitreOriginal = i + 1
-                    ElseIf If(LIBELLE_DATEACQUISITION = "", couleurcell.Contains("date") And couleurcell.Contains("acquisition"), couleurcell.Contains(LCase(LIBELLE_DATEACQUISITION))) Then
+                    ElseIf If(LIBELLE_DATEACQUISITION = "", entete.Contains("date") And entete.Contains("acquisition"), entete.Contains(LCase(LIBELLE_DATEACQUISITION))) Then
                         ColDateAcquisition = i + 1
-                    ElseIf couleurcell.Contains("prix") Then
+                    ElseIf entete.Contains("prix") Then
                         ColPrix = i + 1
-                    ElseIf couleurcell.Contains("annee") Or couleurcell.Contains("année") Then
+                    ElseIf entete.Contains("annee") Or entete.Contains("année") Then
                         ColAnnee = i + 1
-                    ElseIf couleurcell.Contains("durée") Or couleurcell.Contains("duree") Then
+                    ElseIf entete.Contains("durée") Or entete.Contains("duree") Then
                         ColDuree = i + 1
-                    ElseIf If(LIBELLE_SCENARISTE = "", couleurcell.Contains("scénar") Or couleurcell.Contains("scenar"), couleurcell.Contains(LCase(LIBELLE_SCENARISTE))) Then
+                    ElseIf If(LIBELLE_SCENARISTE = "", entete.Contains("scénar") Or entete.Contains("scenar"), entete.Contains(LCase(LIBELLE_SCENARISTE))) Then
                         ColScenariste = i + 1
-                    ElseIf If(LIBELLE_RECOMPENSE = "", couleurcell.Contains("récompense") Or couleurcell.Contains("recompense"), couleurcell.Contains(LCase(LIBELLE_RECOMPENSE))) Then
+                    ElseIf If(LIBELLE_RECOMPENSE = "", entete.Contains("récompense") Or entete.Contains("recompense"), entete.Contains(LCase(LIBELLE_RECOMPENSE))) Then
                         ColRecompense = i + 1
-                    ElseIf If(LIBELLE_NOTESPERSO = "", couleurcell.Contains("notes") And couleurcell.Contains("perso"), couleurcell.Contains(LCase(LIBELLE_NOTESPERSO))) Then
+                    ElseIf If(LIBELLE_NOTESPERSO = "", entete.Contains("notes") And entete.Contains("perso"), entete.Contains(LCase(LIBELLE_NOTESPERSO))) Then
                         ColNotesPerso = i + 1
-                    ElseIf If(LIBELLE_AACQUERIR = "", couleurcell.Contains("a voir") Or couleurcell.Contains("à voir") Or couleurcell.Contains("_voir"), couleurcell.Contains(LCase(LIBELLE_AACQUERIR))) Then
+                    ElseIf If(LIBELLE_AACQUERIR = "", entete.Contains("a voir") Or entete.Contains("à voir") Or entete.Contains("_voir"), entete.Contains(LCase(LIBELLE_AACQUERIR))) Then
                         ColAVoir = i + 1
-                    ElseIf couleurcell.Contains("image") Then
+                    ElseIf entete.Contains("image") Then
                         ColImage = i + 1
                     Else
                         'si inconnu, ignorer la colonne
@@ -234,7 +234,7 @@ Partial Public Class Accueil
                 ' voir" and image alone do not qualify. Row 0 is still rejected when it has
                 ' exactly one filled cell in columns 0 to 4 while row 1 has more than one.
                 If Not (ColTitre = 0 And ColPublic = 0 And ColSupport = 0 And ColGenre = 0 And ColPays = 0 And ColResume = 0 And ColActeurs = 0 And ColParticularite = 0 And ColAppreciation = 0 And ColRealisateur = 0 And ColTitreOriginal = 0 And ColDuree = 0 And ColScenariste = 0 And ColRecompense = 0) Then
-                    If Not (iLigneValide = 1 And ligne1 = 1 And NumeroCollection > 1) Then
+                    If Not (iLigneValide = 1 And NbCellulesLigne0 = 1 And NbCellulesLigne1 > 1) Then
                         DecalageLigne = iLigneValide - 1
                         Exit For
                     End If
@@ -339,98 +339,98 @@ Partial Public Class Accueil
                     End If
 
                     If ColPublic > 0 Then
-                        Editeur = Trim(oSheet.getcellbyposition(ColPublic - 1, ligneimportée - 1 + DecalageLigne).String)
+                        PublicVal = Trim(oSheet.getcellbyposition(ColPublic - 1, ligneimportée - 1 + DecalageLigne).String)
                         ' These four values are also looked up and added to the lookup tables
                         ' below. They get the RemplacerCrochet and "^" cleanup before being
                         ' truncated.
-                        Editeur = RemplacerCrochet(Editeur)
-                        Editeur = Replace(Editeur, "^", "")
-                        Editeur = Mid(Editeur, 1, PaysComboBox.MaxLength)
+                        PublicVal = RemplacerCrochet(PublicVal)
+                        PublicVal = Replace(PublicVal, "^", "")
+                        PublicVal = Mid(PublicVal, 1, PaysComboBox.MaxLength)
                     End If
                     If ColSupport > 0 Then
-                        Auteur = Trim(oSheet.getcellbyposition(ColSupport - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Auteur = RemplacerCrochet(Auteur)
-                        Auteur = Replace(Auteur, "^", "")
-                        Auteur = Mid(Auteur, 1, ComboBoxCategorie.MaxLength)
+                        SupportVal = Trim(oSheet.getcellbyposition(ColSupport - 1, ligneimportée - 1 + DecalageLigne).String)
+                        SupportVal = RemplacerCrochet(SupportVal)
+                        SupportVal = Replace(SupportVal, "^", "")
+                        SupportVal = Mid(SupportVal, 1, ComboBoxCategorie.MaxLength)
                     End If
 
                     If ColGenre > 0 Then
-                        Distrib = Trim(oSheet.getcellbyposition(ColGenre - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Distrib = RemplacerCrochet(Distrib)
-                        Distrib = Replace(Distrib, "^", "")
-                        Distrib = Mid(Distrib, 1, MatièreComboBox.MaxLength)
+                        GenreVal = Trim(oSheet.getcellbyposition(ColGenre - 1, ligneimportée - 1 + DecalageLigne).String)
+                        GenreVal = RemplacerCrochet(GenreVal)
+                        GenreVal = Replace(GenreVal, "^", "")
+                        GenreVal = Mid(GenreVal, 1, MatièreComboBox.MaxLength)
                     End If
                     If ColPays > 0 Then
-                        Support = Trim(oSheet.getcellbyposition(ColPays - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Support = Mid(Support, 1, TextBoxEtat.MaxLength)
+                        PaysVal = Trim(oSheet.getcellbyposition(ColPays - 1, ligneimportée - 1 + DecalageLigne).String)
+                        PaysVal = Mid(PaysVal, 1, TextBoxEtat.MaxLength)
                     End If
                     If ColResume > 0 Then
-                        Autre = Trim(oSheet.getcellbyposition(ColResume - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Autre = Mid(Autre, 1, NotesTextBox.MaxLength)
+                        ResumeVal = Trim(oSheet.getcellbyposition(ColResume - 1, ligneimportée - 1 + DecalageLigne).String)
+                        ResumeVal = Mid(ResumeVal, 1, NotesTextBox.MaxLength)
                     End If
                     If ColActeurs > 0 Then
-                        Publication = Trim(oSheet.getcellbyposition(ColActeurs - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Publication = Mid(Publication, 1, txtboxNbTirages.MaxLength)
+                        ActeursVal = Trim(oSheet.getcellbyposition(ColActeurs - 1, ligneimportée - 1 + DecalageLigne).String)
+                        ActeursVal = Mid(ActeursVal, 1, txtboxNbTirages.MaxLength)
                     End If
                     If ColParticularite > 0 Then
                         Particularite = Trim(oSheet.getcellbyposition(ColParticularite - 1, ligneimportée - 1 + DecalageLigne).String)
                         Particularite = Mid(Particularite, 1, TextBoxGraveur.MaxLength)
                     End If
                     If ColAppreciation > 0 Then
-                        Minim = Trim(oSheet.getcellbyposition(ColAppreciation - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Minim = RemplacerCrochet(Minim)
-                        Minim = Replace(Minim, "^", "")
-                        Minim = Mid(Minim, 1, CouleurComboBox.MaxLength)
+                        AppreciationVal = Trim(oSheet.getcellbyposition(ColAppreciation - 1, ligneimportée - 1 + DecalageLigne).String)
+                        AppreciationVal = RemplacerCrochet(AppreciationVal)
+                        AppreciationVal = Replace(AppreciationVal, "^", "")
+                        AppreciationVal = Mid(AppreciationVal, 1, CouleurComboBox.MaxLength)
                     End If
                     If ColRealisateur > 0 Then
-                        Couleur = Trim(oSheet.getcellbyposition(ColRealisateur - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Couleur = Mid(Couleur, 1, TxtboxDiametre.MaxLength)
+                        RealisateurVal = Trim(oSheet.getcellbyposition(ColRealisateur - 1, ligneimportée - 1 + DecalageLigne).String)
+                        RealisateurVal = Mid(RealisateurVal, 1, TxtboxDiametre.MaxLength)
                     End If
                     If ColTitreOriginal > 0 Then
-                        Graveur = Trim(oSheet.getcellbyposition(ColTitreOriginal - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Graveur = Mid(Graveur, 1, TextBoxClasseur.MaxLength)
+                        TitreOriginalVal = Trim(oSheet.getcellbyposition(ColTitreOriginal - 1, ligneimportée - 1 + DecalageLigne).String)
+                        TitreOriginalVal = Mid(TitreOriginalVal, 1, TextBoxClasseur.MaxLength)
                     End If
                     If ColPrix > 0 Then
-                        Valeur = Trim(oSheet.getcellbyposition(ColPrix - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Valeur = Mid(Valeur, 1, ValeurEstimeeTextBox.MaxLength)
+                        PrixVal = Trim(oSheet.getcellbyposition(ColPrix - 1, ligneimportée - 1 + DecalageLigne).String)
+                        PrixVal = Mid(PrixVal, 1, ValeurEstimeeTextBox.MaxLength)
                     End If
                     If ColAnnee > 0 Then
-                        Conservation = Trim(oSheet.getcellbyposition(ColAnnee - 1, ligneimportée - 1 + DecalageLigne).String)
-                        Conservation = Mid(Conservation, 1, txtBoxPosition.MaxLength)
+                        AnneeVal = Trim(oSheet.getcellbyposition(ColAnnee - 1, ligneimportée - 1 + DecalageLigne).String)
+                        AnneeVal = Mid(AnneeVal, 1, txtBoxPosition.MaxLength)
                     End If
                     If ColLien > 0 Then
-                        xFicheMedia = Trim(oSheet.getcellbyposition(ColLien - 1, ligneimportée - 1 + DecalageLigne).String)
-                        xFicheMedia = Mid(xFicheMedia, 1, txtboxPoid.MaxLength)
+                        LienVal = Trim(oSheet.getcellbyposition(ColLien - 1, ligneimportée - 1 + DecalageLigne).String)
+                        LienVal = Mid(LienVal, 1, txtboxPoid.MaxLength)
                     End If
                     If ColDuree > 0 Then
                         Duree = Trim(oSheet.getcellbyposition(ColDuree - 1, ligneimportée - 1 + DecalageLigne).String)
                         Duree = Mid(Duree, 1, TxtBoxPage.MaxLength)
                     End If
                     If ColScenariste > 0 Then
-                        CategorieDeBase = Trim(oSheet.getcellbyposition(ColScenariste - 1, ligneimportée - 1 + DecalageLigne).String)
-                        CategorieDeBase = Mid(CategorieDeBase, 1, txtboxRangee.MaxLength)
+                        ScenaristeVal = Trim(oSheet.getcellbyposition(ColScenariste - 1, ligneimportée - 1 + DecalageLigne).String)
+                        ScenaristeVal = Mid(ScenaristeVal, 1, txtboxRangee.MaxLength)
                     End If
                     If ColRecompense > 0 Then
-                        EstPrete = Trim(oSheet.getcellbyposition(ColRecompense - 1, ligneimportée - 1 + DecalageLigne).String)
-                        EstPrete = Mid(EstPrete, 1, TextBoxRecompense.MaxLength)
+                        RecompenseVal = Trim(oSheet.getcellbyposition(ColRecompense - 1, ligneimportée - 1 + DecalageLigne).String)
+                        RecompenseVal = Mid(RecompenseVal, 1, TextBoxRecompense.MaxLength)
                     End If
 
 
                     If ColNbExemplaires > 0 Then
-                        numausval = Trim(oSheet.getcellbyposition(ColNbExemplaires - 1, ligneimportée - 1 + DecalageLigne).String)
+                        NbExemplairesVal = Trim(oSheet.getcellbyposition(ColNbExemplaires - 1, ligneimportée - 1 + DecalageLigne).String)
                         ' Val keeps only the leading number, so "3 ex." gives "3" and text with no
                         ' number gives "0". CInt can then convert the value at insert time.
-                        numausval = Val(Mid(numausval, 1, QuantitéTextBox.MaxLength)).ToString
+                        NbExemplairesVal = Val(Mid(NbExemplairesVal, 1, QuantitéTextBox.MaxLength)).ToString
                     End If
 
                     If ColPossession > 0 Then
-                        EstPreteval = Trim(oSheet.getcellbyposition(ColPossession - 1, ligneimportée - 1 + DecalageLigne).String)
+                        PossessionVal = Trim(oSheet.getcellbyposition(ColPossession - 1, ligneimportée - 1 + DecalageLigne).String)
                         ' Only "oui", in any case, gives 1. "yes", "1", "x" or a blank cell all
                         ' give 0. Vu and "à voir" follow the same rule.
-                        If LCase(EstPreteval) = "oui" Then
-                            EstPreteval = "1"
+                        If LCase(PossessionVal) = "oui" Then
+                            PossessionVal = "1"
                         Else
-                            EstPreteval = "0"
+                            PossessionVal = "0"
                         End If
 
                     End If
@@ -440,19 +440,19 @@ Partial Public Class Accueil
                     End If
 
                     If ColVu > 0 Then
-                        Exist429val = Trim(oSheet.getcellbyposition(ColVu - 1, ligneimportée - 1 + DecalageLigne).String)
-                        If LCase(Exist429val) = "oui" Then
-                            Exist429val = "1"
+                        VuVal = Trim(oSheet.getcellbyposition(ColVu - 1, ligneimportée - 1 + DecalageLigne).String)
+                        If LCase(VuVal) = "oui" Then
+                            VuVal = "1"
                         Else
-                            Exist429val = "0"
+                            VuVal = "0"
                         End If
                     End If
                     If ColAVoir > 0 Then
-                        numEstPreteval = Trim(oSheet.getcellbyposition(ColAVoir - 1, ligneimportée - 1 + DecalageLigne).String)
-                        If LCase(numEstPreteval) = "oui" Then
-                            numEstPreteval = "1"
+                        AVoirVal = Trim(oSheet.getcellbyposition(ColAVoir - 1, ligneimportée - 1 + DecalageLigne).String)
+                        If LCase(AVoirVal) = "oui" Then
+                            AVoirVal = "1"
                         Else
-                            numEstPreteval = "0"
+                            AVoirVal = "0"
                         End If
                     End If
                     If ColChemin > 0 Then
@@ -486,20 +486,19 @@ Partial Public Class Accueil
                     ObjCommand.CommandType = CommandType.Text
                     Try
                         ' Each of the four lookups inserts the value into its table only when no
-                        ' existing row matches it with LIKE. The pairs are Editeur to Pays, Auteur
-                        ' to Categorie, Distrib to Matière and Minim to Couleur. The INSERT reuses
-                        ' the parameter bound for the SELECT. Errors are ignored so that the film
-                        ' row is still inserted.
-                        If Editeur <> "" Then
-                            Dim partrouvée As String = Editeur
+                        ' existing row matches it with LIKE. The pairs are PublicVal to Pays,
+                        ' SupportVal to Categorie, GenreVal to Matière and AppreciationVal to Couleur.
+                        ' The INSERT reuses the parameter bound for the SELECT. Errors are ignored
+                        ' so that the film row is still inserted.
+                        If PublicVal <> "" Then
                             ObjCommand.Parameters.Clear()
-                            ObjCommand.Parameters.AddWithValue("?", partrouvée)
+                            ObjCommand.Parameters.AddWithValue("?", PublicVal)
                             ObjCommand.CommandText = "SELECT * FROM Pays where Pays like ?;"
                             ObjDataReader = ObjCommand.ExecuteReader()
                             If ObjDataReader.HasRows = False Then
                                 ' The flag only causes the matching combo list to be reloaded
                                 ' once, after the loop.
-                                ensaplus = True
+                                PublicAjoute = True
                                 ObjDataReader.Close()
                                 ObjCommand.CommandText = "INSERT INTO Pays (Pays) VALUES (?)"
                                 ObjCommand.ExecuteNonQuery()
@@ -510,14 +509,13 @@ Partial Public Class Accueil
                     Catch ex2 As Exception
                     End Try
                     Try
-                        If Auteur <> "" Then
-                            Dim editrouvée As String = Auteur
+                        If SupportVal <> "" Then
                             ObjCommand.Parameters.Clear()
-                            ObjCommand.Parameters.AddWithValue("?", editrouvée)
+                            ObjCommand.Parameters.AddWithValue("?", SupportVal)
                             ObjCommand.CommandText = "SELECT * FROM Categorie where Categorie like ?;"
                             ObjDataReader = ObjCommand.ExecuteReader()
                             If ObjDataReader.HasRows = False Then
-                                ensaplus2 = True
+                                SupportAjoute = True
                                 ObjDataReader.Close()
                                 ObjCommand.CommandText = "INSERT INTO Categorie (Categorie) VALUES (?)"
                                 ObjCommand.ExecuteNonQuery()
@@ -528,14 +526,13 @@ Partial Public Class Accueil
                     Catch ex2 As Exception
                     End Try
                     Try
-                        If Distrib <> "" Then
-                            Dim distrouvée As String = Distrib
+                        If GenreVal <> "" Then
                             ObjCommand.Parameters.Clear()
-                            ObjCommand.Parameters.AddWithValue("?", distrouvée)
+                            ObjCommand.Parameters.AddWithValue("?", GenreVal)
                             ObjCommand.CommandText = "SELECT * FROM Matière where Matière like ?;"
                             ObjDataReader = ObjCommand.ExecuteReader()
                             If ObjDataReader.HasRows = False Then
-                                ensaplus3 = True
+                                GenreAjoute = True
                                 ObjDataReader.Close()
                                 ObjCommand.CommandText = "INSERT INTO Matière (Matière) VALUES (?)"
                                 ObjCommand.ExecuteNonQuery()
@@ -546,14 +543,13 @@ Partial Public Class Accueil
                     Catch ex2 As Exception
                     End Try
                     Try
-                        If Minim <> "" Then
-                            Dim minimrouvée As String = Minim
+                        If AppreciationVal <> "" Then
                             ObjCommand.Parameters.Clear()
-                            ObjCommand.Parameters.AddWithValue("?", minimrouvée)
+                            ObjCommand.Parameters.AddWithValue("?", AppreciationVal)
                             ObjCommand.CommandText = "SELECT * FROM Couleur where Couleur like ?;"
                             ObjDataReader = ObjCommand.ExecuteReader()
                             If ObjDataReader.HasRows = False Then
-                                ensaplus4 = True
+                                AppreciationAjoutee = True
                                 ObjDataReader.Close()
                                 ObjCommand.CommandText = "INSERT INTO Couleur (Couleur) VALUES (?)"
                                 ObjCommand.ExecuteNonQuery()
@@ -569,16 +565,16 @@ Partial Public Class Accueil
                     ' other than "Oui" gives 0.
                     If ColNbExemplaires <= 0 Then
                         If NBEXEMPLAIRES_DEFAUT <> "None" Then
-                            numausval = NBEXEMPLAIRES_DEFAUT
+                            NbExemplairesVal = NBEXEMPLAIRES_DEFAUT
                         Else
-                            numausval = "0"
+                            NbExemplairesVal = "0"
                         End If
                     End If
                     If ColPossession <= 0 Then
                         If POSSESSION_DEFAUT = "Oui" Then
-                            EstPreteval = "1"
+                            PossessionVal = "1"
                         Else
-                            EstPreteval = "0"
+                            PossessionVal = "0"
                         End If
                     End If
 
@@ -613,12 +609,12 @@ Partial Public Class Accueil
                         ' the next row.
                         If DateAchatImport <> "" Then
                             Try
-                                MonnaieTableAdapter.InsertDepuisExcel_1(NumVal, NOM_COLLEC_COURANTE, Titre, Editeur, Auteur, Distrib, Support, Autre, Publication, Particularite, Minim, Couleur, Graveur, CInt(numausval), CInt(EstPreteval), CDate(DateAchatImport), Valeur, Conservation, xFicheMedia, Duree, CategorieDeBase, EstPrete, CInt(Exist429val), CoteEan, CInt(numEstPreteval), NotesPerso, Chemin)
+                                MonnaieTableAdapter.InsertDepuisExcel_1(NumVal, NOM_COLLEC_COURANTE, Titre, PublicVal, SupportVal, GenreVal, PaysVal, ResumeVal, ActeursVal, Particularite, AppreciationVal, RealisateurVal, TitreOriginalVal, CInt(NbExemplairesVal), CInt(PossessionVal), CDate(DateAchatImport), PrixVal, AnneeVal, LienVal, Duree, ScenaristeVal, RecompenseVal, CInt(VuVal), CoteEan, CInt(AVoirVal), NotesPerso, Chemin)
                             Catch
-                                MonnaieTableAdapter.InsertDepuisExcel_2SansDate(NumVal, NOM_COLLEC_COURANTE, Titre, Editeur, Auteur, Distrib, Support, Autre, Publication, Particularite, Minim, Couleur, Graveur, CInt(numausval), CInt(EstPreteval), Valeur, Conservation, xFicheMedia, Duree, CategorieDeBase, EstPrete, CInt(Exist429val), CoteEan, CInt(numEstPreteval), NotesPerso, Chemin)
+                                MonnaieTableAdapter.InsertDepuisExcel_2SansDate(NumVal, NOM_COLLEC_COURANTE, Titre, PublicVal, SupportVal, GenreVal, PaysVal, ResumeVal, ActeursVal, Particularite, AppreciationVal, RealisateurVal, TitreOriginalVal, CInt(NbExemplairesVal), CInt(PossessionVal), PrixVal, AnneeVal, LienVal, Duree, ScenaristeVal, RecompenseVal, CInt(VuVal), CoteEan, CInt(AVoirVal), NotesPerso, Chemin)
                             End Try
                         Else
-                            MonnaieTableAdapter.InsertDepuisExcel_2SansDate(NumVal, NOM_COLLEC_COURANTE, Titre, Editeur, Auteur, Distrib, Support, Autre, Publication, Particularite, Minim, Couleur, Graveur, CInt(numausval), CInt(EstPreteval), Valeur, Conservation, xFicheMedia, Duree, CategorieDeBase, EstPrete, CInt(Exist429val), CoteEan, CInt(numEstPreteval), NotesPerso, Chemin)
+                            MonnaieTableAdapter.InsertDepuisExcel_2SansDate(NumVal, NOM_COLLEC_COURANTE, Titre, PublicVal, SupportVal, GenreVal, PaysVal, ResumeVal, ActeursVal, Particularite, AppreciationVal, RealisateurVal, TitreOriginalVal, CInt(NbExemplairesVal), CInt(PossessionVal), PrixVal, AnneeVal, LienVal, Duree, ScenaristeVal, RecompenseVal, CInt(VuVal), CoteEan, CInt(AVoirVal), NotesPerso, Chemin)
                         End If
                         ' The Sequence follows the numbers given, so the next new record comes after the imported ones.
                         SequenceTableAdapter.MettreAJourSequence(NumVal, NOM_COLLEC_COURANTE)
@@ -646,16 +642,16 @@ Partial Public Class Accueil
 
             ' The combo lists are reloaded once here, and only for the lookup tables that received
             ' a new value.
-            If ensaplus = True Then
+            If PublicAjoute = True Then
                 RafraichirListePublic()
             End If
-            If ensaplus2 = True Then
+            If SupportAjoute = True Then
                 RafraichirListeSupport()
             End If
-            If ensaplus3 = True Then
+            If GenreAjoute = True Then
                 RafraichirListeGenre()
             End If
-            If ensaplus4 = True Then
+            If AppreciationAjoutee = True Then
                 RafraichirListeAppreciation()
             End If
             ' The reload is tried twice, and a second failure is not caught.
