@@ -26,7 +26,6 @@ Partial Public Class Accueil
         Dim new_calc As Object
         Dim params() As Object = {}
         Dim oRowIndex As Integer = 0
-        Dim sTmp As String = ","
 
         Try
             serviceManager = CreateObject("com.sun.star.ServiceManager")
@@ -63,7 +62,7 @@ Partial Public Class Accueil
 
             'Init du tableau
             oRowIndex = oRowIndex + 1
-            Dim iCountSheetRow As Integer = 0
+            Dim iCountSheetCol As Integer = 0
             'Gestion des bordures
             Dim vBoarderLine As Object
             Dim vBorderLine_Inner As Object
@@ -102,7 +101,7 @@ Partial Public Class Accueil
             vBorder.VerticalLine = vBorderLine_Inner
 
             '     Output data to the table
-            Dim oColIdxDest As Integer
+            Dim oColIdxSource As Integer
             Dim i As Integer, j As Integer
             Dim s As String
 
@@ -110,19 +109,19 @@ Partial Public Class Accueil
                 ' ORDRE_EXCEL maps output position j to a source grid column, and
                 ' COLONNES_A_EXPORTER is indexed by that source column. Both arrays need at least
                 ' Columns.Count entries.
-                oColIdxDest = ORDRE_EXCEL(j)
+                oColIdxSource = ORDRE_EXCEL(j)
                 '     Output the header
 
-                If COLONNES_A_EXPORTER(oColIdxDest) = True Then
+                If COLONNES_A_EXPORTER(oColIdxSource) = True Then
 
-                    oSheet.getCellByPosition(iCountSheetRow, oRowIndex).SetString(MonnaieDataGridView.Columns(oColIdxDest).HeaderText)
+                    oSheet.getCellByPosition(iCountSheetCol, oRowIndex).SetString(MonnaieDataGridView.Columns(oColIdxSource).HeaderText)
 
                     '     Apply special format to the header row
-                    oSheet.getcellbyposition(iCountSheetRow, oRowIndex).SetPropertyValue("CellBackColor", RGB(249, 239, 66))
-                    oSheet.getCellByPosition(iCountSheetRow, oRowIndex).CharWeight = 150
-                    oSheet.getCellByPosition(iCountSheetRow, oRowIndex).tableBorder = vBorder
+                    oSheet.getcellbyposition(iCountSheetCol, oRowIndex).SetPropertyValue("CellBackColor", RGB(249, 239, 66))
+                    oSheet.getCellByPosition(iCountSheetCol, oRowIndex).CharWeight = 150
+                    oSheet.getCellByPosition(iCountSheetCol, oRowIndex).tableBorder = vBorder
 
-                    iCountSheetRow = iCountSheetRow + 1
+                    iCountSheetCol = iCountSheetCol + 1
 
                 End If
 
@@ -133,30 +132,27 @@ Partial Public Class Accueil
                 '     to preserve row formatting
                 If MonnaieDataGridView(0, i).Value >= NumMin Then
 
-                    ' iCountSheetRow is used as the sheet column index here. It advances only for
-                    ' exported columns, so exported columns stay next to each other.
-                    iCountSheetRow = 0
+                    ' iCountSheetCol advances only for exported columns, so exported columns stay
+                    ' next to each other.
+                    iCountSheetCol = 0
                     For j = 0 To MonnaieDataGridView.Columns.Count - 1
-                        oColIdxDest = ORDRE_EXCEL(j)
+                        oColIdxSource = ORDRE_EXCEL(j)
 
-                        If COLONNES_A_EXPORTER(oColIdxDest) = True Then
+                        If COLONNES_A_EXPORTER(oColIdxSource) = True Then
 
 
-                            s = MonnaieDataGridView(oColIdxDest, i).Value.ToString()
+                            s = MonnaieDataGridView(oColIdxSource, i).Value.ToString()
                             'Traitement des champs à cocher
-                            If oColIdxDest = 2 Or oColIdxDest = 16 Or oColIdxDest = 21 Or oColIdxDest = 22 Then
+                            If oColIdxSource = 2 Or oColIdxSource = 16 Or oColIdxSource = 21 Or oColIdxSource = 22 Then
                                 If s = "1" Then s = "Oui"
                                 If s = "0" Then s = "Non"
                             End If
 
-                            If oColIdxDest = 18 Or oColIdxDest = 24 Or oColIdxDest = 25 Then
+                            If oColIdxSource = 18 Or oColIdxSource = 24 Or oColIdxSource = 25 Then
                                 'Formatage date movement
                                 If s.Length > 6 Then
                                     Try
-                                        Dim d = DateTime.Parse(s)
-
-
-                                        s = d.ToString("dd/MM/yyyy")
+                                        s = DateTime.Parse(s).ToString("dd/MM/yyyy")
                                     Catch ex As Exception
 
                                     End Try
@@ -166,9 +162,9 @@ Partial Public Class Accueil
                             ' Row 0 holds the title and row oRowIndex (1) the header, so data
                             ' starts at row 2. The third row that passes the filter lands on row 4
                             ' (Calc row 5). Cells are written as text.
-                            oSheet.getCellByPosition(iCountSheetRow, iCountSheetOut + 1 + oRowIndex).SetString(s)
-                            oSheet.getCellByPosition(iCountSheetRow, iCountSheetOut + 1 + oRowIndex).tableBorder = vBorder
-                            iCountSheetRow = iCountSheetRow + 1
+                            oSheet.getCellByPosition(iCountSheetCol, iCountSheetOut + 1 + oRowIndex).SetString(s)
+                            oSheet.getCellByPosition(iCountSheetCol, iCountSheetOut + 1 + oRowIndex).tableBorder = vBorder
+                            iCountSheetCol = iCountSheetCol + 1
 
                         End If
 
@@ -230,8 +226,7 @@ Partial Public Class Accueil
 
         Catch ex As Exception
             Try
-                Dim resultat As String
-                resultat = ShellExecute(0, "Open", lien, "", "", 1)
+                ShellExecute(0, "Open", lien, "", "", SW_SHOWNORMAL)
             Catch ex2 As Exception
 
             End Try
