@@ -19,7 +19,6 @@ Partial Public Class Accueil
 
         Dim objectFSO As IO.DirectoryInfo
         Dim Seq As String
-        Dim CouleurTrim As String
 
 
         ' CHB overrides the database folder. The default folder is still created below even when
@@ -246,9 +245,8 @@ Partial Public Class Accueil
         ' Slots 1 to 9 are filled. A CCO value of "1" marks the colour as checked, and anything
         ' else leaves it unchecked.
         For i = 1 To 9
-            CouleurTrim = Trim(i.ToString)
-            COULEUR(CInt(CouleurTrim)) = GetSetting("MlongP", "ListItem", "CO" & CouleurTrim, "")
-            CHECK_COULEUR(CInt(CouleurTrim)) = GetSetting("MlongP", "ListItem", "CCO" & CouleurTrim, "0") = "1"
+            COULEUR(i) = GetSetting("MlongP", "ListItem", "CO" & i, "")
+            CHECK_COULEUR(i) = GetSetting("MlongP", "ListItem", "CCO" & i, "0") = "1"
         Next
 
         Change_Theme(NUMERO_THEME, COULEUR(1), COULEUR(2), COULEUR(3), COULEUR(4), COULEUR(5), COULEUR(6), COULEUR(7), COULEUR(8), COULEUR(9))
