@@ -149,7 +149,7 @@ Partial Public Class Accueil
     Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
     End Sub
 
-    Private Sub PaysToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
 
         SaveEnregistrement()
         Pays.ShowDialog()
@@ -608,14 +608,14 @@ Partial Public Class Accueil
         SaveEnregistrement()
 
         Try
-            Dim Oninc As Integer
+            Dim NumFicheCourante As Integer
 
             Try
                 ' This gives -1 when there is no current row or the cell is null. An empty value
                 ' gives 0, through Val.
-                Oninc = Val(Me.MonnaieDataGridView.CurrentRow.Cells("Num").Value.ToString)
+                NumFicheCourante = Val(Me.MonnaieDataGridView.CurrentRow.Cells("Num").Value.ToString)
             Catch ex As Exception
-                Oninc = -1
+                NumFicheCourante = -1
             End Try
             Try
                 ' If the fill throws, it is made once more.
@@ -632,7 +632,7 @@ Partial Public Class Accueil
             MonnaieTableAdapter.Dispose()
             CHAMPS_FILTRE_RECAP = "Afficher tout"
             VALEUR_FILTRE_RECAP = ""
-            If naviguer Then NaviguerVersFiche(Oninc)
+            If naviguer Then NaviguerVersFiche(NumFicheCourante)
             maj_total()
         Catch    ex As Exception
             MsgBox("Les fiches n'ont pas pu être relues :" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Afficher tout")
@@ -671,34 +671,30 @@ Partial Public Class Accueil
                         Optional strBCC_V As Object = Nothing, Optional strSubject_V As Object = Nothing,
                         Optional strBodyText_V As Object = Nothing)
 
-        Dim strAddress_V As String
-        Dim strAddressList As String
-        Dim strCC_Count As String
-        Dim strBCC_Count As String
-        Dim strAttachmentList As String
+        Dim strCC As String
+        Dim strBCC As String
         Dim strSubject As String
         Dim strBodytext As String
 
         Dim Parm As String
         Parm = ""
 
-        strAddress_V = strAddress
         ' An omitted argument stays Nothing, which Len treats as length 0.
-        strCC_Count = strCC_V
-        strBCC_Count = strBCC_V
+        strCC = strCC_V
+        strBCC = strBCC_V
         strSubject = strSubject_V
         strBodytext = strBodyText_V
 
         ' Trim(Len(...)) turns the length into a string such as "0" or "12", which converts to
         ' False only for 0, so only empty parts are skipped.
-        If Trim(Len(strCC_Count)) Then Parm = Parm & "&CC=" & strCC_Count
-        If Trim(Len(strBCC_Count)) Then Parm = Parm & "&BCC=" & strBCC_Count
+        If Trim(Len(strCC)) Then Parm = Parm & "&CC=" & strCC
+        If Trim(Len(strBCC)) Then Parm = Parm & "&BCC=" & strBCC
         If Trim(Len(strSubject)) Then Parm = Parm & "&Subject=" & strSubject
         If Trim(Len(strBodytext)) Then Parm = Parm & "&Body=" & strBodytext
         ' Only the first "&" is replaced by "?"; the parts after it keep their "&" separators.
         If Not Len(Parm) = 0 Then Mid(Parm, 1, 1) = "?"
 
-        Parm = "mailto:" & strAddress_V & Parm
+        Parm = "mailto:" & strAddress & Parm
         ShellExecute(0, "open", Parm, 0, 0, SW_SHOWNORMAL)
     End Sub
 
