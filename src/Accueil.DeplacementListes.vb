@@ -300,12 +300,12 @@ Partial Public Class Accueil
         End If
     End Sub
     Private Sub PaysComboBox_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PaysComboBox.MouseUp
-        FinDragging_FinResizing_artiste()
+        FinDragging_FinResizing_pays()
     End Sub
     Private Sub PaysComboBox_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PaysComboBox.MouseLeave
-        FinDragging_FinResizing_artiste()
+        FinDragging_FinResizing_pays()
     End Sub
-    Private Sub FinDragging_FinResizing_artiste()
+    Private Sub FinDragging_FinResizing_pays()
 
         If isDragging Then
             isDragging = False
@@ -594,10 +594,7 @@ Partial Public Class Accueil
 
         ' IsAvailable only reports that a network connection is up. It does not contact any remote
         ' host.
-        Dim connected As Boolean = My.Computer.Network.IsAvailable
-
-
-        Return connected
+        Return My.Computer.Network.IsAvailable
     End Function
 
     ''' <summary>
