@@ -51,7 +51,7 @@ Partial Public Class ChoixSite
         Dim REQUETE_EAN As String = ""
         Dim retourRequete As String = ""
         Dim TITRE_LIVRE As String = ""
-        Dim AUTEUR_LIVRE As String = ""
+        Dim REALISATEUR_LIVRE As String = ""
         Dim ACTEURS_LIVRE As String = ""
         Dim EDITEUR_LIVRE As String = ""
         Dim IMAGE_GD As String = ""
@@ -330,7 +330,7 @@ Partial Public Class ChoixSite
             Dim nbActeurs, nbRealisateurs As Integer
             nbActeurs = 0 : nbRealisateurs = 0
             ' Commas are removed from each name because ", " separates names. Example: actors "A,
-            ' B" and "C" give "A B, C". Directors are listed the same way in AUTEUR_LIVRE.
+            ' B" and "C" give "A B, C". Directors are listed the same way in REALISATEUR_LIVRE.
             For i = 0 To countContrib - 1
                 If OBJET_INFOS_JSON_UNITAIRE.SearchResult.Items(COMPTEUR_SELECTION).ItemInfo.ByLineInfo.Contributors(i).RoleType = "actor" Then
                     nbActeurs += 1
@@ -343,9 +343,9 @@ Partial Public Class ChoixSite
                 If OBJET_INFOS_JSON_UNITAIRE.SearchResult.Items(COMPTEUR_SELECTION).ItemInfo.ByLineInfo.Contributors(i).RoleType = "director" Then
                     nbRealisateurs += 1
                     If nbRealisateurs = 1 Then
-                        AUTEUR_LIVRE = OBJET_INFOS_JSON_UNITAIRE.SearchResult.Items(COMPTEUR_SELECTION).ItemInfo.ByLineInfo.Contributors(i).Name.ToString().Replace(",", "")
+                        REALISATEUR_LIVRE = OBJET_INFOS_JSON_UNITAIRE.SearchResult.Items(COMPTEUR_SELECTION).ItemInfo.ByLineInfo.Contributors(i).Name.ToString().Replace(",", "")
                     Else
-                        AUTEUR_LIVRE += ", " + OBJET_INFOS_JSON_UNITAIRE.SearchResult.Items(COMPTEUR_SELECTION).ItemInfo.ByLineInfo.Contributors(i).Name.ToString().Replace(",", "")
+                        REALISATEUR_LIVRE += ", " + OBJET_INFOS_JSON_UNITAIRE.SearchResult.Items(COMPTEUR_SELECTION).ItemInfo.ByLineInfo.Contributors(i).Name.ToString().Replace(",", "")
                     End If
                 End If
             Next i
@@ -387,11 +387,11 @@ Partial Public Class ChoixSite
             End If
             FrmIMPORT.CheckDateParution.Checked = (Trim(FrmIMPORT.TextParution.Text) <> "")
             '__________________________REALISATEUR__________________________
-            If AUTEUR_LIVRE <> "" Then
-                AUTEUR_LIVRE = Mid(AUTEUR_LIVRE, 1, FrmIMPORT.TxtRealisateur.MaxLength)
-                FrmIMPORT.TxtRealisateur.Text = AUTEUR_LIVRE
+            If REALISATEUR_LIVRE <> "" Then
+                REALISATEUR_LIVRE = Mid(REALISATEUR_LIVRE, 1, FrmIMPORT.TxtRealisateur.MaxLength)
+                FrmIMPORT.TxtRealisateur.Text = REALISATEUR_LIVRE
             End If
-            FrmIMPORT.CheckRealisateur.Checked = (AUTEUR_LIVRE <> "")
+            FrmIMPORT.CheckRealisateur.Checked = (REALISATEUR_LIVRE <> "")
             '__________________________PRIX_____________________________________
             If PRIX_NEUF <> "" Then
                 PRIX_NEUF = enleverdevise(PRIX_NEUF)
